@@ -1,0 +1,57 @@
+Partial Class CommComm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FBtnSTRP As Si3Wave.FrameButton
+    Friend WithEvents FBtnRSELON As Si3Wave.FrameButton
+    Friend WithEvents FBtnDECON As Si3Wave.FrameButton
+    Friend WithEvents FBtnHOLDON As Si3Wave.FrameButton
+    Friend WithEvents FBtnSBKON As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN1ON As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN2ON As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN3ON As Si3Wave.FrameButton
+    Friend WithEvents FBtnMFINON As Si3Wave.FrameButton
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FBtnSTROFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnZSTRSTOP As Si3Wave.FrameButton
+    Friend WithEvents FBtnEMCOFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnSVOFF As Si3Wave.FrameButton
+    Public WithEvents LblComDEC As System.Windows.Forms.Label
+    Public WithEvents LblComRSEL As System.Windows.Forms.Label
+    Public WithEvents LblComHOLD As System.Windows.Forms.Label
+    Public WithEvents LblComSBK As System.Windows.Forms.Label
+    Public WithEvents LblCmdEXIN1 As System.Windows.Forms.Label
+    Public WithEvents LblComMFIN As System.Windows.Forms.Label
+    Public WithEvents LblCmdEXIN2 As System.Windows.Forms.Label
+    Public WithEvents LblCmdEXIN3 As System.Windows.Forms.Label
+    Friend WithEvents FBtnRSELOFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnDECOFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnHOLDOFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnSBKOFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN1OFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN2OFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnEXIN3OFF As Si3Wave.FrameButton
+    Friend WithEvents FBtnMFINOFF As Si3Wave.FrameButton
+    Friend WithEvents Frame_Jogging As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents BtnExtend As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FBtnTSEL0 As Si3Wave.FrameButton
+    Friend WithEvents FBtnTSEL1 As Si3Wave.FrameButton
+    Friend WithEvents FBtnTSEL2 As Si3Wave.FrameButton
+    Friend WithEvents FBtnTSEL3 As Si3Wave.FrameButton
+    Friend WithEvents FBtnTSEL4 As Si3Wave.FrameButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents FBtnTSELOFF As Si3Wave.FrameButton
+    Friend WithEvents Frame_Step As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Frame_Other As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Public WithEvents BtnFUKEY As System.Windows.Forms.Button
+    Public WithEvents LblComTSTR As System.Windows.Forms.Label
+    Public WithEvents LblComSLREQ As System.Windows.Forms.Label
+    Friend WithEvents FBtnSLREQON As Si3Wave.FrameButton
+    Friend WithEvents FBtnTSTRON As Si3Wave.FrameButton
+    Friend WithEvents FBtnSLREQOFF As Si3Wave.FrameButton
+End Class

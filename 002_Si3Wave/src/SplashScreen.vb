@@ -1,0 +1,62 @@
+Imports System.Drawing.Text
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' Borderless startup form centered on screen. The logo labels are redrawn in fonts loaded from
+''' embedded resources, so the product fonts need not be installed.
+''' </summary>
+Public Class SplashScreen
+
+    Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+
+        'フォントの設定
+        SetSiLogoFont()
+
+    End Sub
+
+    ''' <summary>
+    ''' Si-Wave3ロゴのフォントを設定する関数
+    ''' </summary>
+    Private Sub SetSiLogoFont()
+
+        'フォント用コレクションの用意
+        Dim fNakedBrush As PrivateFontCollection = New PrivateFontCollection()
+
+        '埋め込みフォントのデータをバイト配列に取り出します。
+        Dim fontedata_orgj As Byte() = My.Resources.LCALLIG  'orgフォント
+        Dim fontedata_ss3j As Byte() = My.Resources.PepitaMT '3のフォント
+
+        'フォントデータのサイズ分のメモリを確保
+        Dim fontMemory_orgj As IntPtr = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
+        Dim fontMemory_ss3j As IntPtr = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
+
+        'フォントデータをメモリへコピー
+        Marshal.Copy(fontedata_orgj, 0, fontMemory_orgj, fontedata_orgj.Length)
+        Marshal.Copy(fontedata_ss3j, 0, fontMemory_ss3j, fontedata_ss3j.Length)
+
+        'メモリから フォントコレクションへ変換
+        fNakedBrush.AddMemoryFont(fontMemory_orgj, fontedata_orgj.Length)
+        fNakedBrush.AddMemoryFont(fontMemory_ss3j, fontedata_ss3j.Length)
+
+        'メモリへコピーしたデータを解放
+        Marshal.FreeCoTaskMem(fontMemory_orgj)
+        Marshal.FreeCoTaskMem(fontMemory_ss3j)
+
+        'フォントの作成
+        Dim siBrush As Font = New Font(fNakedBrush.Families(0), 40)
+        ' Families(1) exists only if the two resources hold different font families. Sizes 40 and
+        ' 56 are close to the designer's 39.75 and 56.25.
+        Dim ssBrush As Font = New Font(fNakedBrush.Families(1), 56)
+
+        'フォントの設定
+        Me.LblAppName1.UseCompatibleTextRendering = True
+        Me.LblAppName1.Font = siBrush
+        Me.LblAppName2.UseCompatibleTextRendering = True
+        Me.LblAppName2.Font = ssBrush
+
+        'リソースの開放
+        fNakedBrush.Dispose()
+
+    End Sub
+
+End Class

@@ -1,0 +1,72 @@
+Imports System.Drawing.Text
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' Fixed-size version dialog centered on its parent and closed with the OK button.
+''' </summary>
+Public Class VersionForm
+
+    Private Sub Command1_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The version is a fixed literal. "0.00" turns 1.03 into "Ver 1.03", using the current
+    ''' culture's decimal separator.
+    ''' </summary>
+    Private Sub Version_Load(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        'バージョン表示
+        LblVer.Text = "Ver " & (1.03).ToString("0.00")
+
+        '文字列設定
+        Label7.Text = grob_str.GetStr("VerStr", 1 + grob_str.Lang_Offset)
+        Label5.Text = grob_str.GetStr("VerStr", 2 + grob_str.Lang_Offset)
+
+        ' * ロゴのフォント設定
+        Dim fNakedBrush As PrivateFontCollection = New PrivateFontCollection
+
+        ' * 埋め込みフォントのデータをバイト配列に取り出します。
+        Dim fontedata_orgj As Byte() = My.Resources.LCALLIG
+        Dim fontedata_ss3j As Byte() = My.Resources.PepitaMT
+
+        ' * フォントデータのサイズ分のメモリを確保
+        Dim fontMemory_orgj As IntPtr = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
+        Dim fontMemory_ss3j As IntPtr = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
+
+        ' * フォントデータをメモリへコピー
+        Marshal.Copy(fontedata_orgj, 0, fontMemory_orgj, fontedata_orgj.Length)
+        Marshal.Copy(fontedata_ss3j, 0, fontMemory_ss3j, fontedata_ss3j.Length)
+
+        ' * メモリから プライベートフォントコレクションへ変換
+        fNakedBrush.AddMemoryFont(fontMemory_orgj, fontedata_orgj.Length)
+        fNakedBrush.AddMemoryFont(fontMemory_ss3j, fontedata_ss3j.Length)
+
+        'メモリへコピーしたデータを解放
+        Marshal.FreeCoTaskMem(fontMemory_orgj)
+        Marshal.FreeCoTaskMem(fontMemory_ss3j)
+
+        Dim siBrush As Font = New Font(fNakedBrush.Families(0), 24)
+        ' Sizes 24 and 32 match the designer fonts, so the label layout stays as designed. Index 1
+        ' needs two distinct font families.
+        Dim ssBrush As Font = New Font(fNakedBrush.Families(1), 32)
+
+        ' Private fonts draw only with compatible GDI+ rendering.
+        LblAppName1.UseCompatibleTextRendering = True
+        LblAppName1.Font = siBrush
+        LblAppName2.UseCompatibleTextRendering = True
+        LblAppName2.Font = ssBrush
+
+
+        'リソースの開放
+        fNakedBrush.Dispose()
+
+        Me.Refresh()
+
+    End Sub
+
+    Private Sub Version_FormClosing(ByVal Sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+
+    End Sub
+
+End Class
