@@ -351,6 +351,45 @@ Partial Public Class CommComm
         End If
 
     End Sub
+    ''' <summary>
+    ''' Shows on the "SU" button whether superuser mode is kept for the next start.
+    ''' </summary>
+    Friend Sub UpdateBtn_CommCommSU()
+        If My.Settings.SuperStart_Fixed Then
+            BtnSuperUser.BackColor = Color.Pink
+        Else
+            BtnSuperUser.BackColor = SystemColors.Control
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Frames the buttons whose state the MP reply reports: word 3 bit 0 the EMC state, word 6 the
+    ''' commands the PC holds on (bit 0 STR, 1 ZSTR, 2 RSEL, 3 DEC, 4 SVON, 5 HOLD, 6 SBK,
+    ''' 7-9 EXIN1-3, 10 MFIN, 11 SLREQ, 12 TSTR, 13 PJOG, 14 NJOG), word 7 bits 0-4 TSEL0-4.
+    ''' An ON button is framed while its bit is set, its OFF button while it is clear.
+    ''' </summary>
+    Friend Sub MP_recv_CommComm()
+        Dim Cmd As UInt32 = RecvDt(6)
+        Dim TSel As UInt32 = RecvDt(7) And &H1FUI
+        Dim OnBtn() As FrameButton = {FBtnSTRP, FBtnZSTRP, FBtnRSELON, FBtnDECON, FBtnSVON, FBtnHOLDON, FBtnSBKON, FBtnEXIN1ON, FBtnEXIN2ON, FBtnEXIN3ON, FBtnMFINON, FBtnSLREQON, FBtnTSTRON, FBtnPJOG, FBtnNJOG}
+        Dim OffBtn() As FrameButton = {FBtnSTROFF, FBtnZSTRSTOP, FBtnRSELOFF, FBtnDECOFF, FBtnSVOFF, FBtnHOLDOFF, FBtnSBKOFF, FBtnEXIN1OFF, FBtnEXIN2OFF, FBtnEXIN3OFF, FBtnMFINOFF, FBtnSLREQOFF, FBtnTSTROFF}
+        Dim TSelBtn() As FrameButton = {FBtnTSEL0, FBtnTSEL1, FBtnTSEL2, FBtnTSEL3, FBtnTSEL4}
+
+        For i As Integer = 0 To OnBtn.Length - 1
+            LabelerFBtn_CommComm(OnBtn(i), (Cmd And (1UI << i)) <> 0)
+        Next
+        For i As Integer = 0 To OffBtn.Length - 1
+            LabelerFBtn_CommComm_Rev(OffBtn(i), (Cmd And (1UI << i)) <> 0)
+        Next
+        LabelerFBtn_CommComm_Rev(FBtnJOGOFF, (Cmd And &H6000UI) <> 0)
+        For i As Integer = 0 To TSelBtn.Length - 1
+            LabelerFBtn_CommComm(TSelBtn(i), (TSel And (1UI << i)) <> 0)
+        Next
+        LabelerFBtn_CommComm_Rev(FBtnTSELOFF, TSel <> 0)
+        LabelerFBtn_CommComm(FBtnEMCON, (RecvDt(3) And 1UI) <> 0)
+        LabelerFBtn_CommComm_Rev(FBtnEMCOFF, (RecvDt(3) And 1UI) <> 0)
+    End Sub
+
     Friend Sub LabelerFBtn_CommComm(ByRef ControlLbl As FrameButton, ByRef OnOff As Boolean)
 
         ControlLbl.FrameVisible = OnOff

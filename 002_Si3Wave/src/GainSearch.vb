@@ -150,7 +150,7 @@ Public Class GainSearch
 		Dim MsgFrm As New TuningStart												'   確認ダイアログ作成
 		MsgFrm.ShowDialog()															'   確認ダイアログ表示
 		' The dialog sets TuningMode. NONE means the user did not choose to run.
-		If TuningMode <> TUNING_MODE.NONE Then										'   実行選択時
+		If TuningMode <> TUNE_MODE.NONE Then										'   実行選択時
 			Return (True)															'   動作許可
 		End If
 		Return (False)																'   動作不許可

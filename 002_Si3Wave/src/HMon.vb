@@ -8,6 +8,8 @@ Public Class HMon
     Friend Const FRM_HMIN As Integer = 520
     Friend Const FRM_WMIN As Integer = 600
 
+    ' The left button as the mouse handlers compute Button (Left:1 Right:2 Middle:4).
+    Private Const vbLeftButton As Short = 1
     Private Const CH1 As Short = 0
     Private Const CH2 As Short = 1
     Private Const NewData As Short = 1

@@ -93,9 +93,9 @@ Public Class InspectForm
         ' ボタンより、選択されたドライバ機種で表示
         '
         If sender Is BtnDrvType_02DT Then
-            DrvType = DRIVER_TYPE.SGDB_02DT
+            DrvType = 0
         ElseIf sender Is BtnDrvType_05DT Then
-            DrvType = DRIVER_TYPE.SGDB_05DT
+            DrvType = 1
         End If
 
         Call ShowDrType()
@@ -121,7 +121,7 @@ Public Class InspectForm
         '  --> "~.prm"を使う。書込む、toolbox?上は別々だが同じ動き。
         '  --> "~.tbl"を使う。書込む、toolbox?上は別々だが同じ動き。
         '  --> "~.pmp"を使う。書込む、toolbox?上は別々だが同じ動き。
-        If FrmUprm.LoadPrmFile(FilePath(DrvType).inspect_prm, DATA_SET_MODE.LOAD_AND_WRITE) = False Then
+        If FrmUprm.LoadPrmFile(FilePath(DrvType).inspect_prm, 2) = False Then
             ' Every file is still tried, so the operator sees all failures at once. The sequence
             ' starts only if all of them loaded.
             flgIspVal = False
@@ -129,13 +129,13 @@ Public Class InspectForm
                             FilePath(DrvType).inspect_prm & Chr(13) & Chr(10) & _
                             "を開くことができません。", strTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
-        If FrmPtbl.LoadPtblFile(FilePath(DrvType).inspect_tbl, DATA_SET_MODE.LOAD_AND_WRITE) = False Then
+        If FrmPtbl.LoadPtblFile(FilePath(DrvType).inspect_tbl, 2) = False Then
             flgIspVal = False
             MessageBox.Show("検査用ポイントテーブルデータファイル" & Chr(13) & Chr(10) & _
                             FilePath(DrvType).inspect_tbl & Chr(13) & Chr(10) & _
                             "を開くことができません。", strTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
-        If FrmMprm.LoadMotorPrmFile(FilePath(DrvType).motor_prm, DATA_SET_MODE.LOAD_AND_WRITE) = False Then
+        If FrmMprm.LoadMotorPrmFile(FilePath(DrvType).motor_prm, 2) = False Then
             flgIspVal = False
             MessageBox.Show("モータ機種別パラメータデータファイル" & Chr(13) & Chr(10) & _
                             FilePath(DrvType).motor_prm & Chr(13) & Chr(10) & _
@@ -169,13 +169,13 @@ Public Class InspectForm
         'データセット
         '  --> ".dpm"をパラメータへ、".dtb"をポイントテーブルへ読込.
         '
-        If FrmUprm.LoadPrmFile(FilePath(DrvType).default_prm, DATA_SET_MODE.LOAD_AND_WRITE) = False Then
+        If FrmUprm.LoadPrmFile(FilePath(DrvType).default_prm, 2) = False Then
             flgIspVal = False
             MessageBox.Show("工場出荷パラメータデータファイル" & Chr(13) & Chr(10) & _
                             FilePath(DrvType).default_prm & Chr(13) & Chr(10) & _
                             "を開くことができません。", strTitle, MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
-        If FrmPtbl.LoadPtblFile(FilePath(DrvType).default_tbl, DATA_SET_MODE.LOAD_AND_WRITE) = False Then
+        If FrmPtbl.LoadPtblFile(FilePath(DrvType).default_tbl, 2) = False Then
             flgIspVal = False
             MessageBox.Show("工場出荷ポイントテーブルデータファイル" & Chr(13) & Chr(10) & _
                             FilePath(DrvType).default_tbl & Chr(13) & Chr(10) & _
@@ -206,7 +206,7 @@ Public Class InspectForm
         '
         ' 検査対象として選ばれた機種以外を表示
         '
-        If DrvType = DRIVER_TYPE.SGDB_02DT Then
+        If DrvType = 0 Then
             ' Each label sits under the button at the same position. Hiding the selected button
             ' shows its orange label as the marker.
             BtnDrvType_02DT.Visible = False

@@ -406,7 +406,7 @@ Public Class MainPanel
 
         Select Case Grob_Serial.RecvCmd
             Case Grob_Serial.CMD_INFDR
-                StatusMatrix = StsCOM(idx).StatusMatrix
+                StatusMatrix = StsCOM(idx).FlgINF
                 AcceptImage = IconSi3
                 StsCOM(idx).FlgINF = 1
             Case "ERR"
@@ -618,16 +618,16 @@ Public Class MainPanel
                 strAns = Me.MainSerialPort.ReadExisting()
                 ' An STX in the new chunk starts a fresh frame and drops any partial data buffered
                 ' before it.
-                If InStr(strAns, Grob_Serial.CHAR_STX) > 0 Then
+                If InStr(strAns, Grob_Serial.STX) > 0 Then
                     Grob_Serial.RecvBuf = ""
                 End If
 
                 Grob_Serial.RecvBuf = Grob_Serial.RecvBuf & strAns
 
-                IdxSTX = InStr(Grob_Serial.RecvBuf, Grob_Serial.CHAR_STX)
-                IdxETX = InStr(Grob_Serial.RecvBuf, Grob_Serial.CHAR_ETX)
+                IdxSTX = InStr(Grob_Serial.RecvBuf, Grob_Serial.STX)
+                IdxETX = InStr(Grob_Serial.RecvBuf, Grob_Serial.ETX)
                 If IdxETX = 0 Then
-                    IdxETX = InStr(Grob_Serial.RecvBuf, Grob_Serial.CHAR_EOT)
+                    IdxETX = InStr(Grob_Serial.RecvBuf, Grob_Serial.EOT)
                 End If
                 If IdxSTX > 0 And IdxETX > 0 And IdxETX > IdxSTX Then
                     ' Keeps only the text between the markers; EOT stands in when no ETX is

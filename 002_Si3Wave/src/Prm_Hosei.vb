@@ -91,7 +91,7 @@ Public Class Prm_Hosei
             ' The array bound is an upper index, so the file holds Hosei_CNT + 1 Int64 values,
             ' matching the array SaveFile writes. The extra last value is written as 0 and is
             ' never copied into the table.
-            Dim buf(Sigma3_SERV.Hosei_CNT) As Int64
+            Dim buf(SIZE_PRM_HOSEITBL) As Int64
             Dim ary As Array = buf
             Try
                 FileOpen(2, OpenFileDialog1.FileName, OpenMode.Binary, OpenAccess.Read)
@@ -111,7 +111,7 @@ Public Class Prm_Hosei
             OpenFileDialog1.FileName = OpenFileDialog1.SafeFileName
             SaveFileDialog1.FileName = OpenFileDialog1.SafeFileName
             Try
-                For ix = 0 To Sigma3_SERV.Hosei_CNT - 1
+                For ix = 0 To SIZE_PRM_HOSEITBL - 1
                     ViewHoseiTbl(ix) = buf(ix)
                 Next ix
                 UpdateGridViewSystem()
@@ -134,13 +134,13 @@ Public Class Prm_Hosei
             Try
                 ' ViewHoseiTbl is only refreshed from the grid by UpdateInternalArray. Grid edits
                 ' made since the last servo write are therefore not in the saved file.
-                Dim Longhosei(Sigma3_SERV.Hosei_CNT) As Long
+                Dim Longhosei(SIZE_PRM_HOSEITBL) As Long
 
                 ' Filter index 1 is BIN_FILE, the only format LoadFile can read back. Any other
                 ' index writes CSV.
                 If SaveFileDialog1.FilterIndex = 1 Then
                     'データセットのフッダー情報をファイルに書き込む
-                    For i As Integer = 0 To Sigma3_SERV.Hosei_CNT - 1
+                    For i As Integer = 0 To SIZE_PRM_HOSEITBL - 1
                         Longhosei(i) = ViewHoseiTbl(i)
                     Next i
                     FileOpen(2, SaveFileDialog1.FileName, OpenMode.Binary, OpenAccess.Write)
@@ -154,7 +154,7 @@ Public Class Prm_Hosei
                     buf += "," & GetStr("CprmStr", 5 + Lang_Offset)
                     PrintLine(2, buf)
 
-                    For i As Integer = 0 To Sigma3_SERV.Hosei_CNT - 1
+                    For i As Integer = 0 To SIZE_PRM_HOSEITBL - 1
                         ' The CSV holds the stored table value, not the signed grid value, so a
                         ' cell entered as -1 and written to the servo is saved as 65535. Rows read
                         ' "N1000,value" with one row per table entry.
@@ -186,7 +186,7 @@ Public Class Prm_Hosei
         End If
 
         ' プログレスバー初期化とデータセット
-        InitProgress(FrmCommSts.ProgressBar1, Roundup(Sigma3_SERV.Hosei_CNT, 32), 0, 1)
+        InitProgress(FrmCommSts.ProgressBar1, Roundup(SIZE_PRM_HOSEITBL, 32), 0, 1)
 
         FrmCommSts.ShowDialog()
         ' 通信処理を定周期タイマーへ任せる
@@ -240,7 +240,7 @@ Public Class Prm_Hosei
     Private Sub UpdateInternalArray()
         Dim intVal As Integer
         Dim valU As UInt16
-        For i As Integer = 0 To Sigma3_SERV.Hosei_CNT - 1
+        For i As Integer = 0 To SIZE_PRM_HOSEITBL - 1
             Try
                 ' Empty or non-numeric cells throw here and are stored as 0. Negative values are
                 ' kept as 16-bit two's complement, so -1 becomes 65535 and -32768 becomes 32768.
@@ -259,7 +259,7 @@ Public Class Prm_Hosei
     End Sub
     Friend Sub UpdateGridViewSystem()
         Dim val As Integer
-        For i As Integer = 0 To Sigma3_SERV.Hosei_CNT - 1
+        For i As Integer = 0 To SIZE_PRM_HOSEITBL - 1
             ' This reverses UpdateInternalArray. Stored values above 32767 are shown signed, so
             ' 65535 displays as -1 and 32768 as -32768.
             If ViewHoseiTbl(i) > &H7FFF Then
@@ -291,7 +291,7 @@ Public Class Prm_Hosei
 
         Select Case PrmHoseiRRRW
             Case RRRW_PrmHosei.For_HoseiTbl
-                cmdTxt = RRComMake(Sigma3_SERV.Hosei_TOP_ADDRESS, Sigma3_SERV.Hosei_CNT, NowRWaddress)
+                cmdTxt = RRComMake(STARTADD_HOSEITBL, SIZE_PRM_HOSEITBL, NowRWaddress)
 
             Case Else
 
@@ -315,10 +315,10 @@ Public Class Prm_Hosei
         Dim addstr As String = ""
         Dim cntStr As String = ""
 
-        addstr = FormatHex(Sigma3_SERV.Hosei_TOP_ADDRESS + NowRWaddress, 4)
+        addstr = FormatHex(STARTADD_HOSEITBL + NowRWaddress, 4)
         ' Writes go in blocks of at most 32 values, starting at offset NowRWaddress. With 266
         ' values the blocks start at 0, 32, ..., 256, and the last block carries 10.
-        Dim cnt As UInt16 = Sigma3_SERV.Hosei_CNT - NowRWaddress
+        Dim cnt As UInt16 = SIZE_PRM_HOSEITBL - NowRWaddress
 
         If cnt > 32 Then cnt = 32
 
@@ -360,7 +360,7 @@ Public Class Prm_Hosei
                 NowRWaddress += 1
             Next i
 
-            If NowRWaddress < Sigma3_SERV.Hosei_CNT Then
+            If NowRWaddress < SIZE_PRM_HOSEITBL Then
                 PrmHoseiRRRW = RRRW_PrmHosei.For_HoseiTbl
                 RR_mk(PurposeCmd.For_PrmHosei)                  ' 次のブロックを読み込むコマンド作成
             Else
@@ -383,7 +383,7 @@ Public Class Prm_Hosei
         Select Case PrmHoseiRRRW
             Case RRRW_PrmHosei.For_HoseiTbl
                 Try
-                    If NowRWaddress < Sigma3_SERV.Hosei_CNT Then
+                    If NowRWaddress < SIZE_PRM_HOSEITBL Then
                         RW_mk(PurposeCmd.For_PrmHosei)
 
                     Else

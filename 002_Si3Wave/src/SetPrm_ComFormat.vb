@@ -36,11 +36,11 @@ Partial Public Class SetPrm_ComFormat
     End Sub
 
     Private Sub ReadPrm()
-        Dim CommFormatData As UInteger = grob_status.ViewPrmUser(Group:=4, No:=19)
+        Dim CommFormatData As UInteger = grob_status.ViewPrmUser(4, 19)
 
         Try
             ' If the range check fails, the value becomes 0: index 0, HEX off and EOT.
-            CommFormatData = grob_status.MaxMinDec(grob_status.ViewPrmUser(Group:=4, No:=19), grob_str.GetStr("PrmMinMaxN", 419))
+            CommFormatData = grob_status.MaxMinDec(grob_status.ViewPrmUser(4, 19), grob_str.GetStr("PrmMinMaxN", 419))
         Catch ex As Exception
             CommFormatData = 0
         End Try
@@ -125,9 +125,9 @@ Partial Public Class SetPrm_ComFormat
             PrmSend += 16
         End If
 
-        grob_status.ViewPrmUser(Group:=4, No:=19) = PrmSend
+        grob_status.ViewPrmUser(4, 19) = PrmSend
         '通信パラメータTxtBox更新
-        PrmInit.TxtBoxPrm(Group:=4, No:=19).Text = Hex(PrmSend)
+        PrmInit.TxtBoxPrm(4, 19).Text = Hex(PrmSend)
 
         Me.Close()
     End Sub

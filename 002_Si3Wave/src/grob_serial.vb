@@ -12,6 +12,11 @@ Module grob_serial
     Friend Const STX As Char = Chr(&H2)
     Friend Const ETX As Char = Chr(&H3)
     Friend Const EOT As Char = Chr(&H4)
+    Friend Const CMD_SEPARATOR As String = ";"
+    Friend Const CMD_INFDR As String = "INFDR"
+    Friend Const CMD_PCSET As String = "PCSET"
+    ' Window message sent when a device (e.g. a USB serial port) arrives or leaves.
+    Friend Const WM_DEVICECHANGE As Integer = &H219
     Friend CommMode As Short
     Friend Const MAX_RECV As Short = 256
     Friend Const MD_ONLINE As Short = 0

@@ -118,7 +118,7 @@ Module grob_str
         With grob_tbl.FrmParent
             ' The title depends on the communication mode: index 0 for SINGLE_MODE, index 1 for
             ' any other mode.
-            If grob_serial.CommMode = TYP_COMM_MODE.SINGLE_MODE Then
+            If grob_serial.CommMode = MD_ONLINE Then
                 .Text = grob_str.GetStr("MdiStr", grob_str.Lang_Offset)
             Else
                 .Text = grob_str.GetStr("MdiStr", grob_str.Lang_Offset + 1)
