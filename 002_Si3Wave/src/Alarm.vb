@@ -160,6 +160,13 @@ Public Class Alarm
         End If
     End Sub
     Private Sub GridViewAlarmHist_CellDoubleClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridViewAlarmHist.CellDoubleClick
+        ' Row n is history entry n + 1, whose snapshot MonSin reads from slot ReadMNTHist + 1.
+        If e.RowIndex >= 0 Then
+            ReadMNTHist = CUShort(e.RowIndex)
+            FrmMonsin.Show()
+            FrmMonsin.Activate()
+            FrmMonsin.StartDiagRead()
+        End If
     End Sub
     '----------------------------------------------------------------------
     '   アラームコントロール　選択

@@ -322,6 +322,44 @@ Partial Public Class CommComm
         Send_Cmd("TSEL" & CType(FB.Tag, String) & "ON")
     End Sub
 
+    '***スーパーユーザー***
+    ' "SU": keeps superuser mode on at the next start (grob_settings.LoadSetting_App); pressed again, releases it.
+    Private Sub BtnSuperUser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSuperUser.Click
+        My.Settings.SuperStart_Fixed = Not My.Settings.SuperStart_Fixed
+        UpdateBtn_CommCommSU()
+    End Sub
+
+    ' The FUKEYWR reply starts the firmware updater (grob_serial.FUKEYWR_recv).
+    Private Sub BtnFUKEY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnFUKEY.Click
+        Send_Cmd("FUKEYWR")
+    End Sub
+
+    ' Resets the drive's start-up count.
+    Private Sub BtnBTCNTRST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBTCNTRST.Click
+        Send_Cmd("BTCNTRST")
+    End Sub
+
+    '***入力値チェック***
+    ' Whole numbers as the buttons read them; anything else becomes 0 (MaxMinDec).
+    Private Sub TxtDPS_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtDPS.LostFocus, TxtESET.LostFocus, TxtZSET.LostFocus
+        Dim Txt As System.Windows.Forms.TextBox = TryCast(sender, System.Windows.Forms.TextBox)
+        Txt.Text = MaxMinDec(Txt.Text, Int32.MinValue & "/" & Int32.MaxValue).ToString
+    End Sub
+
+    ' A point number of the table, 0 to 255 (two hex digits for PNT).
+    Private Sub TxtPNT_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPNT.LostFocus
+        TxtPNT.Text = MaxMinDec(TxtPNT.Text, "0/255").ToString
+    End Sub
+
+    ' Jog speed, acceleration and the step pulses mirror user parameters 3-10 to 3-15: the value goes
+    ' through the parameter's own range check, is stored there and comes back here.
+    Private Sub TxtJogPrm_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtJogPrm_V.LostFocus, txtJogPrm_A.LostFocus, TxtPulse0.LostFocus, TxtPulse1.LostFocus, TxtPulse2.LostFocus, TxtPulse3.LostFocus
+        Dim Boxes() As System.Windows.Forms.TextBox = {txtJogPrm_V, txtJogPrm_A, TxtPulse0, TxtPulse1, TxtPulse2, TxtPulse3}
+        Dim PrmBox As System.Windows.Forms.TextBox = PrmInit.TxtBoxPrm(3, 10 + Array.IndexOf(Boxes, sender))
+        PrmBox.Text = TryCast(sender, System.Windows.Forms.TextBox).Text
+        FrmUprm.TxtBoxPrm_Leave(PrmBox, e)
+    End Sub
+
     Private Sub BtnExtend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExtend.Click
         ' Toggles between the extended width of 790 and the narrow width of 535.
         If Me.Width < COMMCOMM_WIDTH_EXTENDED Then

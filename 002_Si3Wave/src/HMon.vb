@@ -260,7 +260,7 @@ Public Class HMon
     End Sub
     Private Sub SetDataUnit(ByRef IndexCH As Short)
         Dim SelectIndex As Integer = SelectIndexCmbSrc(IndexCH)
-        Dim DataUnit As String = GetStr("HMonStrtr", 11 + Lang_Offset)
+        Dim DataUnit As String = GetStr("HMonStr", 11 + Lang_Offset)
         Dim TgtLbl As Label = LblScaleV_CH1
         If IndexCH = CH2 Then TgtLbl = LblScaleV_CH2
         ' Source indices 0 and 1 are in min-1, 2 and 3 in %, and all others in pulses.

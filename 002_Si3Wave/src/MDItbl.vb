@@ -20,10 +20,10 @@ Public Class MDItbl
         grob_tbl.FrmSplash.Show()
         grob_tbl.FrmSplash.Refresh()
 
-        ' Shrink the frame and park it off-screen so it stays unseen behind the splash while the
-        ' child forms are built.
-        Me.Width = 0
-        Me.Height = 0
+        ' Park the frame off-screen so it stays unseen behind the splash while the child forms are
+        ' built. It keeps a real size: a frame of 0 x 0 sends the MDI layout into endless recursion.
+        Me.Width = DEFAULT_WIDTH
+        Me.Height = DEFAULT_HEIGHT
         Me.Top = -1000
         Me.Left = -1000
 
