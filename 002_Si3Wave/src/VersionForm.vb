@@ -6,6 +6,8 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Public Class VersionForm
 
+    Private fNakedBrush As PrivateFontCollection
+
     Private Sub Command1_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         Me.Close()
     End Sub
@@ -24,7 +26,9 @@ Public Class VersionForm
         Label5.Text = grob_str.GetStr("VerStr", 2 + grob_str.Lang_Offset)
 
         ' * ロゴのフォント設定
-        Dim fNakedBrush As PrivateFontCollection = New PrivateFontCollection
+        ' Kept until the form closes: the logo fonts are drawn from this collection, and disposing it
+        ' while they are in use crashes libgdiplus (Mono) in native code.
+        fNakedBrush = New PrivateFontCollection
 
         ' * 埋め込みフォントのデータをバイト配列に取り出します。
         Dim fontedata_orgj As Byte() = My.Resources.LCALLIG
@@ -58,14 +62,22 @@ Public Class VersionForm
         LblAppName2.Font = ssBrush
 
 
-        'リソースの開放
-        fNakedBrush.Dispose()
-
         Me.Refresh()
 
     End Sub
 
     Private Sub Version_FormClosing(ByVal Sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+
+        'リソースの開放: the labels go back to the form's font, then the logo fonts, then their collection.
+        If fNakedBrush Is Nothing Then Exit Sub
+        Dim logoFonts() As Font = {LblAppName1.Font, LblAppName2.Font}
+        LblAppName1.Font = Me.Font
+        LblAppName2.Font = Me.Font
+        For Each logoFont As Font In logoFonts
+            logoFont.Dispose()
+        Next
+        fNakedBrush.Dispose()
+        fNakedBrush = Nothing
 
     End Sub
 
