@@ -260,10 +260,14 @@ Public Class CommSetting
         DeviceInfo = New ManagementObjectSearcher _
             ("Select * from Win32_PNPEntity Where (ClassGuid = '{4D36E978-E325-11CE-BFC1-08002BE10318}')")
         ' Win32を処理する列挙を得る
-        For Each ObjInfo In DeviceInfo.Get
-            ' デバイス名を追加
-            ListDeviceName.Items.Add(ObjInfo("Name").ToString)
-        Next
+        ' WMI exists on Windows only; elsewhere (Mono) the query throws and the list stays empty.
+        Try
+            For Each ObjInfo In DeviceInfo.Get
+                ' デバイス名を追加
+                ListDeviceName.Items.Add(ObjInfo("Name").ToString)
+            Next
+        Catch ex As NotImplementedException
+        End Try
     End Sub
 
     ' ----------------------------------------------------------------------------

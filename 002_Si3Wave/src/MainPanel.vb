@@ -460,7 +460,8 @@ Public Class MainPanel
     Private Sub UpdateDeviceItem(ByVal IndexRow As Integer, ByVal AcceptCOM As String, ByVal IconImage As Icon)
         Dim idx As Short = GetCOMNum(AcceptCOM)
         With GridViewDevice.Rows(IndexRow)
-            .Cells(ColumnImage.Index).Value = IconImage
+            ' As a bitmap: Mono's image cell cannot format an Icon value and fails while painting.
+            .Cells(ColumnImage.Index).Value = IconImage.ToBitmap()
             .Cells(ColumnNameDriver.Index).Tag = AcceptCOM 'DoubleClickにて必要
             .Cells(ColumnNameDriver.Index).Value = StsCOM(idx).NameDriver
             .Cells(ColumnSerialDriver.Index).Value = StsCOM(idx).SerialDriver
