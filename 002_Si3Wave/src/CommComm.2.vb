@@ -401,7 +401,7 @@ Partial Public Class CommComm
     End Sub
 
     ''' <summary>
-    ''' Frames the buttons whose state the MP reply reports: word 3 bit 0 the EMC state, word 6 the
+    ''' Frames the buttons whose state the MP reply reports: word 2 bit 31 EMC_O, word 6 the
     ''' commands the PC holds on (bit 0 STR, 1 ZSTR, 2 RSEL, 3 DEC, 4 SVON, 5 HOLD, 6 SBK,
     ''' 7-9 EXIN1-3, 10 MFIN, 11 SLREQ, 12 TSTR, 13 PJOG, 14 NJOG), word 7 bits 0-4 TSEL0-4.
     ''' An ON button is framed while its bit is set, its OFF button while it is clear.
@@ -424,8 +424,8 @@ Partial Public Class CommComm
             LabelerFBtn_CommComm(TSelBtn(i), (TSel And (1UI << i)) <> 0)
         Next
         LabelerFBtn_CommComm_Rev(FBtnTSELOFF, TSel <> 0)
-        LabelerFBtn_CommComm(FBtnEMCON, (RecvDt(3) And 1UI) <> 0)
-        LabelerFBtn_CommComm_Rev(FBtnEMCOFF, (RecvDt(3) And 1UI) <> 0)
+        LabelerFBtn_CommComm(FBtnEMCON, (RecvDt(2) And &H80000000UI) <> 0)
+        LabelerFBtn_CommComm_Rev(FBtnEMCOFF, (RecvDt(2) And &H80000000UI) <> 0)
     End Sub
 
     Friend Sub LabelerFBtn_CommComm(ByRef ControlLbl As FrameButton, ByRef OnOff As Boolean)

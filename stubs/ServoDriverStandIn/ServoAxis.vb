@@ -78,7 +78,7 @@ Friend Class ServoAxis
                 Return "INFDR;" & String.Join(";", r) & String.Concat(Enumerable.Repeat(";0", 24))
             Case "MP"
                 Dim st = Status(), rpm = Speed * 60 / PPR
-                Dim w = {Hex(Inputs()), Hex(Outputs(st)), Hex(st), Hex(W3()), "0", "0", Hex(If(SvOn, &H10, 0)), "0", "0", "0",
+                Dim w = {Hex(Inputs()), Hex(Outputs(st)), Hex(st), Hex(W3()), "0", "0", Hex(W6()), Hex(If(TSel >= 0, 1 << TSel, 0)), "0", "0",
                          H16(rpm), H16(Torque), H16(PeakTrq), H32(Pos()), H32(CmdPos), H32(CmdPos - Pos()), H16(Point)}
                 Return "MP;" & String.Join(";", w)
             Case "RR"
@@ -340,6 +340,18 @@ Friend Class ServoAxis
     ' w3 / 00AA: bit 0 emergency stop under way (0.3 s after EMCON), bits 13/14 torque-research areas valid.
     Private Function W3() As Integer
         Return If(Emc AndAlso T < EmcStopUntil, 1, 0) Or If(Mem(&H4400) <> 0, &H2000, 0) Or If(Mem(&H4405) <> 0, &H4000, 0)
+    End Function
+
+    ' MP w6, the commands held on as the command screen reads them: 0 STR, 1 ZSTR, 2 RSEL, 3 DEC, 4 SVON,
+    ' 5 HOLD, 6 SBK, 7-9 EXIN1-3, 10 MFIN, 11 SLREQ, 12 TSTR, 13 PJOG, 14 NJOG (w7: TSEL0-4 one-hot).
+    Private Function W6() As Integer
+        Dim w = If(Mode = 2, 1, 0) Or If(Mode = 3, 2, 0) Or If(SvOn, &H10, 0) Or If(Mode = 4, &H1000, 0)
+        If Mode = 1 Then w = w Or If(Vel >= 0, &H2000, &H4000)
+        Dim bit = {2, 3, 5, 6, 7, 8, 9, 10, 11}
+        For i = 0 To bit.Length - 1
+            If (VIn And (1 << i)) <> 0 Then w = w Or (1 << bit(i))
+        Next
+        Return w
     End Function
 
     Private Function Inputs() As Integer                          ' IN0 SVON, IN1 EMC, IN2 HOLD, IN3 DEC, IN4 RSEL

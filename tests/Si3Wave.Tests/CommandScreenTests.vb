@@ -24,7 +24,7 @@ Public Class CommandScreenTests
     <Fact>
     Public Sub MpStatusWordsFrameTheButtons()
         Dim frm = grob_tbl.FrmCommand
-        grob_serial.RecvDt(3) = 1        ' EMC on
+        grob_serial.RecvDt(2) = &H80000000UI   ' EMC_O
         grob_serial.RecvDt(6) = &H2010   ' SVON and PJOG held on
         grob_serial.RecvDt(7) = &H4      ' TSEL2
         frm.MP_recv_CommComm()
@@ -37,7 +37,7 @@ Public Class CommandScreenTests
         Assert.False(frm.FBtnTSELOFF.FrameVisible)
         Assert.True(frm.FBtnSTROFF.FrameVisible)
 
-        grob_serial.RecvDt(3) = 0 : grob_serial.RecvDt(6) = 0 : grob_serial.RecvDt(7) = 0
+        grob_serial.RecvDt(2) = 0 : grob_serial.RecvDt(6) = 0 : grob_serial.RecvDt(7) = 0
         frm.MP_recv_CommComm()
         Assert.False(frm.FBtnSVON.FrameVisible)
         Assert.True(frm.FBtnSVOFF.FrameVisible)
