@@ -150,7 +150,8 @@ Public Class DeviceInfo
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally
-            Application.Exit()
+            ' Closing the frame saves the settings and ends the program (MDItbl_FormClosing).
+            FrmParent.Close()
         End Try
     End Sub
 

@@ -284,8 +284,9 @@ Public Class MDItbl
         Dim args As String = """" & currentPid.ToString() & """ """ & restartTimeoutMS.ToString() & """ " & Environment.CommandLine
         Dim restartLauncherPath As String = System.IO.Path.Combine(Application.StartupPath, "RestartLauncher.exe")
         Process.Start(restartLauncherPath, args)
-        ' The launcher is started before this process exits.
-        Application.Exit()
+        ' The launcher is started before this process exits. Closing the frame saves the settings and
+        ' ends the program (MDItbl_FormClosing); Application.Exit would hang on End under Mono.
+        Me.Close()
     End Sub
 
     Private Sub レジストリの初期化とリセットToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles レジストリの初期化とリセットToolStripMenuItem.Click
