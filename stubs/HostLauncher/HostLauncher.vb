@@ -1,8 +1,8 @@
 ' Stand-in kit: the host launcher. Runs a WinForms program's .exe (arg 1; the other args are passed on)
 ' in this process and raises SerialPort.DataReceived for it, which Mono's SerialPort never raises.
-' A WinForms timer on the program's UI thread collects the SerialPort fields of the open forms and of
-' the forms and controls inside them; a background thread raises the event for each open port that
-' has bytes to read. Copy it beside the program: Application.StartupPath is this launcher's folder.
+' A background thread collects, every 50 ms, the SerialPort fields of the open forms and of the forms
+' and controls inside them (from the start, so a reply to the first frame is not missed), and raises
+' the event for each open port that has bytes to read. Copy it beside the program: Application.StartupPath is this launcher's folder.
 Imports System.IO.Ports
 Imports System.Reflection
 Imports System.Threading
@@ -20,27 +20,10 @@ Module HostLauncher
         Dim rest = args.Skip(1).ToArray()
         Dim raiser As New Thread(AddressOf RaiseLoop) With {.IsBackground = True}
         raiser.Start()
-        Dim ui As New Thread(Sub()
-                                 ' Idle comes from the message loop the program starts on this thread.
-                                 AddHandler Application.Idle, AddressOf FirstIdle
-                                 entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {rest}))
-                             End Sub)
+        Dim ui As New Thread(Sub() entry.Invoke(Nothing, If(entry.GetParameters().Length = 0, Nothing, New Object() {rest})))
         ui.SetApartmentState(ApartmentState.STA)
         ui.Start()
         ui.Join()
-    End Sub
-
-    Private Sub FirstIdle(sender As Object, e As EventArgs)
-        RemoveHandler Application.Idle, AddressOf FirstIdle
-        Dim tmr As New System.Windows.Forms.Timer With {.Interval = 200}
-        AddHandler tmr.Tick, Sub()
-                                 Dim found As New List(Of SerialPort), seen As New HashSet(Of Object)
-                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                     Scan(f, found, seen)
-                                 Next
-                                 Ports = found.ToArray()
-                             End Sub
-        tmr.Start()
     End Sub
 
     ' Ports in the fields a form or control of the program declares (WithEvents ones included), then
@@ -65,7 +48,20 @@ Module HostLauncher
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
         Dim raise = GetType(SerialPort).GetMethod("OnDataReceived", flags, Nothing, {GetType(SerialDataReceivedEventArgs)}, Nothing)
         Dim chars = GetType(SerialDataReceivedEventArgs).GetConstructor(flags, Nothing, {GetType(SerialData)}, Nothing).Invoke({SerialData.Chars})
+        Dim round = 0
         Do
+            If round Mod 5 = 0 Then
+                Try
+                    Dim found As New List(Of SerialPort), seen As New HashSet(Of Object)
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                        Scan(f, found, seen)
+                    Next
+                    Ports = found.ToArray()
+                Catch ex As Exception
+                    ' The program changed its forms meanwhile; the next round looks again.
+                End Try
+            End If
+            round += 1
             For Each p In Ports
                 Try
                     If p.IsOpen AndAlso p.BytesToRead > 0 Then raise.Invoke(p, {chars})
