@@ -76,6 +76,8 @@ Public Class MainForm
 
     Private Sub BtnParameter_Click(sender As Object, e As System.EventArgs) Handles BtnParameter.Click
         Parameter.ShowDialog()
+        ' Parameter hides instead of closing, and Mono then leaves this window disabled.
+        Me.Enabled = True
     End Sub
 
     Private Sub BtnConnect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnConnect.Click

@@ -1,0 +1,524 @@
+Imports System.Threading.Tasks
+Imports Si3Wave
+
+' Issue 6: the jobs that talk to a drive (S6, S13, S14, S16-S21, S23, S24), through 002's own forms.
+' A pretend drive on a DriveLink answers every frame 002 writes from a small memory of 16-bit words,
+' and its replies go through the program's own receive path (DeviceInfo's DataReceived, then
+' grob_serial.ReceiveMain, then the screen). Each test connects, works, disconnects and goes back to
+' the main panel, so the program is left as it was found.
+<Collection("App")>
+Public Class DeviceJobTests
+    Implements IDisposable
+
+    ' The pretend drive: a word memory for RR/RW, the MP words, the alarm lists and the frames it got.
+    Private Class PretendDrive
+        Implements IDisposable
+
+        Public ReadOnly Link As New DriveLink
+        Public ReadOnly Memory As New Dictionary(Of Integer, UShort)
+        Public ReadOnly Got As New List(Of String)
+        Public ReadOnly MP(16) As UInteger
+        Public ReadOnly Alarms(15) As UShort
+        Public ReadOnly History(30) As UShort
+        ' A reply of the test's own for a frame (without the axis), or Nothing for the usual one.
+        Public Special As Func(Of String, String)
+        Private pending As Task(Of String)
+
+        Public Sub Connect()
+            grob_serial.StsSerial.CommCOM = Link.PortPath
+            grob_serial.StsSerial.CommBaudrate = 115200
+            grob_serial.StsSerial.ConectID = "1"
+            grob_tbl.FrmDevice.UpdateCommMode(True)
+            ' As MainPanel's ConectWave: the frame takes over from the main panel.
+            grob_serial.StartupFg = True
+            grob_tbl.FrmMainPanel.Hide()
+            grob_tbl.FrmParent.Show()
+            Application.DoEvents()
+        End Sub
+
+        Public Function Word(addr As Integer) As UShort
+            Dim v As UShort = 0
+            Memory.TryGetValue(addr, v)
+            Return v
+        End Function
+
+        ' The reply a drive sends for one frame (given without the axis).
+        Public Function Answer(frame As String) As String
+            Dim f() As String = frame.Split(";"c)
+            If Special IsNot Nothing Then
+                Dim own As String = Special(frame)
+                If own IsNot Nothing Then Return own
+            End If
+            Select Case f(0)
+                Case "INFDR"
+                    Return "INFDR;Axis1;1;SER01;0;M01;0;70;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;1"
+                Case "MP"
+                    Return "MP;" & String.Join(";", MP.Select(Function(w) Hex(w)))
+                Case "ALMP"
+                    Return "ALMP;" & String.Join(";", Alarms.Select(Function(w) Hex(w)))
+                Case "ALHP"
+                    Return "ALHP;" & String.Join(";", History.Select(Function(w) Hex(w)))
+                Case "MON"
+                    Return "MON;" & f(1) & ";0"
+                Case "RR"
+                    Dim addr As Integer = Convert.ToInt32(f(1), 16)
+                    Dim words = Enumerable.Range(addr, Convert.ToInt32(f(2), 16)).Select(Function(a) CInt(Word(a))).ToList()
+                    Return "RR;" & String.Join(";", words.Select(Function(w) Hex(w))) & ";" & Hex(words.Sum() Mod &H10000)
+                Case "RW"
+                    Dim addr As Integer = Convert.ToInt32(f(1), 16)
+                    For i As Integer = 0 To Convert.ToInt32(f(2), 16) - 1
+                        Memory(addr + i) = Convert.ToUInt16(f(3 + i), 16)
+                    Next
+                    Return "RW"
+                Case Else
+                    Return f(0)   ' the echo of a command
+            End Select
+        End Function
+
+        ' The next frame 002 wrote (with its axis), waiting at most a few seconds.
+        Public Function NextFrame() As String
+            If pending Is Nothing Then pending = Task.Run(Function() Link.ReadFrame())
+            If Not pending.Wait(5000) Then Throw New TimeoutException("002 sent no frame")
+            Dim frame As String = pending.Result
+            pending = Nothing
+            Return frame
+        End Function
+
+        ' One exchange: the frame 002 wrote, the drive's reply, DataReceived as Windows raises it.
+        Public Sub [Step]()
+            Dim frame As String = NextFrame()
+            Assert.StartsWith("01;", frame)
+            Got.Add(frame.Substring(3))
+            Link.Reply("01;" & Answer(frame.Substring(3)))
+            DriveLink.RaiseReceived(grob_tbl.FrmDevice.SerialPort1, grob_tbl.FrmDevice, "SerialPort1_DataReceived")
+            Application.DoEvents()
+        End Sub
+
+        Public Sub RunUntil(done As Func(Of Boolean), Optional most As Integer = 300)
+            For i As Integer = 1 To most
+                If done() Then Return
+                [Step]()
+            Next
+            Assert.True(done(), "not reached in " & most & " frames; last: " & String.Join(" ", Got.Skip(Math.Max(0, Got.Count - 12))))
+        End Sub
+
+        Public Failure As Exception
+
+        ' Answers frames from a WinForms timer while the program waits in a modal dialog.
+        Public Function AnswerWhileModal() As Timer
+            Dim busy As Boolean = False
+            Dim tmr As New Timer With {.Interval = 10}
+            AddHandler tmr.Tick, Sub()
+                                     If busy Then Return
+                                     busy = True
+                                     Try
+                                         [Step]()
+                                     Catch ex As Exception
+                                         Failure = ex
+                                         tmr.Stop()
+                                     Finally
+                                         busy = False
+                                     End Try
+                                 End Sub
+            tmr.Start()
+            Return tmr
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            grob_tbl.FrmDevice.UpdateCommMode(False)
+            Link.Dispose()
+        End Sub
+    End Class
+
+    Private ReadOnly drive As New PretendDrive
+    Private ReadOnly userPrm(,) As UInteger = DirectCast(grob_status.ViewPrmUser.Clone(), UInteger(,))
+    Private ReadOnly sysPrm() As UShort = DirectCast(grob_status.ViewPrmSys.Clone(), UShort())
+    Private ReadOnly linkPrm() As UShort = DirectCast(grob_status.ViewLinkUnit.Clone(), UShort())
+    Private ReadOnly hosei() As UShort = DirectCast(grob_status.ViewHoseiTbl.Clone(), UShort())
+    Private ReadOnly autoRead As Boolean = Si3Wave.My.MySettings.Default.AutoPrmRead_Fg
+    Private ReadOnly commForm As grob_tbl.ChildForm = grob_tbl.CommForm
+    Private ReadOnly opened As New List(Of Form)
+    Private ReadOnly answerers As New List(Of Timer)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each t As Timer In answerers
+            t.Dispose()
+        Next
+        drive.Dispose()
+        For Each f As Form In opened
+            f.Hide()
+        Next
+        grob_tbl.CommForm = commForm
+        ' TestUi's message box closer runs until its next call: it is stopped here.
+        Dim closer = GetType(TestUi).GetField("Dismisser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        DirectCast(closer.GetValue(Nothing), Timer)?.Stop()
+        grob_status.ProgClose_timer = 0   ' a read ends by setting it, also without its progress dialog
+        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = autoRead
+        grob_tbl.FrmParent.ShowMainPanel()
+        Application.DoEvents()
+        Array.Copy(userPrm, grob_status.ViewPrmUser, userPrm.Length)
+        Array.Copy(sysPrm, grob_status.ViewPrmSys, sysPrm.Length)
+        Array.Copy(linkPrm, grob_status.ViewLinkUnit, linkPrm.Length)
+        Array.Copy(hosei, grob_status.ViewHoseiTbl, hosei.Length)
+    End Sub
+
+    ' Connects with the automatic parameter read off, so the polls start at once.
+    Private Sub ConnectWithoutRead()
+        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = False
+        drive.Connect()
+        drive.RunUntil(Function() grob_tbl.FrmDevice.CommStartupFg)
+    End Sub
+
+    ' A click on a node of the frame's tree, as a user makes it.
+    Private Sub OpenFromTree(caption As String, screen As Form)
+        Dim tree As TreeView = grob_tbl.FrmListTree.TreeFormList
+        Dim node As TreeNode = tree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = caption)
+        Dim b As Rectangle = node.Bounds
+        If screen IsNot Nothing Then opened.Add(screen)
+        TestUi.CallPrivate(grob_tbl.FrmListTree, "TreeFormList_MouseUp", tree, New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
+        ' Windows raises Enter on the child that activates; Mono does not here (no focus under xvfb).
+        If screen IsNot Nothing Then TestUi.CallPrivate(screen, "OnEnter", EventArgs.Empty)
+        Application.DoEvents()
+    End Sub
+
+    ' Once a visible form of the type shows (the program waiting in it), act on it.
+    Private Sub Answer(typeName As String, act As Action(Of Form))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
+                                 If f Is Nothing Then Return
+                                 tmr.Stop()
+                                 act(f)
+                             End Sub
+        answerers.Add(tmr)
+        tmr.Start()
+    End Sub
+
+    ' The RW checksum: Hex(sum of every field after the command, mod &H10000).
+    Private Shared Function RwSum(frame As String) As String
+        Dim f() As String = frame.Split(";"c)
+        Dim sum As Integer = f.Skip(1).Take(f.Length - 2).Sum(Function(x) Convert.ToInt32(x, 16))
+        Return Hex(sum Mod &H10000)
+    End Function
+
+    ' S16: the first MP reply starts the automatic read; the RR replies become the user parameters.
+    <Fact>
+    Public Sub UserParametersAreReadFromTheDriveAfterConnecting()
+        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = True
+        drive.Memory(&H4004) = &H1234 : drive.Memory(&H4005) = 1     ' N0002 = &H11234
+        drive.Memory(&H4154) = 1500                                  ' N0310 (jog speed)
+        drive.Memory(&H4812) = &HFFF6 : drive.Memory(&H4813) = &HFFFF ' N0409 = -10
+        drive.Connect()
+        drive.RunUntil(Function() grob_tbl.FrmDevice.CommStartupFg)
+
+        Assert.Equal({"INFDR", "RR;2016;5", "MP", "RR;4000;20", "RR;4020;A", "RR;4040;20"}, drive.Got.Take(6))
+        Assert.Equal(&H11234UI, grob_status.ViewPrmUser(0, 2))
+        Assert.Equal(1500UI, grob_status.ViewPrmUser(3, 10))
+        Assert.Equal(&HFFFFFFF6UI, grob_status.ViewPrmUser(4, 9))
+        Assert.Equal("1500", PrmInit.TxtBoxPrm(3, 10).Text)
+        Assert.Equal("-10", PrmInit.TxtBoxPrm(4, 9).Text)
+        Assert.Equal("1500", grob_tbl.FrmCommand.txtJogPrm_V.Text)
+    End Sub
+
+    ' S16: the write button sends every group as RW frames with their checksum, then FLSCT;0.
+    <Fact>
+    Public Sub UserParametersAreWrittenToTheDriveWithChecksums()
+        ConnectWithoutRead()
+        grob_status.ViewPrmUser(0, 2) = &H11234UI
+        grob_status.ViewPrmUser(3, 10) = 1500
+        Dim answering As Timer = drive.AnswerWhileModal()
+        TestUi.CallPrivate(grob_tbl.FrmUprm.BtnWriteServo, "OnClick", EventArgs.Empty)
+        answering.Dispose()
+        If drive.Failure IsNot Nothing Then Throw drive.Failure
+
+        Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;")).ToList()
+        Assert.Equal(10, writes.Count)   ' 42, 56, 44, 32 and 80 words in blocks of 32
+        Assert.StartsWith("RW;4000;20;", writes(0))
+        Assert.Equal({"1234", "1"}, writes(0).Split(";"c).Skip(7).Take(2))   ' N0002, low word first
+        Assert.All(writes, Sub(f) Assert.Equal(RwSum(f), f.Split(";"c).Last()))
+        Assert.Contains("FLSCT;0", drive.Got)
+        Assert.Equal(&H1234US, drive.Word(&H4004))
+        Assert.Equal(1US, drive.Word(&H4005))
+        Assert.Equal(1500US, drive.Word(&H4154))
+        Assert.False(grob_tbl.FrmCommSts.Visible)
+    End Sub
+
+    ' S20: ALMP and ALHP replies fill the alarm screen's grids, names from the ALM resources; a
+    ' double-click on history row n reads that entry's snapshot, slot n + 1 at 256 * (n + 1).
+    <Fact>
+    Public Sub AlarmsAndHistoryShowAndAHistoryEntryReadsItsSnapshot()
+        ConnectWithoutRead()
+        drive.Alarms(0) = &H100 : drive.Alarms(1) = &HA01
+        drive.History(0) = &H200 : drive.History(1) = &H100
+        drive.Memory(&H200) = &H100    ' word 0 of slot 2: its alarm code
+        Dim alarm As Alarm = grob_tbl.FrmAlarm
+        Dim opening As Integer = drive.Got.Count
+        OpenFromTree(grob_str.GetStr("almstr", 0 + grob_str.Lang_Offset), alarm)
+        drive.RunUntil(Function() drive.Got.Skip(opening).Contains("ALMP") AndAlso drive.Got.Skip(opening).Contains("ALHP"), 10)
+
+        Assert.Equal(2, alarm.GridViewAlarm.Rows.Count)
+        Assert.Equal("0A01", CStr(alarm.GridViewAlarm.Rows(1).Cells(alarm.NumALM.Index).Value))
+        Assert.Equal("ALM00100", CStr(alarm.GridViewAlarm.Rows(0).Cells(alarm.NowALM.Index).Value))
+        Assert.Equal("ALM00A01", CStr(alarm.GridViewAlarm.Rows(1).Cells(alarm.NowALM.Index).Value))
+        Assert.Equal("ALM00200", CStr(alarm.GridViewAlarmHist.Rows(0).Cells(alarm.NameAlarm.Index).Value))
+        Assert.Equal(2, CInt(alarm.GridViewAlarmHist.Rows(1).Cells(alarm.HistNum.Index).Value))
+
+        opened.Add(grob_tbl.FrmMonsin)
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(alarm, "GridViewAlarmHist_CellDoubleClick", alarm.GridViewAlarmHist, New DataGridViewCellEventArgs(alarm.NameAlarm.Index, 1))
+        drive.RunUntil(Function() grob_tbl.FrmMonsin.BtnSaveMNT.Enabled, 40)
+        Dim reads = drive.Got.Skip(before).Where(Function(f) f.StartsWith("RR;")).ToList()
+        Assert.Equal("RR;200;0010", reads.First())
+        Assert.Equal("RR;2F0;0010", reads.Last())
+        Assert.Equal(16, reads.Count)
+        Assert.Equal("ALM00100", grob_tbl.FrmMonsin.LblNameALM.Text)
+    End Sub
+
+    ' S18: an MP reply sets the status monitor's numbers and lamps.
+    <Fact>
+    Public Sub StatusMonitorShowsTheMpWords()
+        ConnectWithoutRead()
+        Dim mon As Mon2 = grob_tbl.FrmMon2
+        OpenFromTree(grob_str.GetStr("monstr", 0 + grob_str.Lang_Offset), mon)
+        drive.MP(0) = &H2                 ' IN1
+        drive.MP(2) = &H80000021UI        ' RDY, INP, EMC_O
+        drive.MP(10) = &HFF38             ' speed -200
+        drive.MP(13) = &HFFFFFF9CUI       ' position -100
+        drive.MP(16) = 7                  ' point 7
+        drive.RunUntil(Function() mon.LblNUM_POS_Dt.Text.Trim() = "-100", 4)
+
+        Assert.Equal("-200", mon.LblNUM_CS_Dt.Text.Trim())
+        Assert.Equal("7", mon.LblNUM_PTN_Dt.Text.Trim())
+        Assert.Equal("ON", mon.LblDosa_RDY_Cond.Text)
+        Assert.Equal("ON", mon.LblDosa_INP_Cond.Text)
+        Assert.Equal("ON", mon.LblDosa_EMC_O_Cond.Text)
+        Assert.Equal("OFF", mon.LblDosa_ALM_Cond.Text)
+        Assert.Equal(Color.Lime, mon.LblDosa_RDY_Cond.BackColor)
+        Assert.Equal("CLOSE", mon.LblIO_IN1_Cond.Text)
+        Assert.Equal("OPEN", mon.LblIO_IN0_Cond.Text)
+    End Sub
+
+    ' S21: the axis name dialog sends DRSERWR with the serial and the new name.
+    <Fact>
+    Public Sub AxisNameIsRewrittenThroughTheNameDialog()
+        ConnectWithoutRead()
+        Dim shownName As String = Nothing
+        Answer("DrName", Sub(f)
+                             Dim d As DrName = DirectCast(f, DrName)
+                             shownName = d.TxtAxisName.Text
+                             d.TxtAxisName.Text = "Lift"
+                             d.BtnOK.PerformClick()
+                         End Sub)
+        OpenFromTree(grob_str.GetStr("DrNameStr", 0 + grob_str.Lang_Offset), Nothing)
+        drive.RunUntil(Function() drive.Got.Contains("DRSERWR;SER01;Lift"), 4)
+        Assert.Equal("Axis1", shownName)
+        Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is DrName)
+    End Sub
+
+    ' S6: change axis while connected waits for the next reply, then the main panel is back.
+    <Fact>
+    Public Sub ChangeAxisWhileConnectedReturnsToTheMainPanel()
+        ConnectWithoutRead()
+        TestUi.CallPrivate(grob_tbl.FrmListTree.BtnAxisChange, "OnClick", EventArgs.Empty)
+        Assert.True(grob_serial.RequestChangeDevice)
+        Assert.True(grob_tbl.FrmParent.Visible)
+        drive.Step()
+        Assert.False(grob_serial.RequestChangeDevice)
+        Assert.True(grob_tbl.FrmMainPanel.Visible)
+        Assert.False(grob_tbl.FrmParent.Visible)
+        Assert.False(grob_tbl.FrmDevice.SerialPort1.IsOpen)
+        Assert.Equal(grob_serial.MD_OFFLINE, grob_serial.CommMode)
+    End Sub
+
+    ' A refused command: ERR code 4 shows its message box.
+    <Fact>
+    Public Sub RefusedCommandShowsTheErrorMessage()
+        ConnectWithoutRead()
+        drive.Special = Function(f) If(f = "SVON", "ERR;4", Nothing)
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        Dim svon As Control = grob_tbl.FrmCommand.FBtnSVON.Controls(0)
+        TestUi.CallPrivate(svon, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() drive.Got.Contains("SVON"), 4)
+        Assert.Equal(1, shown.Count)
+        Assert.Contains("CommCmdErr00002", shown(0))
+        Assert.Contains("CommCmdErr00000", shown(0))
+    End Sub
+
+    ' S17: the page read fills the point grid from 16-word points; the page write sends them back as
+    ' RW frames of two points with their checksum.
+    <Fact>
+    Public Sub PointTablePageIsReadAndWritten()
+        ConnectWithoutRead()
+        Dim tbl As Tbl_Writ = grob_tbl.FrmPtbl
+        OpenFromTree(grob_str.GetStr("PntStr", 0 + grob_str.Lang_Offset), tbl)
+        drive.Memory(&H5030) = &H3039 : drive.Memory(&H5031) = 0   ' point 3: move 12345
+        drive.Memory(&H5032) = 600                                ' speed
+        Dim answering As Timer = drive.AnswerWhileModal()
+        TestUi.CallPrivate(tbl.BtnReadServo_Now, "OnClick", EventArgs.Empty)
+        answering.Dispose()
+        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;5")).ToList()
+        Assert.Equal(16, reads.Count)
+        Assert.Equal("RR;5000;20", reads(0))
+        Assert.Equal("RR;51E0;20", reads(15))
+        Assert.Equal("12345", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value))
+        Assert.Equal("600", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Spd.Index).Value))
+
+        tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value = "-2"
+        answering = drive.AnswerWhileModal()
+        TestUi.CallPrivate(tbl.BtnWriteServo_Now, "OnClick", EventArgs.Empty)
+        answering.Dispose()
+        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;5")).ToList()
+        Assert.Equal(16, writes.Count)
+        Assert.StartsWith("RW;5020;20;", writes(1))
+        Assert.All(writes, Sub(f) Assert.Equal(RwSum(f), f.Split(";"c).Last()))
+        Assert.Equal(&HFFFEUS, drive.Word(&H5030))
+        Assert.Equal(&HFFFFUS, drive.Word(&H5031))
+        Assert.Equal(600US, drive.Word(&H5032))
+    End Sub
+
+    ' S23: the correction table's read button reads 266 words from 4300; values above 7FFF show
+    ' signed.
+    <Fact>
+    Public Sub CorrectionTableIsReadFromTheDrive()
+        ConnectWithoutRead()
+        Dim hoseiForm As Prm_Hosei = grob_tbl.FrmHosei
+        drive.Memory(&H4300) = 25
+        drive.Memory(&H4409) = &HFFFF   ' the last of the 266
+        Dim answering As Timer = drive.AnswerWhileModal()
+        TestUi.CallPrivate(hoseiForm.BtnReadHosei, "OnClick", EventArgs.Empty)
+        answering.Dispose()
+        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;43") OrElse f.StartsWith("RR;44")).ToList()
+        Assert.Equal(9, reads.Count)
+        Assert.Equal("RR;4400;A", reads.Last())
+        Assert.Equal(25US, grob_status.ViewHoseiTbl(0))
+        Assert.Equal(&HFFFFUS, grob_status.ViewHoseiTbl(265))
+        Assert.Equal(-1, CInt(hoseiForm.GridViewHosei.Rows(265).Cells(hoseiForm.ValueHosei1.Index).Value))
+        Assert.Equal(25, CInt(hoseiForm.GridViewHosei.Rows(0).Cells(hoseiForm.ValueHosei1.Index).Value))
+    End Sub
+
+    ' S19: Run writes 1 to 3021, polls 00B2 until the capture is done (3), then reads 256 samples of 8
+    ' words from 2400 into the waveform.
+    <Fact>
+    Public Sub WaveformIsCapturedFromTheDrive()
+        ConnectWithoutRead()
+        Dim mon As HMon = grob_tbl.FrmHMon
+        OpenFromTree(grob_str.GetStr("HMonStr", 0 + grob_str.Lang_Offset), mon)
+        For i As Integer = 0 To 255
+            drive.Memory(&H2400 + 8 * i) = CUShort(i Mod 4)            ' condition bits
+            drive.Memory(&H2400 + 8 * i + 1) = CUShort(i)              ' ch0
+            drive.Memory(&H2400 + 8 * i + 6) = CUShort((-i) And &HFFFF) ' ch5
+        Next
+        Dim polls As Integer = 0
+        drive.Special = Function(f)
+                            If f.StartsWith("RW;3021;0007;1;") Then drive.Memory(&HB2) = 1
+                            If f = "RR;00B2;0001" Then
+                                polls += 1
+                                If polls = 2 Then drive.Memory(&HB2) = 3
+                            End If
+                            Return Nothing
+                        End Function
+        drive.RunUntil(Function() drive.Got.Any(Function(f) f.StartsWith("RW;3021;0007;0;")), 4)
+        TestUi.CallPrivate(mon.BtnRun, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() HMonComm.HMonSeq = HMonComm.HMON_RWSEQ.HMONSEQ_NORMAL AndAlso drive.Got.Contains("RR;2BE0;0020"), 120)
+
+        Assert.Equal(2, polls)
+        Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;2") AndAlso f.EndsWith(";0020")).ToList()
+        Assert.Equal(64, reads.Count)
+        Assert.Equal("RR;2400;0020", reads(0))
+        Assert.Equal(200S, mon.WaveDt(1, 200, 0))
+        Assert.Equal(-255S, mon.WaveDt(1, 255, 5))
+        Assert.Equal(3S, mon.CondDt(1, 7))
+        Assert.True(mon.PictEnable.Enabled)
+    End Sub
+
+    ' S14: a torque research run: TSTROFF, the parameter check (RR;411C;A), the status check on MP,
+    ' TSTRON, MP until FIN, TSTROFF and the end message; then the correction table is read and the
+    ' area average shown.
+    <Fact>
+    Public Sub TorqueResearchRunsToTheEndAndReadsTheResult()
+        ConnectWithoutRead()
+        Dim trq As TorqueResearch = grob_tbl.FrmTrqRsch
+        drive.MP(2) = &H105                          ' RDY, PON, ZFIN
+        drive.Memory(&H411C) = 3                     ' area 1 on
+        drive.Memory(&H4120) = 1000                  ' area 1: 0 to 1000
+        drive.Memory(&H4400) = 123                   ' area 1 average (correction word 100h)
+        drive.Special = Function(f)
+                            If f = "TSTRON" Then drive.MP(2) = &H115   ' the measurement ends: FIN
+                            Return Nothing
+                        End Function
+        OpenFromTree(grob_str.GetStr("TRStr", 0 + grob_str.Lang_Offset), trq)
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        Answer("TrqRschStart", Sub(f) DirectCast(f, TrqRschStart).BtnStart.PerformClick())
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(trq.BtnStart, "OnClick", EventArgs.Empty)
+        Assert.Equal(TrqRschComm.TRQRSCH_SEQ.SEQ_START, TrqRschComm.TrqRschSeq)
+        drive.RunUntil(Function() TrqRschComm.TrqRschSeq = TrqRschComm.TRQRSCH_SEQ.NONE AndAlso drive.Got.Contains("RR;4400;A"), 40)
+
+        Dim run = drive.Got.Skip(before).SkipWhile(Function(f) f <> "TSTROFF").Where(Function(f) f <> "MP").Take(4).ToList()
+        Assert.Equal({"TSTROFF", "RR;411C;A", "TSTRON", "TSTROFF"}, run)
+        Assert.Equal(1, shown.Count)
+        Assert.Contains("TRmesStr00013", shown(0))
+        Assert.Equal(123US, grob_status.ViewHoseiTbl(&H100))
+        Assert.Equal("12" & Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator & "3", trq.LblDataAve1.Text)
+        Assert.Equal(trq.BTNTXT_WAIT, trq.BtnStart.Text)
+    End Sub
+
+    ' S24: Cancel on the transfer dialog drops the reply in flight and ends the parameter read.
+    <Fact>
+    Public Sub CancelStopsTheParameterRead()
+        ConnectWithoutRead()
+        drive.Memory(&H4004) = 77      ' N0002, in the first group, which arrives before the cancel
+        drive.Memory(&H4040) = 88      ' N0100, in the group whose reply is dropped
+        drive.Special = Function(f)
+                            If f = "RR;4040;20" Then TestUi.CallPrivate(grob_tbl.FrmCommSts.BtnCancel, "OnClick", EventArgs.Empty)
+                            Return Nothing
+                        End Function
+        grob_status.ViewPrmUser(1, 0) = 5
+        Dim answering As Timer = drive.AnswerWhileModal()
+        TestUi.CallPrivate(grob_tbl.FrmUprm.BtnReadServo, "OnClick", EventArgs.Empty)
+        answering.Dispose()
+        If drive.Failure IsNot Nothing Then Throw drive.Failure
+
+        Assert.Contains("RR;4040;20", drive.Got)
+        Assert.DoesNotContain(drive.Got, Function(f) f.StartsWith("RR;4060"))
+        Assert.Equal(77UI, grob_status.ViewPrmUser(0, 2))
+        Assert.Equal(5UI, grob_status.ViewPrmUser(1, 0))
+        Assert.False(grob_serial.RequestCancel)
+        Assert.False(grob_tbl.FrmCommSts.Visible)
+    End Sub
+
+    ' S13: the resonance screen's notch write: the notch frequencies go out as RW;405C;10 (low, high,
+    ' two zero words each), then FLSCT;0 and the end message.
+    <Fact>
+    Public Sub NotchFrequenciesAreWrittenFromTheResonanceScreen()
+        ConnectWithoutRead()
+        Dim notches() As Integer = DirectCast(TuningComm.NotchFreq.Clone(), Integer())
+        Try
+            OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), grob_tbl.FrmGain)
+            TestUi.CallPrivate(grob_tbl.FrmGain.BtnResonance, "OnClick", EventArgs.Empty)
+            Dim res As ResonanceSearch = grob_tbl.FrmResonance
+            opened.Add(res)
+            TestUi.CallPrivate(res, "OnEnter", EventArgs.Empty)
+            TuningComm.NotchFreq(0) = 300 : TuningComm.NotchFreq(1) = 1200
+            TuningComm.NotchFreq(2) = 0 : TuningComm.NotchFreq(3) = 0
+            TestUi.CallPrivate(res.BtnFreqUp_1, "OnClick", EventArgs.Empty)   ' 310 Hz
+            Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+            TestUi.CallPrivate(res.BtnWrite, "OnClick", EventArgs.Empty)
+            drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 20)
+
+            Dim write As String = drive.Got.Single(Function(f) f.StartsWith("RW;405C;"))
+            Assert.StartsWith("RW;405C;10;136;0;0000;0000;4B0;0;0000;0000;0;0;0000;0000;0;0;0000;0000;", write)
+            Assert.Equal(RwSum(write), write.Split(";"c).Last())
+            Assert.Equal(310US, drive.Word(&H405C))
+            Assert.Equal(1200US, drive.Word(&H4060))
+            Assert.Equal(1, shown.Count)
+            Assert.Contains("GainStr00203", shown(0))
+        Finally
+            Array.Copy(notches, TuningComm.NotchFreq, notches.Length)
+        End Try
+    End Sub
+
+End Class
