@@ -11,7 +11,7 @@ Public Class DeviceJobTests
     Implements IDisposable
 
     ' The pretend drive: a word memory for RR/RW, the MP words, the alarm lists and the frames it got.
-    Private Class PretendDrive
+    Friend Class PretendDrive
         Implements IDisposable
 
         Public ReadOnly Link As New DriveLink

@@ -1,0 +1,255 @@
+Imports Si3Wave
+
+' The long jobs of 002 through its own forms: S12 auto-tuning (gain search) and S22 data collection.
+' The pretend drive of DeviceJobTests answers every frame; the test gives it the words the jobs wait
+' on (MP status, the capture state at 00B2, the WMT samples) and checks what the job writes and shows.
+<Collection("App")>
+Public Class LongRunJobTests
+    Implements IDisposable
+
+    Private ReadOnly drive As New DeviceJobTests.PretendDrive
+    Private ReadOnly autoRead As Boolean = Si3Wave.My.MySettings.Default.AutoPrmRead_Fg
+    Private ReadOnly commForm As grob_tbl.ChildForm = grob_tbl.CommForm
+    Private ReadOnly opened As New List(Of Form)
+    Private ReadOnly answerers As New List(Of Timer)
+    Private ReadOnly notches() As Integer = DirectCast(TuningComm.NotchFreq.Clone(), Integer())
+    Private ReadOnly gain As GainSearch = grob_tbl.FrmGain
+    Private ReadOnly profile() As String = {gain.TxtProfile_vel.Text, gain.TxtProfile_move.Text, gain.TxtProfile_INP.Text}
+    Private ReadOnly startDir As Integer = gain.CmbStartDir.SelectedIndex
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each t As Timer In answerers
+            t.Dispose()
+        Next
+        ' A run left half way keeps the other screens disabled: it is ended as the program ends it.
+        If TuningComm.TuningSeq <> TuningComm.TUNING_SEQ.NONE Then gain.TuningStartEnd(False)
+        drive.Dispose()
+        For Each f As Form In opened
+            f.Hide()
+        Next
+        grob_tbl.CommForm = commForm
+        Dim closer = GetType(TestUi).GetField("Dismisser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        DirectCast(closer.GetValue(Nothing), Timer)?.Stop()
+        grob_status.ProgClose_timer = 0
+        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = autoRead
+        gain.TxtProfile_vel.Text = profile(0) : gain.TxtProfile_move.Text = profile(1) : gain.TxtProfile_INP.Text = profile(2)
+        gain.CmbStartDir.SelectedIndex = startDir
+        Array.Copy(notches, TuningComm.NotchFreq, notches.Length)
+        grob_tbl.FrmParent.ShowMainPanel()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub ConnectWithoutRead()
+        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = False
+        drive.Connect()
+        drive.RunUntil(Function() grob_tbl.FrmDevice.CommStartupFg)
+    End Sub
+
+    ' A click on a node of the frame's tree, then Enter as Windows raises it (as DeviceJobTests).
+    Private Sub OpenFromTree(caption As String, screen As Form)
+        Dim tree As TreeView = grob_tbl.FrmListTree.TreeFormList
+        Dim node As TreeNode = tree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = caption)
+        Dim b As Rectangle = node.Bounds
+        If screen IsNot Nothing Then opened.Add(screen)
+        TestUi.CallPrivate(grob_tbl.FrmListTree, "TreeFormList_MouseUp", tree, New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
+        If screen IsNot Nothing Then TestUi.CallPrivate(screen, "OnEnter", EventArgs.Empty)
+        Application.DoEvents()
+    End Sub
+
+    ' Once a visible form of the type shows (the program waiting in it), act on it.
+    Private Sub Answer(typeName As String, act As Action(Of Form))
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
+                                 If f Is Nothing Then Return
+                                 tmr.Stop()
+                                 act(f)
+                             End Sub
+        answerers.Add(tmr)
+        tmr.Start()
+    End Sub
+
+    Private Shared Function Words(values As IEnumerable(Of Integer)) As String
+        Return String.Join(";", values.Select(Function(v) Hex(CShort(v))))
+    End Function
+
+    ' S12: the high-gain run: backups, preset gains, the impulse measurement (its FFT peak becomes
+    ' notch 1), then step pairs. The first pair overshoots (kv +50, kobs +25, JL the mean estimate),
+    ' the second is clean: the tuned gains stay, the backups are written back, FLSCT;0 and the end
+    ' message.
+    <Fact>
+    Public Sub AutoTuningRunsToTheEndAndKeepsTheTunedGains()
+        ConnectWithoutRead()
+        gain.TxtProfile_vel.Text = "100" : gain.TxtProfile_move.Text = "1" : gain.TxtProfile_INP.Text = "100"
+        gain.CmbStartDir.SelectedIndex = 0
+        drive.Memory(&H400C) = &H1234                       ' CMDSEL
+        drive.Memory(&H4000) = 100                          ' INP
+        drive.Memory(&H4814) = 300                          ' follow up
+        drive.Memory(&H4042) = 150 : drive.Memory(&H4044) = 600 : drive.Memory(&H4046) = 300 : drive.Memory(&H4048) = 250   ' kp kv kobs JL
+        drive.Memory(&H405C) = 700                          ' notch 1 before
+        drive.Memory(&HA8) = 4                              ' status: emergency stop released
+        drive.Memory(&H40) = 260                            ' estimated J
+        drive.MP(2) = 4
+        Dim steps As Integer = 0
+        ' The impulse response: a 25-cycle cosine over the 256 samples (about 490 Hz at 200 µs).
+        Dim impulse() As Integer = Enumerable.Range(0, 256).Select(Function(n) CInt(1000 * Math.Cos(2 * Math.PI * 25 * n / 256))).ToArray()
+        drive.Special = Function(f)
+                            Dim p() As String = f.Split(";"c)
+                            Select Case p(0)
+                                Case "SVON" : drive.MP(2) = 5
+                                Case "SVOFF" : drive.MP(2) = 4
+                                Case "RW"
+                                    If f.StartsWith("RW;3021;7;1;") Then drive.Memory(&HB2) = 3
+                                    If f.StartsWith("RW;3021;7;0;") Then drive.Memory(&HB2) = 0
+                                Case "RR"
+                                    If f = "RR;0040;1" Then steps += 1
+                                Case "WMT"
+                                    Dim blk As Integer = Convert.ToInt32(p(2), 16)
+                                    Select Case p(1)
+                                        Case "3" : Return "WMT;" & Words(impulse.Skip(32 * blk).Take(32))
+                                        Case "2" : Return "WMT;" & Words(Enumerable.Repeat(100, 32))
+                                        Case "5"
+                                            ' The first pair overshoots past INP (-150 forward, +150 back).
+                                            Dim pdev As Integer = If(steps >= 2, 0, If(TuningComm.StepDir = 0, -150, 150))
+                                            Return "WMT;" & Words(Enumerable.Repeat(pdev, 32))
+                                    End Select
+                            End Select
+                            Return Nothing
+                        End Function
+        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
+        drive.RunUntil(Function() gain.BtnStart.Enabled, 4)
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        Answer("TuningStart", Sub(f) DirectCast(f, TuningStart).BtnHighGain.PerformClick())
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(gain.BtnStart, "OnClick", EventArgs.Empty)
+        Assert.Equal(TuningComm.TUNING_SEQ.TUNING_START, TuningComm.TuningSeq)
+        Assert.Equal(TuningComm.TUNE_MODE.HIGH, TuningComm.TuningMode)
+        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 600)
+
+        ' The frames after the start (from the first tuning frame: a poll of the tree's screen may still
+        ' be on the line), without the MP polls and without the RW checksums.
+        Dim run = drive.Got.Skip(before).SkipWhile(Function(f) f <> "RR;400C;2").Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+        ' Backups and presets, in order.
+        Assert.Equal({"RR;400C;2", "RW;400C;1;1555", "SVOFF", "RW;4040;2;0000;0000", "RR;4000;4", "RW;4000;2;64;0000",
+                      "RR;4814;2", "RW;4814;2;1388;0000", "RR;4004;4", "RR;4042;8"}, run.Take(10))
+        Dim gainWrites = run.Where(Function(f) f.StartsWith("RW;4042;8;")).ToList()
+        Assert.Equal(2, gainWrites.Count)   ' preset, then the tuned gains; no write-back of the old ones
+        Assert.Equal("RW;4042;8;C8;0;320;0;190;0;FA;0", gainWrites(0))
+        Assert.Equal("RW;4042;8;C8;0;352;0;1A9;0;104;0", gainWrites(1))
+        ' Two impulse measurements (one per gain write), eight blocks each; four steps, 16 blocks each.
+        Assert.Equal(16, run.Where(Function(f) f.StartsWith("WMT;3;")).Count())
+        Assert.Equal(32, run.Where(Function(f) f.StartsWith("WMT;5;")).Count())
+        Assert.Equal({"STEPD;2710;64;64", "STEPD;FFFFD8F0;64;64", "STEPD;2710;64;64", "STEPD;FFFFD8F0;64;64"}, run.Where(Function(f) f.StartsWith("STEPD;")))
+        ' The resonance found becomes notch 1.
+        Assert.InRange(TuningComm.NotchFreq(0), 440, 540)
+        Assert.StartsWith("RW;405C;10;" & Hex(TuningComm.NotchFreq(0)) & ";0;", run.Last(Function(f) f.StartsWith("RW;405C;10;") AndAlso Not f.StartsWith("RW;405C;10;0000")))
+        Assert.Equal(TuningComm.NotchFreq(0), CInt(drive.Word(&H405C)))
+        ' The restore chain, then the flash write.
+        Assert.Equal({"RW;4000;2;64;0", "SVOFF", "RW;4814;2;12C;0", "RW;400C;2;1234;0", "FLSCT;0"}, run.Skip(run.Count - 5))
+        Assert.Equal(&H352US, drive.Word(&H4044))
+        Assert.Equal(&H1A9US, drive.Word(&H4046))
+        Assert.Equal(&H104US, drive.Word(&H4048))
+        Assert.Equal(&H1234US, drive.Word(&H400C))
+        Assert.Equal(100US, drive.Word(&H4000))
+        Assert.Equal(300US, drive.Word(&H4814))
+        ' What the screen shows at the end.
+        Assert.Equal("200", gain.LblGain_Kp.Text)
+        Assert.Equal("850", gain.LblGain_Kv.Text)
+        Assert.Equal("425", gain.LblGain_kobs.Text)
+        Assert.Equal("260", gain.LblGain_JL.Text)
+        Assert.Equal(1, shown.Count)
+        Assert.Contains("GainStr00201", shown(0))
+        Assert.Equal(grob_str.GetStr("GainStr", 3 + grob_str.Lang_Offset), gain.BtnStart.Text)
+        Assert.True(grob_tbl.FrmListTree.Enabled)
+        Assert.True(gain.TxtProfile_INP.Enabled)
+    End Sub
+
+    ' The repository's stubs/bin (xdg-open and EXPLORER.EXE stand-ins that log what they are given).
+    Private Shared Function StubBin(<Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
+        Dim d As New IO.DirectoryInfo(IO.Path.GetDirectoryName(here))
+        Do While d IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(d.FullName, "stubs", "bin"))
+            d = d.Parent
+        Loop
+        Return IO.Path.Combine(d.FullName, "stubs", "bin")
+    End Function
+
+    ' S22: Start reads every area in 32-word blocks (DIAG 0000-1FFF ... SPRM 7A00-7ADF), writes the
+    ' CSV into the data folder (here a temporary one, set in the form's DataFileFolder once it has
+    ' loaded) and tells where it is. Then it starts the mail (mailto:) and EXPLORER.EXE; the stand-ins
+    ' of stubs/bin are on PATH (only in this process) so that nothing real opens. Under Mono 6.8 the
+    ' mailto: start throws (no handler), so does SendMail's web-form fallback, and RR_recv_DataCollect's
+    ' catch closes the form: the mail and the explorer are not checked here.
+    <Fact>
+    Public Sub DataCollectionReadsTheDriveAndWritesTheCsv()
+        Dim tmp As String = IO.Path.Combine(IO.Path.GetTempPath(), "dc" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(tmp)
+        Dim env() As String = {"PATH", "TMPDIR"}
+        Dim saved() As String = env.Select(Function(n) Environment.GetEnvironmentVariable(n)).ToArray()
+        Try
+            Environment.SetEnvironmentVariable("PATH", StubBin() & IO.Path.PathSeparator & saved(0))
+            Environment.SetEnvironmentVariable("TMPDIR", tmp)   ' where the stand-ins log
+            ConnectWithoutRead()
+            drive.Memory(&H3400) = 5 : drive.Memory(&H3401) = &HFFFF : drive.Memory(&H3407) = 300   ' WAVE row 0
+            drive.Memory(&H3BF8) = 1234                                                           ' WAVE row 255
+            drive.Memory(&H4004) = &H1234 : drive.Memory(&H4005) = 1                              ' N0002 = 70196
+            Dim form As DataCollect = grob_tbl.FrmDataCollect
+            Dim folder = GetType(DataCollect).GetField("DataFileFolder", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+            Answer("DataCollect", Sub(f)
+                                      folder.SetValue(f, tmp & IO.Path.DirectorySeparatorChar)
+                                      DirectCast(f, DataCollect).BtnStart.PerformClick()
+                                  End Sub)
+            Dim before As Integer = drive.Got.Count
+            ' Answers from a timer while the dialog is modal, many frames a tick (some 560 reads).
+            Dim busy As Boolean = False
+            Dim answering As New Timer With {.Interval = 10}
+            AddHandler answering.Tick, Sub()
+                                           If busy Then Return
+                                           busy = True
+                                           Try
+                                               For i As Integer = 1 To 40
+                                                   If Not form.Visible OrElse drive.Failure IsNot Nothing Then Exit For
+                                                   drive.Step()
+                                               Next
+                                           Catch ex As Exception
+                                               drive.Failure = ex
+                                               answering.Stop()
+                                           Finally
+                                               busy = False
+                                           End Try
+                                       End Sub
+            answerers.Add(answering)
+            answering.Start()
+            OpenFromTree(grob_str.GetStr("DtCorrectStr", 0 + grob_str.Lang_Offset), Nothing)   ' modal until the end
+            answering.Stop()
+            If drive.Failure IsNot Nothing Then Throw drive.Failure
+
+            Dim reads = drive.Got.Skip(before).Where(Function(f) f.StartsWith("RR;") AndAlso f.EndsWith(";0020")).ToList()
+            Assert.Equal("RR;0000;0020", reads.First())
+            Assert.Equal("RR;7AC0;0020", reads.Last())
+            Assert.Equal(256 + 2 + 2 + 64 + 8 + 2 + 8 + 3 + 128 + 80 + 7, reads.Count)
+            Assert.Contains("RR;4000;0020", reads)
+            Assert.DoesNotContain("RR;4080;0020", reads)   ' the gap between PRM1 and PRM2 is not read
+            Assert.False(form.Visible)
+
+            Dim csv As String = IO.Directory.GetFiles(tmp, "*.csv").Single()
+            Assert.Matches("_\d{12}\.csv$", csv)
+            Dim lines() As String = IO.File.ReadAllLines(csv, Text.Encoding.Default)
+            Assert.Contains("3400h,,,5,-1,0,0,0,0,0,300,", lines)
+            Assert.Contains("3BF8h,,,1234,0,0,0,0,0,0,0,", lines)
+            Dim n0002 As String = lines.Single(Function(l) l.StartsWith("4004h,N0002,"))
+            Assert.EndsWith(",70196", n0002)
+            Assert.Equal(1, shown.Count)
+            Assert.Contains(IO.Path.GetFileName(csv), shown(0))
+        Finally
+            For i As Integer = 0 To env.Length - 1
+                Environment.SetEnvironmentVariable(env(i), saved(i))
+            Next
+            Try
+                IO.Directory.Delete(tmp, True)
+            Catch ex As IO.IOException
+            End Try
+        End Try
+    End Sub
+
+End Class
