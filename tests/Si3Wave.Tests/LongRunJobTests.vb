@@ -165,8 +165,9 @@ Public Class LongRunJobTests
     End Sub
 
     ' The repository's stubs/bin (xdg-open and EXPLORER.EXE stand-ins that log what they are given).
-    Private Shared Function StubBin(<Runtime.CompilerServices.CallerFilePath> Optional here As String = "") As String
-        Dim d As New IO.DirectoryInfo(IO.Path.GetDirectoryName(here))
+    ' stubs/bin of the checkout, above the test assembly's own (not shadow-copied) folder.
+    Private Shared Function StubBin() As String
+        Dim d As New IO.DirectoryInfo(IO.Path.GetDirectoryName(New Uri(GetType(LongRunJobTests).Assembly.CodeBase).LocalPath))
         Do While d IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(d.FullName, "stubs", "bin"))
             d = d.Parent
         Loop
