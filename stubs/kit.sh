@@ -29,4 +29,4 @@ for _ in $(seq 50); do [ -e COM1 ] && [ -e "$TMP/device" ] && break; sleep 0.1; 
 mono "$(out "$DEVICE")" "$TMP/device" "${DEVICE_ARGS[@]}" &
 pids+=($!)
 echo "COM1 in $BIN; $DEVICE (pid $!) on $TMP/device"
-PATH="$STUBS/bin:$PATH" MONO_IOMAP=all LD_PRELOAD="$TMP/modemlines.so" mono HostLauncher.exe "$EXE" "$@"
+PATH="$STUBS/path:$PATH" MONO_IOMAP=all LD_PRELOAD="$TMP/modemlines.so" mono HostLauncher.exe "$EXE" "$@"

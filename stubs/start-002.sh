@@ -2,7 +2,7 @@
 # Stand-in kit: starts 002_Si3Wave with a stand-in servo driver (axes 00 and 01) in one command:
 #   stubs/start-002.sh                (on an existing DISPLAY)
 #   xvfb-run -a stubs/start-002.sh
-# See kit.sh for what it runs; the mail-client and explorer stand-ins of stubs/bin are on PATH. In
+# See kit.sh for what it runs; the mail-client and explorer stand-ins of stubs/path are on PATH. In
 # 002's communication settings choose COM1 once (the automatic scan lists only the machine's real
 # ports). Closing 002 stops the rest.
 set -eu

@@ -164,20 +164,20 @@ Public Class LongRunJobTests
         Assert.True(gain.TxtProfile_INP.Enabled)
     End Sub
 
-    ' The repository's stubs/bin (xdg-open and EXPLORER.EXE stand-ins that log what they are given).
-    ' stubs/bin of the checkout, above the test assembly's own (not shadow-copied) folder.
+    ' The repository's stubs/path (xdg-open and EXPLORER.EXE stand-ins that log what they are given).
+    ' stubs/path of the checkout, above the test assembly's own (not shadow-copied) folder.
     Private Shared Function StubBin() As String
         Dim d As New IO.DirectoryInfo(IO.Path.GetDirectoryName(New Uri(GetType(LongRunJobTests).Assembly.CodeBase).LocalPath))
-        Do While d IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(d.FullName, "stubs", "bin"))
+        Do While d IsNot Nothing AndAlso Not IO.Directory.Exists(IO.Path.Combine(d.FullName, "stubs", "path"))
             d = d.Parent
         Loop
-        Return IO.Path.Combine(d.FullName, "stubs", "bin")
+        Return IO.Path.Combine(d.FullName, "stubs", "path")
     End Function
 
     ' S22: Start reads every area in 32-word blocks (DIAG 0000-1FFF ... SPRM 7A00-7ADF), writes the
     ' CSV into the data folder (here a temporary one, set in the form's DataFileFolder once it has
     ' loaded) and tells where it is. Then it starts the mail (mailto:) and EXPLORER.EXE; the stand-ins
-    ' of stubs/bin are on PATH (only in this process) so that nothing real opens. Under Mono 6.8 the
+    ' of stubs/path are on PATH (only in this process) so that nothing real opens. Under Mono 6.8 the
     ' mailto: start throws (no handler), so does SendMail's web-form fallback, and RR_recv_DataCollect's
     ' catch closes the form: the mail and the explorer are not checked here.
     <Fact>
