@@ -127,15 +127,28 @@ Public Class DeviceInfo
     End Sub
 
     ''' <summary>
-    ''' Once a second: closes the progress dialog when ProgClose_timer runs out, and steps the
-    ''' inspection write sequence.
+    ''' Once a second: closes the progress dialog when ProgClose_timer runs out (a read without the
+    ''' dialog, as at connection, leaves it as it is: closing a form not shown disposes it), else
+    ''' steps the inspection write sequence; and enables the write buttons.
     ''' </summary>
     Private Sub TimerSts_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerSts.Tick
         If ProgClose_timer > 0 Then
             ProgClose_timer -= 1
-            If ProgClose_timer = 0 Then FrmCommSts.Close()
+            If ProgClose_timer = 0 AndAlso FrmCommSts.Visible Then FrmCommSts.Close()
+        ElseIf FrmInspect IsNot Nothing Then
+            ' The next step opens the progress dialog again once it has left its modal loop, and
+            ' outside this tick: Mono fires no tick of a timer inside its own handler, and the
+            ' countdown above has to go on while the dialog is up.
+            BeginInvoke(New MethodInvoker(AddressOf FrmInspect.InspectDataWriteSequence))
         End If
-        If FrmInspect IsNot Nothing Then FrmInspect.InspectDataWriteSequence()
+        ' Writing stays disabled until the values have been read once, from the drive or a file (as
+        ' TorqueResearch.EnableControl); the correction table is read from a drive online.
+        FrmUprm.BtnWriteServo.Enabled = PrmUserSys_Read_Already
+        FrmMprm.BtnWriteMotor.Enabled = PrmMotor_Read_Already
+        FrmHosei.BtnReadHosei.Enabled = (CommMode = MD_ONLINE)
+        FrmHosei.BtnWriteHosei.Enabled = PrmHosei_Read_Already
+        FrmPtbl.BtnWriteServo_All.Enabled = TblWritAll_Read_Already
+        FrmPtbl.BtnWriteServo_Now.Enabled = FrmPtbl.SuccessReadFlg(FrmPtbl.ViewSector)
     End Sub
 
     ''' <summary>

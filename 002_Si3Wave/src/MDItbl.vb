@@ -62,6 +62,14 @@ Public Class MDItbl
         mnuDebug.Visible = OffOn
     End Sub
 
+    ' Windows raises Enter on the MDI child that activates, and each screen's Enter handler makes it
+    ' the target of the drive's replies (CommForm); Mono raises none, so the activation raises it.
+    Private Sub MDItbl_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.MdiChildActivate
+        If ActiveMdiChild IsNot Nothing Then
+            GetType(Control).GetMethod("OnEnter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ActiveMdiChild, {EventArgs.Empty})
+        End If
+    End Sub
+
     Private Sub MDItbl_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' Cancelling stops the normal close, so the save below always runs first. End then stops

@@ -409,10 +409,9 @@ Public Class ResonanceSearch
         FFTwork.FFTtoPA(FFTdat, RealOut, ImagOut)
         ' Only the first 128 outputs, half the 256-point transform, are kept.
         For i As Integer = 0 To SIZE_FFT_SAMP - 1
-            ' Bin spacing is 1/(200 µs × 256) ≈ 19.53 Hz, offset by one index, so i=1 maps to 0
-            ' Hz, i=14 to about 253.9 Hz (the first bin above FREQ_MIN) and i=127 to about 2460.9
-            ' Hz.
-            FFTpa(i).freq = (i - 1) / (FFT_DATA_CYCLE * (SIZE_FFT_SAMP * 2))
+            ' Bin spacing is 1/(200 µs × 256) ≈ 19.53 Hz, so i=0 maps to 0 Hz, i=13 to about
+            ' 253.9 Hz (the first bin above FREQ_MIN) and i=127 to about 2480.5 Hz.
+            FFTpa(i).freq = i / (FFT_DATA_CYCLE * (SIZE_FFT_SAMP * 2))
             FFTpa(i).amp = RealOut(i)
         Next
         Call DetectFrequencyPeaks()

@@ -925,10 +925,9 @@ Public Class Tbl_Writ
 
             FileOpen(FileNumber, FullPath, OpenMode.Binary, OpenAccess.Read)
 
-            ' The format is chosen from OpenFileDialog1.FileName, not FullPath, so the dialog must
-            ' name the same file. The comparison is case-sensitive, so ".PTC" reads as the other
-            ' format.
-            If IO.Path.GetExtension(OpenFileDialog1.FileName) <> ".ptc" Then
+            ' The format is chosen from the file's extension. The comparison is case-sensitive, so
+            ' ".PTC" reads as the other format.
+            If IO.Path.GetExtension(FullPath) <> ".ptc" Then
                 FileGet(FileNumber, ReadPoint, 1)
                 flgLoadFile = True
             Else

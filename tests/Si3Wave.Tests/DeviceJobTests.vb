@@ -1,197 +1,24 @@
-Imports System.Threading.Tasks
 Imports Si3Wave
 
-' Issue 6: the jobs that talk to a drive (S6, S13, S14, S16-S21, S23, S24), through 002's own forms.
-' A pretend drive on a DriveLink answers every frame 002 writes from a small memory of 16-bit words,
-' and its replies go through the program's own receive path (DeviceInfo's DataReceived, then
-' grob_serial.ReceiveMain, then the screen). Each test connects, works, disconnects and goes back to
-' the main panel, so the program is left as it was found.
+' Issue 6: the jobs that talk to a drive (S6, S13, S14, S16-S21, S23, S24), through 002's own forms
+' and the pretend drive of DeviceJobBase.
 <Collection("App")>
 Public Class DeviceJobTests
-    Implements IDisposable
+    Inherits DeviceJobBase
 
-    ' The pretend drive: a word memory for RR/RW, the MP words, the alarm lists and the frames it got.
-    Friend Class PretendDrive
-        Implements IDisposable
-
-        Public ReadOnly Link As New DriveLink
-        Public ReadOnly Memory As New Dictionary(Of Integer, UShort)
-        Public ReadOnly Got As New List(Of String)
-        Public ReadOnly MP(16) As UInteger
-        Public ReadOnly Alarms(15) As UShort
-        Public ReadOnly History(30) As UShort
-        ' A reply of the test's own for a frame (without the axis), or Nothing for the usual one.
-        Public Special As Func(Of String, String)
-        Private pending As Task(Of String)
-
-        Public Sub Connect()
-            grob_serial.StsSerial.CommCOM = Link.PortPath
-            grob_serial.StsSerial.CommBaudrate = 115200
-            grob_serial.StsSerial.ConectID = "1"
-            grob_tbl.FrmDevice.UpdateCommMode(True)
-            ' As MainPanel's ConectWave: the frame takes over from the main panel.
-            grob_serial.StartupFg = True
-            grob_tbl.FrmMainPanel.Hide()
-            grob_tbl.FrmParent.Show()
-            Application.DoEvents()
-        End Sub
-
-        Public Function Word(addr As Integer) As UShort
-            Dim v As UShort = 0
-            Memory.TryGetValue(addr, v)
-            Return v
-        End Function
-
-        ' The reply a drive sends for one frame (given without the axis).
-        Public Function Answer(frame As String) As String
-            Dim f() As String = frame.Split(";"c)
-            If Special IsNot Nothing Then
-                Dim own As String = Special(frame)
-                If own IsNot Nothing Then Return own
-            End If
-            Select Case f(0)
-                Case "INFDR"
-                    Return "INFDR;Axis1;1;SER01;0;M01;0;70;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;0;1"
-                Case "MP"
-                    Return "MP;" & String.Join(";", MP.Select(Function(w) Hex(w)))
-                Case "ALMP"
-                    Return "ALMP;" & String.Join(";", Alarms.Select(Function(w) Hex(w)))
-                Case "ALHP"
-                    Return "ALHP;" & String.Join(";", History.Select(Function(w) Hex(w)))
-                Case "MON"
-                    Return "MON;" & f(1) & ";0"
-                Case "RR"
-                    Dim addr As Integer = Convert.ToInt32(f(1), 16)
-                    Dim words = Enumerable.Range(addr, Convert.ToInt32(f(2), 16)).Select(Function(a) CInt(Word(a))).ToList()
-                    Return "RR;" & String.Join(";", words.Select(Function(w) Hex(w))) & ";" & Hex(words.Sum() Mod &H10000)
-                Case "RW"
-                    Dim addr As Integer = Convert.ToInt32(f(1), 16)
-                    For i As Integer = 0 To Convert.ToInt32(f(2), 16) - 1
-                        Memory(addr + i) = Convert.ToUInt16(f(3 + i), 16)
-                    Next
-                    Return "RW"
-                Case Else
-                    Return f(0)   ' the echo of a command
-            End Select
-        End Function
-
-        ' The next frame 002 wrote (with its axis), waiting at most a few seconds.
-        Public Function NextFrame() As String
-            If pending Is Nothing Then pending = Task.Run(Function() Link.ReadFrame())
-            If Not pending.Wait(5000) Then Throw New TimeoutException("002 sent no frame")
-            Dim frame As String = pending.Result
-            pending = Nothing
-            Return frame
-        End Function
-
-        ' One exchange: the frame 002 wrote, the drive's reply, DataReceived as Windows raises it.
-        Public Sub [Step]()
-            Dim frame As String = NextFrame()
-            Assert.StartsWith("01;", frame)
-            Got.Add(frame.Substring(3))
-            Link.Reply("01;" & Answer(frame.Substring(3)))
-            DriveLink.RaiseReceived(grob_tbl.FrmDevice.SerialPort1, grob_tbl.FrmDevice, "SerialPort1_DataReceived")
-            Application.DoEvents()
-        End Sub
-
-        Public Sub RunUntil(done As Func(Of Boolean), Optional most As Integer = 300)
-            For i As Integer = 1 To most
-                If done() Then Return
-                [Step]()
-            Next
-            Assert.True(done(), "not reached in " & most & " frames; last: " & String.Join(" ", Got.Skip(Math.Max(0, Got.Count - 12))))
-        End Sub
-
-        Public Failure As Exception
-
-        ' Answers frames from a WinForms timer while the program waits in a modal dialog.
-        Public Function AnswerWhileModal() As Timer
-            Dim busy As Boolean = False
-            Dim tmr As New Timer With {.Interval = 10}
-            AddHandler tmr.Tick, Sub()
-                                     If busy Then Return
-                                     busy = True
-                                     Try
-                                         [Step]()
-                                     Catch ex As Exception
-                                         Failure = ex
-                                         tmr.Stop()
-                                     Finally
-                                         busy = False
-                                     End Try
-                                 End Sub
-            tmr.Start()
-            Return tmr
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            grob_tbl.FrmDevice.UpdateCommMode(False)
-            Link.Dispose()
-        End Sub
-    End Class
-
-    Private ReadOnly drive As New PretendDrive
     Private ReadOnly userPrm(,) As UInteger = DirectCast(grob_status.ViewPrmUser.Clone(), UInteger(,))
     Private ReadOnly sysPrm() As UShort = DirectCast(grob_status.ViewPrmSys.Clone(), UShort())
     Private ReadOnly linkPrm() As UShort = DirectCast(grob_status.ViewLinkUnit.Clone(), UShort())
     Private ReadOnly hosei() As UShort = DirectCast(grob_status.ViewHoseiTbl.Clone(), UShort())
-    Private ReadOnly autoRead As Boolean = Si3Wave.My.MySettings.Default.AutoPrmRead_Fg
-    Private ReadOnly commForm As grob_tbl.ChildForm = grob_tbl.CommForm
-    Private ReadOnly opened As New List(Of Form)
-    Private ReadOnly answerers As New List(Of Timer)
+    Private ReadOnly motorPrm(,) As UShort = DirectCast(grob_status.ViewMotorPrm.Clone(), UShort(,))
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each t As Timer In answerers
-            t.Dispose()
-        Next
-        drive.Dispose()
-        For Each f As Form In opened
-            f.Hide()
-        Next
-        grob_tbl.CommForm = commForm
-        ' TestUi's message box closer runs until its next call: it is stopped here.
-        Dim closer = GetType(TestUi).GetField("Dismisser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        DirectCast(closer.GetValue(Nothing), Timer)?.Stop()
-        grob_status.ProgClose_timer = 0   ' a read ends by setting it, also without its progress dialog
-        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = autoRead
-        grob_tbl.FrmParent.ShowMainPanel()
-        Application.DoEvents()
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         Array.Copy(userPrm, grob_status.ViewPrmUser, userPrm.Length)
         Array.Copy(sysPrm, grob_status.ViewPrmSys, sysPrm.Length)
         Array.Copy(linkPrm, grob_status.ViewLinkUnit, linkPrm.Length)
         Array.Copy(hosei, grob_status.ViewHoseiTbl, hosei.Length)
-    End Sub
-
-    ' Connects with the automatic parameter read off, so the polls start at once.
-    Private Sub ConnectWithoutRead()
-        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = False
-        drive.Connect()
-        drive.RunUntil(Function() grob_tbl.FrmDevice.CommStartupFg)
-    End Sub
-
-    ' A click on a node of the frame's tree, as a user makes it.
-    Private Sub OpenFromTree(caption As String, screen As Form)
-        Dim tree As TreeView = grob_tbl.FrmListTree.TreeFormList
-        Dim node As TreeNode = tree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = caption)
-        Dim b As Rectangle = node.Bounds
-        If screen IsNot Nothing Then opened.Add(screen)
-        TestUi.CallPrivate(grob_tbl.FrmListTree, "TreeFormList_MouseUp", tree, New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
-        ' Windows raises Enter on the child that activates; Mono does not here (no focus under xvfb).
-        If screen IsNot Nothing Then TestUi.CallPrivate(screen, "OnEnter", EventArgs.Empty)
-        Application.DoEvents()
-    End Sub
-
-    ' Once a visible form of the type shows (the program waiting in it), act on it.
-    Private Sub Answer(typeName As String, act As Action(Of Form))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
-                                 If f Is Nothing Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        answerers.Add(tmr)
-        tmr.Start()
+        Array.Copy(motorPrm, grob_status.ViewMotorPrm, motorPrm.Length)
     End Sub
 
     ' The RW checksum: Hex(sum of every field after the command, mod &H10000).
@@ -344,8 +171,8 @@ Public Class DeviceJobTests
         Assert.Contains("CommCmdErr00000", shown(0))
     End Sub
 
-    ' S17: the page read fills the point grid from 16-word points; the page write sends them back as
-    ' RW frames of two points with their checksum.
+    ' S17: the page read fills the point grid from 16-word points and enables the page write, which
+    ' sends them back as RW frames of two points with their checksum.
     <Fact>
     Public Sub PointTablePageIsReadAndWritten()
         ConnectWithoutRead()
@@ -364,6 +191,12 @@ Public Class DeviceJobTests
         Assert.Equal("12345", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value))
         Assert.Equal("600", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Spd.Index).Value))
 
+        ' The page's write button is enabled by the device bar's timer once the page has been read.
+        Dim until As Date = Date.Now.AddSeconds(3)
+        While Not tbl.BtnWriteServo_Now.Enabled AndAlso Date.Now < until
+            Application.DoEvents()
+        End While
+        Assert.True(tbl.BtnWriteServo_Now.Enabled)
         tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value = "-2"
         answering = drive.AnswerWhileModal()
         TestUi.CallPrivate(tbl.BtnWriteServo_Now, "OnClick", EventArgs.Empty)
@@ -491,33 +324,105 @@ Public Class DeviceJobTests
     End Sub
 
     ' S13: the resonance screen's notch write: the notch frequencies go out as RW;405C;10 (low, high,
-    ' two zero words each), then FLSCT;0 and the end message.
+    ' two zero words each), then FLSCT;0 and the end message. DeviceJobBase puts the notches back.
     <Fact>
     Public Sub NotchFrequenciesAreWrittenFromTheResonanceScreen()
         ConnectWithoutRead()
-        Dim notches() As Integer = DirectCast(TuningComm.NotchFreq.Clone(), Integer())
-        Try
-            OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), grob_tbl.FrmGain)
-            TestUi.CallPrivate(grob_tbl.FrmGain.BtnResonance, "OnClick", EventArgs.Empty)
-            Dim res As ResonanceSearch = grob_tbl.FrmResonance
-            opened.Add(res)
-            TestUi.CallPrivate(res, "OnEnter", EventArgs.Empty)
-            TuningComm.NotchFreq(0) = 300 : TuningComm.NotchFreq(1) = 1200
-            TuningComm.NotchFreq(2) = 0 : TuningComm.NotchFreq(3) = 0
-            TestUi.CallPrivate(res.BtnFreqUp_1, "OnClick", EventArgs.Empty)   ' 310 Hz
-            Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
-            TestUi.CallPrivate(res.BtnWrite, "OnClick", EventArgs.Empty)
-            drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 20)
+        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), grob_tbl.FrmGain)
+        TestUi.CallPrivate(grob_tbl.FrmGain.BtnResonance, "OnClick", EventArgs.Empty)
+        Dim res As ResonanceSearch = grob_tbl.FrmResonance
+        opened.Add(res)
+        TuningComm.NotchFreq(0) = 300 : TuningComm.NotchFreq(1) = 1200
+        TuningComm.NotchFreq(2) = 0 : TuningComm.NotchFreq(3) = 0
+        TestUi.CallPrivate(res.BtnFreqUp_1, "OnClick", EventArgs.Empty)   ' 310 Hz
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        TestUi.CallPrivate(res.BtnWrite, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 20)
 
-            Dim write As String = drive.Got.Single(Function(f) f.StartsWith("RW;405C;"))
-            Assert.StartsWith("RW;405C;10;136;0;0000;0000;4B0;0;0000;0000;0;0;0000;0000;0;0;0000;0000;", write)
-            Assert.Equal(RwSum(write), write.Split(";"c).Last())
-            Assert.Equal(310US, drive.Word(&H405C))
-            Assert.Equal(1200US, drive.Word(&H4060))
-            Assert.Equal(1, shown.Count)
-            Assert.Contains("GainStr00203", shown(0))
+        Dim write As String = drive.Got.Single(Function(f) f.StartsWith("RW;405C;"))
+        Assert.StartsWith("RW;405C;10;136;0;0000;0000;4B0;0;0000;0000;0;0;0000;0000;0;0;0000;0000;", write)
+        Assert.Equal(RwSum(write), write.Split(";"c).Last())
+        Assert.Equal(310US, drive.Word(&H405C))
+        Assert.Equal(1200US, drive.Word(&H4060))
+        Assert.Equal(1, shown.Count)
+        Assert.Contains("GainStr00203", shown(0))
+    End Sub
+
+    ' S23: the driver inspection (a superuser screen). Its settings dialog picks the 05DT model (the
+    ' drive's) and the five files; the inspection write sends the parameter file (user, then system and
+    ' link-unit parameters, FLSCT;0), the point table file and the motor parameter file (FLSCT;2) as RW
+    ' frames, then FLSCT;1, EMCON;1 and RESET, a step a second from DeviceInfo's timer; the default
+    ' write sends its parameter and point table files, then FLASH, HCL, EMCON;1 and RESET. Each ends
+    ' with a message naming the files it wrote to the drive.
+    <Fact>
+    Public Sub DriverInspectionAndDefaultWriteSendTheFilesOfTheSettings()
+        Dim tmp As String = IO.Path.Combine(IO.Path.GetTempPath(), "insp" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(tmp)
+        Dim inspect As InspectForm = grob_tbl.FrmInspect
+        Dim paths() As InspectForm.FILEPATH_STRUCTURE = DirectCast(inspect.FilePath.Clone(), InspectForm.FILEPATH_STRUCTURE())
+        Dim drvType As Integer = inspect.DrvType
+        Dim initialDirectory As String = Si3Wave.My.MySettings.Default.InitialDirectory
+        Dim superUser As Boolean = grob_debug.FlgSuperUser
+        Try
+            ' The files as the screens save them: their arrays through FilePut.
+            Dim save = Sub(name As String, data As Array)
+                           Dim n As Integer = FreeFile()
+                           FileOpen(n, IO.Path.Combine(tmp, name), OpenMode.Binary, OpenAccess.Write)
+                           FilePut(n, data)
+                           FileClose(n)
+                       End Sub
+            Dim prm(856) As Long, points(256, 15) As Integer, motor(2560) As Long
+            prm(2) = &H11234 : prm(605) = 345 : save("inspect.s3pm", prm)   ' N0002, S005
+            points(3, 0) = 12345 : points(3, 1) = 600 : save("inspect.s3pt", points)
+            motor(5) = 77 : motor(2559) = 9 : save("motor.s3mt", motor)      ' M005 of motor 0, M127 of motor 19
+            prm(2) = 7 : prm(605) = 0 : save("default.s3pm", prm)
+            points(3, 0) = 5 : points(3, 1) = 0 : save("default.s3pt", points)
+
+            ConnectWithoutRead()
+            If Not superUser Then grob_debug.SuperUser(True)
+            OpenFromTree(grob_tbl.FrmListTree.treeNodeDriver3.Nodes(FormListTree.Form_index3.InspectForm).Text, inspect)
+            Answer("InspectSettings", Sub(f)
+                                          Dim d As InspectSettings = DirectCast(f, InspectSettings)
+                                          d.BtnDrvType_05DT.PerformClick()
+                                          For Each pick In {(d.BtnPath_iprm, "inspect.s3pm"), (d.BtnPath_itbl, "inspect.s3pt"), (d.BtnPath_mprm, "motor.s3mt"), (d.BtnPath_def_prm, "default.s3pm"), (d.BtnPath_def_tbl, "default.s3pt")}
+                                              AnswerFile(d.OpenFileDialog1, IO.Path.Combine(tmp, pick.Item2))
+                                              pick.Item1.PerformClick()
+                                          Next
+                                          d.BtnOK.PerformClick()
+                                      End Sub)
+            TestUi.CallPrivate(inspect.BtnSetting, "OnClick", EventArgs.Empty)
+            drive.RunUntil(Function() inspect.BtnDataSet_Inspect.Enabled, 200)
+            Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+            answerers.Add(drive.AnswerWhileModal())
+            ' A write button (modal while the parameters go out), then the steps until the sequence ends;
+            ' the frames sent meanwhile that are neither RW, RR nor a poll.
+            Dim commandsAfter = Function(button As Button) As List(Of String)
+                                    Dim before As Integer = drive.Got.Count
+                                    Dim ends As Date = Date.Now.AddSeconds(60)
+                                    TestUi.CallPrivate(button, "OnClick", EventArgs.Empty)
+                                    Do While inspect.InspectSeq <> InspectForm.INSPECT_SEQ.NONE AndAlso drive.Failure Is Nothing AndAlso Date.Now < ends
+                                        Application.DoEvents()
+                                        Threading.Thread.Sleep(10)
+                                    Loop
+                                    If drive.Failure IsNot Nothing Then Throw drive.Failure
+                                    Return drive.Got.Skip(before).Where(Function(x) Not {"RW;", "RR;", "MON;", "MP", "ALMP", "ALHP"}.Any(Function(p) x.StartsWith(p))).ToList()
+                                End Function
+
+            ' The point table screen last opened a .ptc file; the inspection's table file is read as its own.
+            grob_tbl.FrmPtbl.OpenFileDialog1.FileName = IO.Path.Combine(tmp, "last.ptc")
+            Assert.Equal({"FLSCT;0", "FLSCT;2", "FLSCT;1", "EMCON;1", "RESET"}, commandsAfter(inspect.BtnDataSet_Inspect))
+            Assert.Equal({&H1234US, 1US, 345US, &H3039US, 600US, 77US, 9US}, {&H4004, &H4005, &H7A05, &H5030, &H5032, &H7005, &H79FF}.Select(Function(a) drive.Word(a)))
+            Assert.Equal({"FLSCT;0", "FLASH", "HCL", "EMCON;1", "RESET"}, commandsAfter(inspect.BtnDataSet_Default))
+            Assert.Equal({7US, 0US, 0US, 5US, 0US, 77US}, {&H4004, &H4005, &H7A05, &H5030, &H5032, &H7005}.Select(Function(a) drive.Word(a)))
+            Assert.Equal(2, shown.Count)
+            Assert.All({"inspect.s3pm", "inspect.s3pt", "motor.s3mt"}, Sub(n) Assert.Contains(n, shown(0)))
+            Assert.All({"default.s3pm", "default.s3pt"}, Sub(n) Assert.Contains(n, shown(1)))
         Finally
-            Array.Copy(notches, TuningComm.NotchFreq, notches.Length)
+            If Not superUser AndAlso grob_debug.FlgSuperUser Then grob_debug.SuperUser(False)
+            inspect.FilePath = paths : inspect.DrvType = drvType
+            grob_tbl.FrmPtbl.OpenFileDialog1.FileName = ""
+            Si3Wave.My.MySettings.Default.InitialDirectory = initialDirectory
+            IO.Directory.Delete(tmp, True)
         End Try
     End Sub
 

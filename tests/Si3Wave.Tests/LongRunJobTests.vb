@@ -1,72 +1,21 @@
 Imports Si3Wave
 
-' The long jobs of 002 through its own forms: S12 auto-tuning (gain search) and S22 data collection.
-' The pretend drive of DeviceJobTests answers every frame; the test gives it the words the jobs wait
-' on (MP status, the capture state at 00B2, the WMT samples) and checks what the job writes and shows.
+' The long jobs of 002 through its own forms: S12 auto-tuning (gain search), S13 resonance search and
+' S22 data collection. The pretend drive of DeviceJobBase answers every frame; the test gives it the
+' words the jobs wait on (MP status, the capture state at 00B2, the WMT samples) and checks what the
+' job writes and shows.
 <Collection("App")>
 Public Class LongRunJobTests
-    Implements IDisposable
+    Inherits DeviceJobBase
 
-    Private ReadOnly drive As New DeviceJobTests.PretendDrive
-    Private ReadOnly autoRead As Boolean = Si3Wave.My.MySettings.Default.AutoPrmRead_Fg
-    Private ReadOnly commForm As grob_tbl.ChildForm = grob_tbl.CommForm
-    Private ReadOnly opened As New List(Of Form)
-    Private ReadOnly answerers As New List(Of Timer)
-    Private ReadOnly notches() As Integer = DirectCast(TuningComm.NotchFreq.Clone(), Integer())
     Private ReadOnly gain As GainSearch = grob_tbl.FrmGain
     Private ReadOnly profile() As String = {gain.TxtProfile_vel.Text, gain.TxtProfile_move.Text, gain.TxtProfile_INP.Text}
     Private ReadOnly startDir As Integer = gain.CmbStartDir.SelectedIndex
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each t As Timer In answerers
-            t.Dispose()
-        Next
-        ' A run left half way keeps the other screens disabled: it is ended as the program ends it.
-        If TuningComm.TuningSeq <> TuningComm.TUNING_SEQ.NONE Then gain.TuningStartEnd(False)
-        drive.Dispose()
-        For Each f As Form In opened
-            f.Hide()
-        Next
-        grob_tbl.CommForm = commForm
-        Dim closer = GetType(TestUi).GetField("Dismisser", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        DirectCast(closer.GetValue(Nothing), Timer)?.Stop()
-        grob_status.ProgClose_timer = 0
-        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = autoRead
+    Public Overrides Sub Dispose()
         gain.TxtProfile_vel.Text = profile(0) : gain.TxtProfile_move.Text = profile(1) : gain.TxtProfile_INP.Text = profile(2)
         gain.CmbStartDir.SelectedIndex = startDir
-        Array.Copy(notches, TuningComm.NotchFreq, notches.Length)
-        grob_tbl.FrmParent.ShowMainPanel()
-        Application.DoEvents()
-    End Sub
-
-    Private Sub ConnectWithoutRead()
-        Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = False
-        drive.Connect()
-        drive.RunUntil(Function() grob_tbl.FrmDevice.CommStartupFg)
-    End Sub
-
-    ' A click on a node of the frame's tree, then Enter as Windows raises it (as DeviceJobTests).
-    Private Sub OpenFromTree(caption As String, screen As Form)
-        Dim tree As TreeView = grob_tbl.FrmListTree.TreeFormList
-        Dim node As TreeNode = tree.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = caption)
-        Dim b As Rectangle = node.Bounds
-        If screen IsNot Nothing Then opened.Add(screen)
-        TestUi.CallPrivate(grob_tbl.FrmListTree, "TreeFormList_MouseUp", tree, New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
-        If screen IsNot Nothing Then TestUi.CallPrivate(screen, "OnEnter", EventArgs.Empty)
-        Application.DoEvents()
-    End Sub
-
-    ' Once a visible form of the type shows (the program waiting in it), act on it.
-    Private Sub Answer(typeName As String, act As Action(Of Form))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
-                                 If f Is Nothing Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        answerers.Add(tmr)
-        tmr.Start()
+        MyBase.Dispose()
     End Sub
 
     Private Shared Function Words(values As IEnumerable(Of Integer)) As String
@@ -162,6 +111,60 @@ Public Class LongRunJobTests
         Assert.Equal(grob_str.GetStr("GainStr", 3 + grob_str.Lang_Offset), gain.BtnStart.Text)
         Assert.True(grob_tbl.FrmListTree.Enabled)
         Assert.True(gain.TxtProfile_INP.Enabled)
+    End Sub
+
+    ' S13: a resonance search from the resonance screen, run to its end: the backups, the notch clear,
+    ' the torque capture set up, SVON, the capture started, IMPULSE, the state polled until done,
+    ' SVOFF, eight WMT;3 blocks; the FFT's peaks become the notches, which are written and shown, then
+    ' the backups are written back, FLSCT;0 and the end message. The impulse response is two cosines,
+    ' 25 and 60 cycles over the 256 samples: bins 25 and 60 of 19.53 Hz, 488 and 1172 Hz.
+    <Fact>
+    Public Sub ResonanceSearchRunsToTheEndAndShowsTheNotchesFound()
+        ConnectWithoutRead()
+        gain.TxtProfile_INP.Text = "100"
+        drive.Memory(&H400C) = &H1234                       ' CMDSEL
+        drive.Memory(&H4000) = 50                           ' INP
+        drive.Memory(&H4814) = 300                          ' follow up
+        drive.Memory(&H405C) = 700                          ' notch 1 before
+        drive.MP(2) = 4                                     ' emergency stop released
+        Dim impulse() As Integer = Enumerable.Range(0, 256).Select(Function(n) CInt(1000 * Math.Cos(2 * Math.PI * 25 * n / 256) + 600 * Math.Cos(2 * Math.PI * 60 * n / 256))).ToArray()
+        drive.Special = Function(f)
+                            Dim p() As String = f.Split(";"c)
+                            Select Case p(0)
+                                Case "SVON" : drive.MP(2) = 5
+                                Case "SVOFF" : drive.MP(2) = 4
+                                Case "RW"
+                                    If f.StartsWith("RW;3021;7;1;") Then drive.Memory(&HB2) = 3
+                                Case "WMT"
+                                    Return "WMT;" & Words(impulse.Skip(32 * Convert.ToInt32(p(2), 16)).Take(32))
+                            End Select
+                            Return Nothing
+                        End Function
+        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
+        TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
+        Dim res As ResonanceSearch = grob_tbl.FrmResonance
+        opened.Add(res)
+        drive.RunUntil(Function() res.BtnStart.Enabled, 4)
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(res.BtnStart, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 100)
+
+        ' The frames from the run's first, without the MP polls and without the RW checksums.
+        Dim run = drive.Got.Skip(before).SkipWhile(Function(f) f <> "RR;400C;2").Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+        Assert.Equal({"RR;400C;2", "RW;400C;1;1555", "SVOFF", "RW;4040;2;0000;0000", "RR;4000;4", "RW;4000;2;64;0000",
+                      "RR;4814;2", "RW;4814;2;1388;0000", "RR;4004;4", "RR;4042;8", "RR;405C;10", "RW;405C;10" & String.Concat(Enumerable.Repeat(";0000", 16)),
+                      "RW;3021;7;0;0;0;19;C;5A;0", "SVON", "RW;3021;7;1;0;0;19;C;5A;0", "IMPULSE;3E8;1", "RR;00A8;B", "SVOFF",
+                      "WMT;3;0", "WMT;3;1", "WMT;3;2", "WMT;3;3", "WMT;3;4", "WMT;3;5", "WMT;3;6", "WMT;3;7",
+                      "RW;405C;10;1E8;0;0000;0000;494;0;0000;0000;0;0;0000;0000;0;0;0000;0000",
+                      "RW;4000;2;32;0", "SVOFF", "RW;4814;2;12C;0", "RW;400C;2;1234;0", "FLSCT;0"}, run)
+        Assert.Equal({488, 1172, 0, 0}, TuningComm.NotchFreq)
+        Assert.Equal({"488", "1172", "0", "0"}, {res.LblFreq_1.Text, res.LblFreq_2.Text, res.LblFreq_3.Text, res.LblFreq_4.Text})
+        Assert.Equal(488US, drive.Word(&H405C))
+        Assert.Equal(1172US, drive.Word(&H4060))
+        Assert.Equal(50US, drive.Word(&H4000))
+        Assert.Equal(1, shown.Count)
+        Assert.Contains("GainStr00202", shown(0))
     End Sub
 
     ' The repository's stubs/path (xdg-open and EXPLORER.EXE stand-ins that log what they are given).

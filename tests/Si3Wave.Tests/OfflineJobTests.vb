@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Si3Wave
 
 ' Issue 4: the jobs that need no drive (S5, S7-S10, S16, S17, S19), each through the program's own
@@ -8,12 +7,10 @@ Imports Si3Wave
 ' started. Modal dialogs are answered from a WinForms timer while the program waits in them.
 <Collection("App")>
 Public Class OfflineJobTests
-    Implements IDisposable
+    Inherits DialogAnswerBase
 
-    Private Shared ReadOnly NonPublic As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
     Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), "si3wave-offline-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly initialDirectory As String = Si3Wave.My.MySettings.Default.InitialDirectory
-    Private ReadOnly answerers As New List(Of Timer)
 
     ' The test runner runs a shadow copy of Si3Wave.exe; the default parameter files the build puts
     ' beside the program are put beside that copy too.
@@ -31,10 +28,8 @@ Public Class OfflineJobTests
         OpenOffline()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each t As Timer In answerers
-            t.Dispose()
-        Next
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         Si3Wave.My.MySettings.Default.InitialDirectory = initialDirectory
         grob_tbl.FrmParent.ShowMainPanel()
         Application.DoEvents()
@@ -53,40 +48,12 @@ Public Class OfflineJobTests
         CallPrivate(ctl, "OnClick", EventArgs.Empty)
     End Sub
 
-    ' Once a visible form of the type shows (the program waiting in it), act on it.
-    Private Sub Answer(typeName As String, act As Action(Of Form))
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = typeName AndAlso x.Visible)
-                                 If f Is Nothing Then Return
-                                 tmr.Stop()
-                                 act(f)
-                             End Sub
-        answerers.Add(tmr)
-        tmr.Start()
-    End Sub
-
     ' Presses OK on the next message box, recording its text.
     Private Sub AnswerMessageBoxOK(seen As List(Of String))
         Answer("MessageBoxForm", Sub(f)
                                      seen.Add(CStr(f.GetType().GetField("msgbox_text", NonPublic).GetValue(f)))
                                      CallPrivate(f, "OkClick", f, EventArgs.Empty)
                                  End Sub)
-    End Sub
-
-    ' Answers the program's file dialog (Mono's own): the full path typed as the file name, then its
-    ' Open/Save button.
-    Private Sub AnswerFile(dlg As FileDialog, fullPath As String)
-        Dim tmr As New Timer With {.Interval = 50}
-        AddHandler tmr.Tick, Sub()
-                                 Dim shown As Form = GetType(CommonDialog).GetField("form", NonPublic).GetValue(dlg)
-                                 If shown Is Nothing OrElse Not shown.Visible Then Return
-                                 tmr.Stop()
-                                 DirectCast(GetType(FileDialog).GetField("fileNameComboBox", NonPublic).GetValue(dlg), ComboBox).Text = fullPath
-                                 DirectCast(GetType(FileDialog).GetField("openSaveButton", NonPublic).GetValue(dlg), Button).PerformClick()
-                             End Sub
-        answerers.Add(tmr)
-        tmr.Start()
     End Sub
 
     ' S5
