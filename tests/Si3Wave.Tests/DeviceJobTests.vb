@@ -348,6 +348,114 @@ Public Class DeviceJobTests
         Assert.Contains("GainStr00203", shown(0))
     End Sub
 
+    ' S23: the motor parameters (a superuser screen). The read button reads the 20 motor tables of
+    ' 128 words from 7000 in 80 blocks of 32 and shows the selected motor's; the device bar's timer
+    ' then enables the write button, which sends every table back as 80 RW frames with their
+    ' checksum, then FLSCT;2. DeviceJobTests puts the tables back.
+    <Fact>
+    Public Sub MotorParametersAreReadAndWrittenBack()
+        Dim mprm As Prm_Motor = grob_tbl.FrmMprm
+        Dim superUser As Boolean = grob_debug.FlgSuperUser
+        Dim readAlready As Boolean = grob_status.PrmMotor_Read_Already
+        Dim shownMotor As Integer = mprm.CmbMotor.SelectedIndex
+        Dim motor As Integer = (shownMotor + 2) Mod 20          ' another motor than the one shown
+        Dim table As Integer = &H7000 + 128 * motor
+        Dim nextTable As Integer = &H7000 + 128 * ((motor + 1) Mod 20)
+        drive.Memory(table + 5) = 1234          ' M005
+        drive.Memory(table + 127) = &HFFFF      ' M127
+        drive.Memory(nextTable + 5) = 77        ' M005 of the next motor, not shown
+        Dim value = Function(row As Integer) mprm.GridViewMotor.Rows(row).Cells(mprm.ValueMotorPrm.Index).Value
+        Try
+            grob_status.PrmMotor_Read_Already = False
+            ConnectWithoutRead()
+            If Not superUser Then grob_debug.SuperUser(True)
+            OpenFromTree(grob_tbl.FrmListTree.treeNodeDriver3.Nodes(FormListTree.Form_index3.PrmMotor).Text, mprm)
+            mprm.CmbMotor.SelectedIndex = motor
+            Dim answering As Timer = drive.AnswerWhileModal(60)
+            TestUi.CallPrivate(mprm.BtnReadMotor, "OnClick", EventArgs.Empty)
+            answering.Dispose()
+            If drive.Failure IsNot Nothing Then Throw drive.Failure
+            Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;7")).ToList()
+            Assert.Equal(80, reads.Count)
+            Assert.Equal("RR;7000;0020", reads(0))
+            Assert.Equal("RR;79E0;0020", reads(79))
+            Assert.Equal(1234, CInt(value(5)))
+            Assert.Equal(65535, CInt(value(127)))
+            Assert.Equal(0, CInt(value(6)))
+
+            ' The write button is enabled by the device bar's timer once the tables have been read.
+            Dim until As Date = Date.Now.AddSeconds(3)
+            While Not mprm.BtnWriteMotor.Enabled AndAlso Date.Now < until
+                Application.DoEvents()
+            End While
+            Assert.True(mprm.BtnWriteMotor.Enabled)
+            mprm.GridViewMotor.Rows(5).Cells(mprm.ValueMotorPrm.Index).Value = "4321"
+            answering = drive.AnswerWhileModal(60)
+            TestUi.CallPrivate(mprm.BtnWriteMotor, "OnClick", EventArgs.Empty)
+            answering.Dispose()
+            If drive.Failure IsNot Nothing Then Throw drive.Failure
+            Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;7")).ToList()
+            Assert.Equal(80, writes.Count)
+            Assert.StartsWith("RW;7000;0020;", writes(0))
+            Assert.StartsWith("RW;79E0;0020;", writes(79))
+            Assert.All(writes, Sub(f) Assert.Equal(RwSum(f), f.Split(";"c).Last()))
+            Assert.Equal("FLSCT;2", drive.Got(drive.Got.LastIndexOf(writes(79)) + 1))
+            Assert.Equal(4321US, drive.Word(table + 5))
+            Assert.Equal(&HFFFFUS, drive.Word(table + 127))
+            Assert.Equal(77US, drive.Word(nextTable + 5))
+            Assert.False(grob_tbl.FrmCommSts.Visible)
+        Finally
+            If Not superUser AndAlso grob_debug.FlgSuperUser Then grob_debug.SuperUser(False)
+            grob_status.PrmMotor_Read_Already = readAlready
+            ' The motor shown before, with its values as they were (the change of motor first keeps
+            ' the grid in the table it leaves; Dispose puts that one back).
+            Array.Copy(motorPrm, grob_status.ViewMotorPrm, motorPrm.Length)
+            mprm.CmbMotor.SelectedIndex = shownMotor
+        End Try
+    End Sub
+
+    ' S20: the alarm screen's button opens the diagnostic chart and reads the 31 history slots
+    ' (0100-1FFF, 248 blocks of 32 words); column n shows slot n: row 0 word 0 (the alarm code) as
+    ' four hex digits and "h", row 1 word 1, row 2 words 2-3 as one value, low word first. The
+    ' chart's read button reads them again.
+    <Fact>
+    Public Sub DiagnosticChartShowsTheHistorySlotsOfTheDrive()
+        ConnectWithoutRead()
+        drive.Memory(&H100) = &HA01                                   ' slot 1: alarm 0A01
+        drive.Memory(&H1F00) = &H5AA5                                 ' slot 31
+        drive.Memory(&H201) = 1500                                    ' slot 2, word 1
+        drive.Memory(&H302) = &H5678 : drive.Memory(&H303) = &H1234   ' slot 3, words 2-3
+        OpenFromTree(grob_str.GetStr("almstr", 0 + grob_str.Lang_Offset), grob_tbl.FrmAlarm)
+        Dim chart As DiagChart = grob_tbl.FrmDiagChart
+        opened.Add(chart)
+        Dim readWith = Sub(button As Button)
+                           Dim answering As Timer = drive.AnswerWhileModal(120)
+                           TestUi.CallPrivate(button, "OnClick", EventArgs.Empty)
+                           answering.Dispose()
+                           If drive.Failure IsNot Nothing Then Throw drive.Failure
+                       End Sub
+        Dim cell = Function(row As Integer, slot As Integer) chart.DataGridView1.Rows(row).Cells(chart.Unit.Index + slot).Value
+
+        Dim before As Integer = drive.Got.Count
+        readWith(grob_tbl.FrmAlarm.BtnDiagChart)
+        Assert.True(chart.Visible)
+        Dim reads = drive.Got.Skip(before).Where(Function(f) f.StartsWith("RR;") AndAlso f.EndsWith(";0020")).ToList()
+        Assert.Equal(248, reads.Count)
+        Assert.Equal("RR;0100;0020", reads(0))
+        Assert.Equal("RR;1FE0;0020", reads(247))
+        Assert.Equal("0A01h", CStr(cell(0, 1)))
+        Assert.Equal("0000h", CStr(cell(0, 2)))
+        Assert.Equal("5AA5h", CStr(cell(0, 31)))
+        Assert.Equal("1500", CStr(cell(1, 2)))
+        Assert.Equal(&H12345678L, CLng(cell(2, 3)))
+
+        drive.Memory(&H100) = &H100                                   ' slot 1 now holds alarm 0100
+        readWith(chart.BtnReadServo)
+        Assert.Equal("0100h", CStr(cell(0, 1)))
+        Assert.Equal("1500", CStr(cell(1, 2)))
+        Assert.False(grob_tbl.FrmCommSts.Visible)
+    End Sub
+
     ' S23: the driver inspection (a superuser screen). Its settings dialog picks the 05DT model (the
     ' drive's) and the five files; the inspection write sends the parameter file (user, then system and
     ' link-unit parameters, FLSCT;0), the point table file and the motor parameter file (FLSCT;2) as RW

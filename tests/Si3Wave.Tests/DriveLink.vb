@@ -31,6 +31,8 @@ Public Class DriveLink
         Dim sb As New Text.StringBuilder
         Do
             Dim b = DevIn.ReadByte()
+            ' The other end gone (the link disposed while a reader waits): no frame will come.
+            If b < 0 Then Throw New EndOfStreamException("the link is closed")
             If b = 4 Then Return sb.ToString()
             If b > 2 Then sb.Append(ChrW(b))
         Loop
@@ -45,9 +47,9 @@ Public Class DriveLink
     ' Raises DataReceived on the port as Windows does (Mono never raises it).
     Public Shared Sub RaiseReceived(port As IO.Ports.SerialPort, owner As Object, handler As String)
         Dim args = Activator.CreateInstance(GetType(IO.Ports.SerialDataReceivedEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Object() {IO.Ports.SerialData.Chars}, Nothing)
-        For i = 1 To 50
+        For i = 1 To 500
             If port.BytesToRead > 0 Then Exit For
-            Threading.Thread.Sleep(20)
+            Threading.Thread.Sleep(2)
         Next
         TestUi.CallPrivate(owner, handler, port, args)
     End Sub
