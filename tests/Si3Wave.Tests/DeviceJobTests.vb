@@ -53,10 +53,7 @@ Public Class DeviceJobTests
         ConnectWithoutRead()
         grob_status.ViewPrmUser(0, 2) = &H11234UI
         grob_status.ViewPrmUser(3, 10) = 1500
-        Dim answering As Timer = drive.AnswerWhileModal()
-        TestUi.CallPrivate(grob_tbl.FrmUprm.BtnWriteServo, "OnClick", EventArgs.Empty)
-        answering.Dispose()
-        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        drive.ClickAnswering(grob_tbl.FrmUprm.BtnWriteServo)
 
         Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;")).ToList()
         Assert.Equal(10, writes.Count)   ' 42, 56, 44, 32 and 80 words in blocks of 32
@@ -180,10 +177,7 @@ Public Class DeviceJobTests
         OpenFromTree(grob_str.GetStr("PntStr", 0 + grob_str.Lang_Offset), tbl)
         drive.Memory(&H5030) = &H3039 : drive.Memory(&H5031) = 0   ' point 3: move 12345
         drive.Memory(&H5032) = 600                                ' speed
-        Dim answering As Timer = drive.AnswerWhileModal()
-        TestUi.CallPrivate(tbl.BtnReadServo_Now, "OnClick", EventArgs.Empty)
-        answering.Dispose()
-        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        drive.ClickAnswering(tbl.BtnReadServo_Now)
         Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;5")).ToList()
         Assert.Equal(16, reads.Count)
         Assert.Equal("RR;5000;20", reads(0))
@@ -198,10 +192,7 @@ Public Class DeviceJobTests
         End While
         Assert.True(tbl.BtnWriteServo_Now.Enabled)
         tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value = "-2"
-        answering = drive.AnswerWhileModal()
-        TestUi.CallPrivate(tbl.BtnWriteServo_Now, "OnClick", EventArgs.Empty)
-        answering.Dispose()
-        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        drive.ClickAnswering(tbl.BtnWriteServo_Now)
         Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;5")).ToList()
         Assert.Equal(16, writes.Count)
         Assert.StartsWith("RW;5020;20;", writes(1))
@@ -219,10 +210,7 @@ Public Class DeviceJobTests
         Dim hoseiForm As Prm_Hosei = grob_tbl.FrmHosei
         drive.Memory(&H4300) = 25
         drive.Memory(&H4409) = &HFFFF   ' the last of the 266
-        Dim answering As Timer = drive.AnswerWhileModal()
-        TestUi.CallPrivate(hoseiForm.BtnReadHosei, "OnClick", EventArgs.Empty)
-        answering.Dispose()
-        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        drive.ClickAnswering(hoseiForm.BtnReadHosei)
         Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;43") OrElse f.StartsWith("RR;44")).ToList()
         Assert.Equal(9, reads.Count)
         Assert.Equal("RR;4400;A", reads.Last())
@@ -310,10 +298,7 @@ Public Class DeviceJobTests
                             Return Nothing
                         End Function
         grob_status.ViewPrmUser(1, 0) = 5
-        Dim answering As Timer = drive.AnswerWhileModal()
-        TestUi.CallPrivate(grob_tbl.FrmUprm.BtnReadServo, "OnClick", EventArgs.Empty)
-        answering.Dispose()
-        If drive.Failure IsNot Nothing Then Throw drive.Failure
+        drive.ClickAnswering(grob_tbl.FrmUprm.BtnReadServo)
 
         Assert.Contains("RR;4040;20", drive.Got)
         Assert.DoesNotContain(drive.Got, Function(f) f.StartsWith("RR;4060"))
@@ -371,10 +356,7 @@ Public Class DeviceJobTests
             If Not superUser Then grob_debug.SuperUser(True)
             OpenFromTree(grob_tbl.FrmListTree.treeNodeDriver3.Nodes(FormListTree.Form_index3.PrmMotor).Text, mprm)
             mprm.CmbMotor.SelectedIndex = motor
-            Dim answering As Timer = drive.AnswerWhileModal(60)
-            TestUi.CallPrivate(mprm.BtnReadMotor, "OnClick", EventArgs.Empty)
-            answering.Dispose()
-            If drive.Failure IsNot Nothing Then Throw drive.Failure
+            drive.ClickAnswering(mprm.BtnReadMotor, 60)
             Dim reads = drive.Got.Where(Function(f) f.StartsWith("RR;7")).ToList()
             Assert.Equal(80, reads.Count)
             Assert.Equal("RR;7000;0020", reads(0))
@@ -390,10 +372,7 @@ Public Class DeviceJobTests
             End While
             Assert.True(mprm.BtnWriteMotor.Enabled)
             mprm.GridViewMotor.Rows(5).Cells(mprm.ValueMotorPrm.Index).Value = "4321"
-            answering = drive.AnswerWhileModal(60)
-            TestUi.CallPrivate(mprm.BtnWriteMotor, "OnClick", EventArgs.Empty)
-            answering.Dispose()
-            If drive.Failure IsNot Nothing Then Throw drive.Failure
+            drive.ClickAnswering(mprm.BtnWriteMotor, 60)
             Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;7")).ToList()
             Assert.Equal(80, writes.Count)
             Assert.StartsWith("RW;7000;0020;", writes(0))
@@ -428,16 +407,10 @@ Public Class DeviceJobTests
         OpenFromTree(grob_str.GetStr("almstr", 0 + grob_str.Lang_Offset), grob_tbl.FrmAlarm)
         Dim chart As DiagChart = grob_tbl.FrmDiagChart
         opened.Add(chart)
-        Dim readWith = Sub(button As Button)
-                           Dim answering As Timer = drive.AnswerWhileModal(120)
-                           TestUi.CallPrivate(button, "OnClick", EventArgs.Empty)
-                           answering.Dispose()
-                           If drive.Failure IsNot Nothing Then Throw drive.Failure
-                       End Sub
         Dim cell = Function(row As Integer, slot As Integer) chart.DataGridView1.Rows(row).Cells(chart.Unit.Index + slot).Value
 
         Dim before As Integer = drive.Got.Count
-        readWith(grob_tbl.FrmAlarm.BtnDiagChart)
+        drive.ClickAnswering(grob_tbl.FrmAlarm.BtnDiagChart, 120)
         Assert.True(chart.Visible)
         Dim reads = drive.Got.Skip(before).Where(Function(f) f.StartsWith("RR;") AndAlso f.EndsWith(";0020")).ToList()
         Assert.Equal(248, reads.Count)
@@ -450,7 +423,7 @@ Public Class DeviceJobTests
         Assert.Equal(&H12345678L, CLng(cell(2, 3)))
 
         drive.Memory(&H100) = &H100                                   ' slot 1 now holds alarm 0100
-        readWith(chart.BtnReadServo)
+        drive.ClickAnswering(chart.BtnReadServo, 120)
         Assert.Equal("0100h", CStr(cell(0, 1)))
         Assert.Equal("1500", CStr(cell(1, 2)))
         Assert.False(grob_tbl.FrmCommSts.Visible)
