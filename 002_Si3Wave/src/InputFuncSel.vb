@@ -48,7 +48,7 @@ Public Class InputFuncSel
         Next i
     End Sub
 
-    Private Sub InputFuncSel_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub InputFuncSel_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
         Dim i As Short
 
         For i = 0 To IN_NUM - 1

@@ -301,9 +301,13 @@ Public Class MDItbl
 
         '//起動中の全てのフォームを閉じる
         Try
+            ' The device bar goes offline first (it frees the port), and after the screens away with
+            ' its timers; the start below builds a new one.
+            grob_tbl.FrmDevice.UpdateCommMode(False)
             For Each Frm As Form In Me.MdiChildren
                 Frm.Close()
             Next
+            grob_tbl.FrmDevice.Dispose()
 
             '//レジストリに保存している設定を消去
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("SOFTWARE\VB and VBA Program Settings\Synoro Electronics Si 3 Wave")
@@ -313,8 +317,12 @@ Public Class MDItbl
         Finally
             ' Runs even when the delete throws (for example, when the key is absent), so the forms
             ' are rebuilt and settings reloaded every time. This repeats the full start-up,
-            ' including a new splash screen.
+            ' including a new splash screen: the frame is shown again, which loads the new screens
+            ' (Mono loads none under a hidden frame), and Shown, raised once per form, is called
+            ' to close the splash for MainPanel.
             Call MDItbl_Load(Me, e)
+            Me.Show()
+            Call MDItbl_Shown(Me, e)
 
         End Try
 

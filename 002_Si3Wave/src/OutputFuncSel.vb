@@ -61,7 +61,7 @@ Public Class OutputFuncSel
 
     End Sub
 
-    Private Sub OutputFuncSel_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub OutputFuncSel_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
         Dim i As Short
         Dim str As String
         Dim ioutn As Short

@@ -7,6 +7,8 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Public Class SplashScreen
 
+    Private fNakedBrush As PrivateFontCollection
+
     Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         'フォントの設定
@@ -20,7 +22,9 @@ Public Class SplashScreen
     Private Sub SetSiLogoFont()
 
         'フォント用コレクションの用意
-        Dim fNakedBrush As PrivateFontCollection = New PrivateFontCollection()
+        ' Kept until the splash closes: the logo fonts are drawn from this collection, and disposing
+        ' it while they are in use crashes libgdiplus (Mono) in native code.
+        fNakedBrush = New PrivateFontCollection()
 
         '埋め込みフォントのデータをバイト配列に取り出します。
         Dim fontedata_orgj As Byte() = My.Resources.LCALLIG  'orgフォント
@@ -54,8 +58,20 @@ Public Class SplashScreen
         Me.LblAppName2.UseCompatibleTextRendering = True
         Me.LblAppName2.Font = ssBrush
 
-        'リソースの開放
+    End Sub
+
+    Private Sub SplashScreen_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+
+        'リソースの開放: the labels go back to the form's font, then the logo fonts, then their collection.
+        If fNakedBrush Is Nothing Then Exit Sub
+        Dim logoFonts() As Font = {LblAppName1.Font, LblAppName2.Font}
+        LblAppName1.Font = Me.Font
+        LblAppName2.Font = Me.Font
+        For Each logoFont As Font In logoFonts
+            logoFont.Dispose()
+        Next
         fNakedBrush.Dispose()
+        fNakedBrush = Nothing
 
     End Sub
 

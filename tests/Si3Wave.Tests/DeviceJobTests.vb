@@ -154,6 +154,23 @@ Public Class DeviceJobTests
         Assert.Equal(grob_serial.MD_OFFLINE, grob_serial.CommMode)
     End Sub
 
+    ' Issue 12: the debug menu's reload (superuser) while connected ends as the start does: the
+    ' drive's port freed, the new screens loaded (the system parameter rows that reads and files
+    ' fill), the splash closed, the main panel showing.
+    <Fact>
+    Public Sub ReloadFromTheDebugMenuEndsAtTheMainPanel()
+        ConnectWithoutRead()
+        Dim device As DeviceInfo = grob_tbl.FrmDevice
+        grob_debug.SuperUser(True)
+        grob_tbl.FrmParent.レジストリの初期化とリセットToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Assert.False(device.SerialPort1.IsOpen)
+        Assert.Equal(&HE0, grob_tbl.FrmSprm.GridViewSystem.Rows.Count)
+        Assert.False(grob_tbl.FrmSplash.Visible)
+        Assert.True(grob_tbl.FrmMainPanel.Visible)
+        Assert.False(grob_tbl.FrmParent.Visible)
+    End Sub
+
     ' A refused command: ERR code 4 shows its message box.
     <Fact>
     Public Sub RefusedCommandShowsTheErrorMessage()

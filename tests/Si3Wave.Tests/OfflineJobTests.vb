@@ -180,6 +180,30 @@ Public Class OfflineJobTests
         Assert.Equal("0", grob_tbl.FrmCommand.txtJogPrm_V.Text)
     End Sub
 
+    ' Issue 11: the row buttons of the input (N0008-N0012) and output (N0013-N0016) functions open
+    ' their dialogs showing the functions the parameters hold; OK with no change keeps them.
+    <Fact>
+    Public Sub FunctionDialogsShowTheParametersAndOkKeepsThem()
+        Dim codes() As String = {"03", "05", "00", "06", "01", "07", "04", "00", "02"}
+        For i As Integer = 0 To 8
+            PrmInit.TxtBoxPrm(0, 8 + i).Text = codes(i)
+            grob_status.ViewPrmUser(0, 8 + i) = Convert.ToUInt32(codes(i), 16)
+        Next
+        Dim shown As New List(Of String)
+        Answer("InputFuncSel", Sub(f)
+                                   shown.AddRange(DirectCast(f, InputFuncSel).cmbInputFunc.Select(Function(c) Left(c.Text, 2)))
+                                   DirectCast(f, InputFuncSel).cmdOk.PerformClick()
+                               End Sub)
+        Click(PrmInit.BtnPrm(0, 8))
+        Answer("OutputFuncSel", Sub(f)
+                                    shown.AddRange(DirectCast(f, OutputFuncSel).cmbOutputFunc.Select(Function(c) Left(c.Text, 2)))
+                                    DirectCast(f, OutputFuncSel).cmdOk.PerformClick()
+                                End Sub)
+        Click(PrmInit.BtnPrm(0, 13))
+        Assert.Equal(codes, shown)
+        Assert.Equal(codes.Select(Function(c) Convert.ToUInt32(c, 16)), Enumerable.Range(8, 9).Select(Function(n) grob_status.ViewPrmUser(0, n)))
+    End Sub
+
     ' S17
     <Fact>
     Public Sub PointTableSavedAndOpenedGivesSameValues()
