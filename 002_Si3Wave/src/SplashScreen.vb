@@ -62,16 +62,8 @@ Public Class SplashScreen
 
     Private Sub SplashScreen_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
 
-        'リソースの開放: the labels go back to the form's font, then the logo fonts, then their collection.
-        If fNakedBrush Is Nothing Then Exit Sub
-        Dim logoFonts() As Font = {LblAppName1.Font, LblAppName2.Font}
-        LblAppName1.Font = Me.Font
-        LblAppName2.Font = Me.Font
-        For Each logoFont As Font In logoFonts
-            logoFont.Dispose()
-        Next
-        fNakedBrush.Dispose()
-        fNakedBrush = Nothing
+        'リソースの開放
+        VersionForm.ReleaseLogoFonts(fNakedBrush, LblAppName1, LblAppName2)
 
     End Sub
 

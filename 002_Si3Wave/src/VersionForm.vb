@@ -68,17 +68,24 @@ Public Class VersionForm
 
     Private Sub Version_FormClosing(ByVal Sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        'リソースの開放: the labels go back to the form's font, then the logo fonts, then their collection.
-        If fNakedBrush Is Nothing Then Exit Sub
-        Dim logoFonts() As Font = {LblAppName1.Font, LblAppName2.Font}
-        LblAppName1.Font = Me.Font
-        LblAppName2.Font = Me.Font
-        For Each logoFont As Font In logoFonts
+        'リソースの開放
+        ReleaseLogoFonts(fNakedBrush, LblAppName1, LblAppName2)
+
+    End Sub
+
+    ''' <summary>
+    ''' Gives the logo labels their form's font back, then disposes the logo fonts and their
+    ''' collection (also for SplashScreen).
+    ''' </summary>
+    Friend Shared Sub ReleaseLogoFonts(ByRef fonts As PrivateFontCollection, ByVal ParamArray logos() As Label)
+        If fonts Is Nothing Then Exit Sub
+        For Each logo As Label In logos
+            Dim logoFont As Font = logo.Font
+            logo.Font = logo.FindForm().Font
             logoFont.Dispose()
         Next
-        fNakedBrush.Dispose()
-        fNakedBrush = Nothing
-
+        fonts.Dispose()
+        fonts = Nothing
     End Sub
 
 End Class
