@@ -461,6 +461,7 @@ Public Class DeviceJobTests
         Dim drvType As Integer = inspect.DrvType
         Dim initialDirectory As String = Si3Wave.My.MySettings.Default.InitialDirectory
         Dim superUser As Boolean = grob_debug.FlgSuperUser
+        Si3Wave.My.MySettings.Default.InitialDirectory = tmp   ' where the file dialogs open
         Try
             ' The files as the screens save them: their arrays through FilePut.
             Dim save = Sub(name As String, data As Array)
