@@ -203,11 +203,7 @@ Public Class DeviceJobTests
         Assert.Equal("600", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Spd.Index).Value))
 
         ' The page's write button is enabled by the device bar's timer once the page has been read.
-        Dim until As Date = Date.Now.AddSeconds(3)
-        While Not tbl.BtnWriteServo_Now.Enabled AndAlso Date.Now < until
-            Application.DoEvents()
-        End While
-        Assert.True(tbl.BtnWriteServo_Now.Enabled)
+        WaitEnabledByTimer(tbl.BtnWriteServo_Now)
         tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value = "-2"
         drive.ClickAnswering(tbl.BtnWriteServo_Now)
         Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;5")).ToList()
@@ -383,11 +379,7 @@ Public Class DeviceJobTests
             Assert.Equal(0, CInt(value(6)))
 
             ' The write button is enabled by the device bar's timer once the tables have been read.
-            Dim until As Date = Date.Now.AddSeconds(3)
-            While Not mprm.BtnWriteMotor.Enabled AndAlso Date.Now < until
-                Application.DoEvents()
-            End While
-            Assert.True(mprm.BtnWriteMotor.Enabled)
+            WaitEnabledByTimer(mprm.BtnWriteMotor)
             mprm.GridViewMotor.Rows(5).Cells(mprm.ValueMotorPrm.Index).Value = "4321"
             drive.ClickAnswering(mprm.BtnWriteMotor, 60)
             Dim writes = drive.Got.Where(Function(f) f.StartsWith("RW;7")).ToList()

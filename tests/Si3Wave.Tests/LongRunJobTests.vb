@@ -22,6 +22,23 @@ Public Class LongRunJobTests
         Return String.Join(";", values.Select(Function(v) Hex(CShort(v))))
     End Function
 
+    ' The drive's side of an impulse measurement, for both tuning runs: SVON and SVOFF in the MP
+    ' status word, a capture started (RW;3021;7;1) done at once and stopped (RW;3021;7;0), and the
+    ' impulse response as the WMT;3 blocks. Nothing of its own for any other frame.
+    Private Function ImpulseReply(f As String, impulse() As Integer) As String
+        Dim p() As String = f.Split(";"c)
+        Select Case p(0)
+            Case "SVON" : drive.MP(2) = 5
+            Case "SVOFF" : drive.MP(2) = 4
+            Case "RW"
+                If f.StartsWith("RW;3021;7;1;") Then drive.Memory(&HB2) = 3
+                If f.StartsWith("RW;3021;7;0;") Then drive.Memory(&HB2) = 0
+            Case "WMT"
+                If p(1) = "3" Then Return "WMT;" & Words(impulse.Skip(32 * Convert.ToInt32(p(2), 16)).Take(32))
+        End Select
+        Return Nothing
+    End Function
+
     ' S12: the high-gain run: backups, preset gains, the impulse measurement (its FFT peak becomes
     ' notch 1), then step pairs. The first pair overshoots (kv +50, kobs +25, JL the mean estimate),
     ' the second is clean: the tuned gains stay, the backups are written back, FLSCT;0 and the end
@@ -43,27 +60,14 @@ Public Class LongRunJobTests
         ' The impulse response: a 25-cycle cosine over the 256 samples (about 490 Hz at 200 µs).
         Dim impulse() As Integer = Enumerable.Range(0, 256).Select(Function(n) CInt(1000 * Math.Cos(2 * Math.PI * 25 * n / 256))).ToArray()
         drive.Special = Function(f)
-                            Dim p() As String = f.Split(";"c)
-                            Select Case p(0)
-                                Case "SVON" : drive.MP(2) = 5
-                                Case "SVOFF" : drive.MP(2) = 4
-                                Case "RW"
-                                    If f.StartsWith("RW;3021;7;1;") Then drive.Memory(&HB2) = 3
-                                    If f.StartsWith("RW;3021;7;0;") Then drive.Memory(&HB2) = 0
-                                Case "RR"
-                                    If f = "RR;0040;1" Then steps += 1
-                                Case "WMT"
-                                    Dim blk As Integer = Convert.ToInt32(p(2), 16)
-                                    Select Case p(1)
-                                        Case "3" : Return "WMT;" & Words(impulse.Skip(32 * blk).Take(32))
-                                        Case "2" : Return "WMT;" & Words(Enumerable.Repeat(100, 32))
-                                        Case "5"
-                                            ' The first pair overshoots past INP (-150 forward, +150 back).
-                                            Dim pdev As Integer = If(steps >= 2, 0, If(TuningComm.StepDir = 0, -150, 150))
-                                            Return "WMT;" & Words(Enumerable.Repeat(pdev, 32))
-                                    End Select
-                            End Select
-                            Return Nothing
+                            If f = "RR;0040;1" Then steps += 1
+                            If f.StartsWith("WMT;2;") Then Return "WMT;" & Words(Enumerable.Repeat(100, 32))
+                            If f.StartsWith("WMT;5;") Then
+                                ' The first pair overshoots past INP (-150 forward, +150 back).
+                                Dim pdev As Integer = If(steps >= 2, 0, If(TuningComm.StepDir = 0, -150, 150))
+                                Return "WMT;" & Words(Enumerable.Repeat(pdev, 32))
+                            End If
+                            Return ImpulseReply(f, impulse)
                         End Function
         OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
         drive.RunUntil(Function() gain.BtnStart.Enabled, 4)
@@ -128,18 +132,7 @@ Public Class LongRunJobTests
         drive.Memory(&H405C) = 700                          ' notch 1 before
         drive.MP(2) = 4                                     ' emergency stop released
         Dim impulse() As Integer = Enumerable.Range(0, 256).Select(Function(n) CInt(1000 * Math.Cos(2 * Math.PI * 25 * n / 256) + 600 * Math.Cos(2 * Math.PI * 60 * n / 256))).ToArray()
-        drive.Special = Function(f)
-                            Dim p() As String = f.Split(";"c)
-                            Select Case p(0)
-                                Case "SVON" : drive.MP(2) = 5
-                                Case "SVOFF" : drive.MP(2) = 4
-                                Case "RW"
-                                    If f.StartsWith("RW;3021;7;1;") Then drive.Memory(&HB2) = 3
-                                Case "WMT"
-                                    Return "WMT;" & Words(impulse.Skip(32 * Convert.ToInt32(p(2), 16)).Take(32))
-                            End Select
-                            Return Nothing
-                        End Function
+        drive.Special = Function(f) ImpulseReply(f, impulse)
         OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
         TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
         Dim res As ResonanceSearch = grob_tbl.FrmResonance
