@@ -287,6 +287,9 @@ Public Class MainForm
     Private Sub Recv_ERR()
         ' Resetting the counter aborts any read/write sequence; the next command is LMP.
         Parameter.PrmRWnum = 0
+        If (sc.SendStr <> "" AndAlso sc.SendStr.StartsWith("FUKEYWR")) Then
+            FUKEYshutdown = False
+        End If
         MessageBox.Show("Command error is received." & vbCrLf & "[" & sc.RecvStr & "]", "error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
@@ -355,6 +358,7 @@ Public Class MainForm
             FUKEYshutdown = False
 
             Dim comPortName As String = SerialPort.PortName
+            SerialPort.Close()
             ' Start the child process.
             Process.Start(IO.Path.Combine(Application.StartupPath, "FlashSelfRewritingGUI.exe"), comPortName)
 
@@ -368,6 +372,9 @@ Public Class MainForm
     End Sub
 
     Public Sub SetManualSendData(ByVal src As String)
+        If (ManualSendData <> "" AndAlso ManualSendData.StartsWith("FUKEYWR")) Then
+            FUKEYshutdown = False
+        End If
         ManualSendData = src
 
         ' The length check keeps Substring from throwing on short input.
