@@ -81,9 +81,9 @@ Public Class Alarm
                 If RecvDt(ptrAlm) > 0 Then
                     NumAlmCode = FormatHex(RecvDt(ptrAlm), &H4)
                     'カレントセルの行が行数を超えていたら行の追加
-                    If ptrAlm > .Rows.Count - 1 Then
+                    Do While ptrAlm > .Rows.Count - 1
                         .Rows.Add()
-                    End If
+                    Loop
                     .Rows(ptrAlm).HeaderCell.Value = CStr(ptrAlm)
                     .Rows(ptrAlm).Cells(NumALM.Index).Value = NumAlmCode
                     ' The description key is "ALM", then the language number, then the hex code.
@@ -97,10 +97,16 @@ Public Class Alarm
                     .Rows(ptrAlm).Tag = NumAlmCode
                     '発生してない場合
                 Else
-                    'カレントセルの行が行数を超えていなかったら行の削除
+                    'カレントセルの行が行数を超えていなかったら行の表示をクリア
                     If ptrAlm > .Rows.Count - 1 Then
                     Else
-                        .Rows.RemoveAt(ptrAlm)
+                        .Rows(ptrAlm).HeaderCell.Value = Nothing
+                        .Rows(ptrAlm).Cells(NumALM.Index).Value = Nothing
+                        .Rows(ptrAlm).Cells(NowALM.Index).Value = Nothing
+                        .Rows(ptrAlm).DefaultCellStyle.BackColor = Color.Empty
+                        .Rows(ptrAlm).DefaultCellStyle.SelectionBackColor = Color.Empty
+                        .Rows(ptrAlm).DefaultCellStyle.SelectionForeColor = Color.Empty
+                        .Rows(ptrAlm).Tag = Nothing
                     End If
                 End If
             Next
@@ -127,8 +133,8 @@ Public Class Alarm
     Private Sub Alarm_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A user close only hides the form, so the instance, FlgInit and the grids survive. The
         ' form is not hidden when the MDI parent is closing.
-        e.Cancel = True
         If e.CloseReason <> CloseReason.MdiFormClosing Then
+            e.Cancel = True
             Me.Hide()
         End If
     End Sub
