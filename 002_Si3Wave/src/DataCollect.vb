@@ -286,7 +286,8 @@ Public Class DataCollect
                 writer.WriteLine(DataFile_SPRM())
             End Using
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Si-Wave3")
+            Throw
         End Try
     End Sub
 
