@@ -302,6 +302,7 @@ Public Class DiagChart
         Catch exp As Exception
             MessageBox.Show(exp.ToString, exp.Message)
             LoadFile = DialogResult.Cancel
+            Exit Function
         Finally
             FileClose(2)
         End Try
