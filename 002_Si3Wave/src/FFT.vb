@@ -54,7 +54,7 @@ Public Class FFT
         th_len_max = dataCount
         num = 0
 
-        Dim encode As Double = 6.28318 / dataCount
+        Dim encode As Double = 2.0 * Math.PI / dataCount
 
         For numloop As Integer = 0 To dt.bitlen - 1
             ' The butterfly span halves each stage, so bitlen 3 gives spans 4, 2, 1.
