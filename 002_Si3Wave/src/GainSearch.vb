@@ -149,6 +149,7 @@ Public Class GainSearch
 		'--- 動作確認 ---
 		Dim MsgFrm As New TuningStart												'   確認ダイアログ作成
 		MsgFrm.ShowDialog()															'   確認ダイアログ表示
+		MsgFrm.Dispose()
 		' The dialog sets TuningMode. NONE means the user did not choose to run.
 		If TuningMode <> TUNE_MODE.NONE Then										'   実行選択時
 			Return (True)															'   動作許可
@@ -397,7 +398,9 @@ Public Class GainSearch
 		Dim canvas As New Bitmap(WaveDisp.Width, WaveDisp.Height)
 		Dim g As Graphics = Graphics.FromImage(canvas)
 
+		Dim oldImage As Image = WaveDisp.Image
 		WaveDisp.Image = Nothing
+		If oldImage IsNot Nothing Then oldImage.Dispose()
 
 		Call MainDrawAxis(canvas, g)														'   グラフ軸描画
 		Call MainDrawWave(canvas, g, 0)														'   信号描画 L
