@@ -866,7 +866,9 @@ Public Class HMon
         Dim g As Graphics
         Dim Cv As New Bitmap(WorkPictCH.Width, WorkPictCH.Height)
         g = Graphics.FromImage(Cv)
+        Dim OldImage As System.Drawing.Image = WorkPictCH.Image
         WorkPictCH.Image = Nothing
+        If OldImage IsNot Nothing Then OldImage.Dispose()
         Call DrawAxis(Cv, g, IndexCH)
         Call DrawWave(Cv, g, IndexCH)
         Call SetTrgLvView()
@@ -883,7 +885,9 @@ Public Class HMon
         Dim g As Graphics
         Dim Cv As New Bitmap(WaveDispSts.Size.Width, WaveDispSts.Size.Height)
         g = Graphics.FromImage(Cv)
+        Dim OldImage As System.Drawing.Image = WaveDispSts.Image
         WaveDispSts.Image = Nothing
+        If OldImage IsNot Nothing Then OldImage.Dispose()
         Call DrawAxisSts(Cv, g)
         Call DrawSts(Cv, g)
         If CursorVisible = True Then Call DrawCursor(Cv, g, 2)
@@ -1345,8 +1349,11 @@ Public Class HMon
                 ' holds only the raw values, and the load side must keep reading into a fixed
                 ' array of the same length.
                 FileOpen(2, SaveFileDialog1.FileName, OpenMode.Binary, OpenAccess.Write)
-                FilePut(2, ArrayWork)
-                FileClose(2)
+                Try
+                    FilePut(2, ArrayWork)
+                Finally
+                    FileClose(2)
+                End Try
 
             Else
                 Dim Ctr As Short
@@ -1375,26 +1382,29 @@ Public Class HMon
                         HScale = 0.2
                 End Select
                 FileOpen(2, SaveFileDialog1.FileName, OpenMode.Output)
-                Dim BufLine As String
-                '見出し行を書き込む
-                BufLine = ""
-                ' The header row holds eight localised titles, each followed by a comma.
-                For Repo = 20 To 27
-                    BufLine += GetStr("HMonStr", Repo + Lang_Offset) + ","
-                Next
-                PrintLine(2, BufLine)
-                For Ctr = 0 To SAMP_SIZE - 1
-                    ' Each row holds the time from sample 0 in ms, the six sources, then the
-                    ' status word.
-                    PrintLine(2, CStr(Ctr * HScale) + "," + CStr(WaveDt(NewData, Ctr, 0)) + "," _
-                                                + CStr(WaveDt(NewData, Ctr, 1)) + "," _
-                                                + CStr(WaveDt(NewData, Ctr, 2)) + "," _
-                                                + CStr(WaveDt(NewData, Ctr, 3)) + "," _
-                                                + CStr(WaveDt(NewData, Ctr, 4)) + "," _
-                                                + CStr(WaveDt(NewData, Ctr, 5)) + "," _
-                                                + CStr(CondDt(NewData, Ctr)))
-                Next
-                FileClose(2)
+                Try
+                    Dim BufLine As String
+                    '見出し行を書き込む
+                    BufLine = ""
+                    ' The header row holds eight localised titles, each followed by a comma.
+                    For Repo = 20 To 27
+                        BufLine += GetStr("HMonStr", Repo + Lang_Offset) + ","
+                    Next
+                    PrintLine(2, BufLine)
+                    For Ctr = 0 To SAMP_SIZE - 1
+                        ' Each row holds the time from sample 0 in ms, the six sources, then the
+                        ' status word.
+                        PrintLine(2, CStr(Ctr * HScale) + "," + CStr(WaveDt(NewData, Ctr, 0)) + "," _
+                                                    + CStr(WaveDt(NewData, Ctr, 1)) + "," _
+                                                    + CStr(WaveDt(NewData, Ctr, 2)) + "," _
+                                                    + CStr(WaveDt(NewData, Ctr, 3)) + "," _
+                                                    + CStr(WaveDt(NewData, Ctr, 4)) + "," _
+                                                    + CStr(WaveDt(NewData, Ctr, 5)) + "," _
+                                                    + CStr(CondDt(NewData, Ctr)))
+                    Next
+                Finally
+                    FileClose(2)
+                End Try
             End If
             ' Both dialogs keep only the file name. The folder comes back from
             ' My.Settings.InitialDirectory.
@@ -1418,9 +1428,12 @@ Public Class HMon
             ' variable and is cast back afterwards. File positions start at 1.
             Dim ArrWork As Array = ArrayWork
             FileOpen(2, OpenFileDialog1.FileName, OpenMode.Binary, OpenAccess.Read)
-            FileGet(2, ArrWork, 1)
+            Try
+                FileGet(2, ArrWork, 1)
+            Finally
+                FileClose(2)
+            End Try
             ArrayWork = DirectCast(ArrWork, Short())
-            FileClose(2)
 
             Dim Ctr As Integer
             Dim Base As Integer
@@ -1439,8 +1452,8 @@ Public Class HMon
             Next
 
             Base = SAMP_SIZE * 7
-            CmbTrig.SelectedIndex = ArrayWork(Base) 'TriggerSource
-            TrgSlope = CUShort(ArrayWork(Base + 1)) 'TriggerEdge
+            If ArrayWork(Base) >= -1 And ArrayWork(Base) < CmbTrig.Items.Count Then CmbTrig.SelectedIndex = ArrayWork(Base) 'TriggerSource
+            If ArrayWork(Base + 1) >= 0 Then TrgSlope = CUShort(ArrayWork(Base + 1)) Else TrgSlope = 0 'TriggerEdge
             Call TrgSlope_change()
             TrgPosition = ArrayWork(Base + 2)
             ' The trigger marker and the cursor mapping use WaveTrgPos(1), so it follows the
@@ -1449,20 +1462,22 @@ Public Class HMon
 
             Zero(CH1) = ArrayWork(Base + 6)
             Zero(CH2) = ArrayWork(Base + 7)
-            CmbStatus.SelectedIndex = ArrayWork(Base + 8)  'StateMonto
+            If ArrayWork(Base + 8) >= -1 And ArrayWork(Base + 8) < CmbStatus.Items.Count Then CmbStatus.SelectedIndex = ArrayWork(Base + 8)  'StateMonto
             Call SetZero(CH1)
             Call SetZero(CH2)
             DataSrc(CH1) = ArrayWork(Base + 9)
             DataSrc(CH2) = ArrayWork(Base + 10)
 
             'A/D分解能
-            Tumamibf = CUShort(ArrayWork(Base + 3))
+            If ArrayWork(Base + 3) >= 0 And ArrayWork(Base + 3) < CmbScaleH.Items.Count Then Tumamibf = CUShort(ArrayWork(Base + 3))
             VertReso(CH1) = ArrayWork(Base + 4)
             VertReso(CH2) = ArrayWork(Base + 5)
 
 
             Call LoadWaveSrc()
+            Dim OldReso As Short = HorizReso(OldData)
             Call LoadWaveScale()
+            HorizReso(OldData) = OldReso
             Call SetTrgView()
             Call RefreshWaveMonitor()
             OpenFileDialog1.FileName = OpenFileDialog1.SafeFileName
