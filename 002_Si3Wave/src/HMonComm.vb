@@ -226,7 +226,7 @@ Module HMonComm
         Buff = Buff & ";" & Hex(data)
 
         'トリガソース
-        data = FrmHMon.CmbTrig.SelectedIndex
+        data = If(FrmHMon.CmbTrig.SelectedIndex < 0, UShort.MaxValue, CUShort(FrmHMon.CmbTrig.SelectedIndex))
         ' Maps the combo index to the device's trigger source code. Any index not listed,
         ' including -1 when nothing is selected, sends 0.
         Select Case data
