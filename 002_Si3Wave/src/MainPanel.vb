@@ -300,10 +300,16 @@ Public Class MainPanel
             ' CommCOMNum must name the port before it is opened, since DataReceived reports every
             ' reply under this name.
             UpdateCommCOMNum(.PortName)
-            .Open()
-            ' Discards stale bytes so a late reply to the previous probe is not taken for this
-            ' one.
-            .DiscardInBuffer()
+            Try
+                .Open()
+                ' Discards stale bytes so a late reply to the previous probe is not taken for this
+                ' one.
+                .DiscardInBuffer()
+            Catch ex As Exception
+                StatusLbl.Text = CommCOMNum & ": " & ex.Message
+                SerialTimer1.Enabled = True
+                Exit Sub
+            End Try
         End With
         SendTxt = Grob_Tbl.FormatHex(AxisNum, 2)
         SendStart(SendTxt & Grob_Serial.CMD_SEPARATOR & Grob_Serial.CMD_INFDR)
@@ -573,15 +579,16 @@ Public Class MainPanel
     '*********************************************************************************
     Private Sub CmdOffLine_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles BtnOffLine.Click
         With Grob_Tbl.FrmDevice.SerialPort1
-            ' While a receive is in progress, the click is repeated by calling itself until
-            ' ReceiveNow is cleared.
-            If Not Grob_Serial.ReceiveNow Then
-                .Close()
-            Else
-                Me.BtnOffLine.PerformClick()
-                Exit Sub
-            End If
+            ' While a receive is in progress, the click waits until ReceiveNow is cleared.
+            Do While Grob_Serial.ReceiveNow
+                Threading.Thread.Sleep(10)
+            Loop
+            .Close()
         End With
+        ' The search is stopped and the scan port released before going offline.
+        SerialTimer1.Enabled = False
+        FlgSerch = NO_SERCH
+        If MainSerialPort.IsOpen Then MainSerialPort.Close()
         Grob_Tbl.FrmUprm.LoadPrmFile(My.Application.Info.DirectoryPath & "\Si-02DT_default.s3pm", 2)
         FlgOpenWave = True
         Grob_Tbl.FrmDevice.UpdateCommMode(False)
@@ -643,7 +650,7 @@ Public Class MainPanel
         Catch ex As Exception
         Finally
             Grob_Serial.ReceiveNow = False
-            Me.BeginInvoke(New UpdateTimerDelegate(AddressOf SerialTimer1.Start))
+            If FlgSerch <> NO_SERCH Then Me.BeginInvoke(New UpdateTimerDelegate(AddressOf SerialTimer1.Start))
         End Try
     End Sub
 
@@ -672,7 +679,8 @@ Public Class MainPanel
                 strWork = "入力バッファオーバーフロー"
         End Select
 
-        StatusLbl.Text = CommCOMNum & ": " & strWork
+        Dim strStatus As String = CommCOMNum & ": " & strWork
+        Me.BeginInvoke(New MethodInvoker(Sub() StatusLbl.Text = strStatus))
         SerialErr = e.EventType  ' エラー状態を保存
 
     End Sub
@@ -717,8 +725,9 @@ Public Class MainPanel
     End Sub
 
     Private Sub BtnSerialPort_Click(sender As System.Object, e As System.EventArgs) Handles BtnSerialPort.Click
-        Dim frm As New CommSetting
-        frm.ShowDialog()
+        Using frm As New CommSetting
+            frm.ShowDialog()
+        End Using
         ' Rereads the setting after the dialog so the rescan uses the chosen port.
         PortSelect = My.Settings.MainPanel_PortSelect
         RefreshValidPorts()
