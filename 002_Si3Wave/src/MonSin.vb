@@ -169,6 +169,7 @@ Public Class MonSin
 
             Catch ex As Exception
                 FileClose(2)
+                MessageBox.Show(ex.ToString(), ex.Message)
                 Return DialogResult.Cancel
             End Try
         End With
