@@ -16,6 +16,8 @@ Public Class InputFuncSel
 
     Friend cmbInputFunc() As System.Windows.Forms.ComboBox
 
+    Private prmShown As Boolean
+
     Private Sub InputFuncSel_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim i As Short
         Dim j As Short
@@ -51,6 +53,9 @@ Public Class InputFuncSel
     Private Sub InputFuncSel_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated, MyBase.Shown
         Dim i As Short
 
+        If prmShown Then Exit Sub
+        prmShown = True
+
         For i = 0 To IN_NUM - 1
             cmbInputFunc(i).Text = InputFunc(CShort("&H" & PrmInit.TxtBoxPrm(0, IN_PNO + i).Text))
         Next
@@ -66,8 +71,10 @@ Public Class InputFuncSel
 
         For i = 0 To IN_NUM - 1
             str = Microsoft.VisualBasic.Left(cmbInputFunc(i).Text, 2)
-            PrmInit.TxtBoxPrm(0, IN_PNO + i).Text = str
-            ViewPrmUser(0, IN_PNO + i) = CUInt("&H" & str)
+            If str <> "" Then
+                PrmInit.TxtBoxPrm(0, IN_PNO + i).Text = str
+                ViewPrmUser(0, IN_PNO + i) = CUInt("&H" & str)
+            End If
         Next
         Me.Close()
     End Sub

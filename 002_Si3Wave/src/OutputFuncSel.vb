@@ -12,6 +12,8 @@ Public Class OutputFuncSel
    
     Friend cmbOutputFunc() As System.Windows.Forms.ComboBox
 
+    Private prmShown As Boolean
+
     Private Sub OutputFuncSel_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
         Dim i As Short
@@ -66,6 +68,9 @@ Public Class OutputFuncSel
         Dim str As String
         Dim ioutn As Short
 
+        If prmShown Then Exit Sub
+        prmShown = True
+
         For i = 0 To OUT_NUM - 1
             str = PrmInit.TxtBoxPrm(0, OUT_PNO + i).Text
             ' The parameter text must be a hex code from 0 to &H50 (OUTFNC_NUM), or the lookup
@@ -108,8 +113,10 @@ Public Class OutputFuncSel
             ' A code cannot be read back unless an item is selected, so that Text starts with its
             ' two hex digits.
             str = Microsoft.VisualBasic.Left(cmbOutputFunc(i).Text, 2)
-            PrmInit.TxtBoxPrm(0, OUT_PNO + i).Text = str
-            ViewPrmUser(0, OUT_PNO + i) = CUInt("&H" & str)
+            If str <> "" Then
+                PrmInit.TxtBoxPrm(0, OUT_PNO + i).Text = str
+                ViewPrmUser(0, OUT_PNO + i) = CUInt("&H" & str)
+            End If
         Next
         Me.Close()
     End Sub
