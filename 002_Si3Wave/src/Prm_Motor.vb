@@ -245,6 +245,7 @@ Public Class Prm_Motor
             FileData = SrcArray
         Catch ex As System.Exception
             MessageBox.Show(ex.ToString(), ex.Message)
+            Return False
         Finally
             FileClose(FileNumber)
         End Try
@@ -322,6 +323,7 @@ Public Class Prm_Motor
                 Me.OpenFileDialog1.FileName = System.IO.Path.GetFileName(Me.SaveFileDialog1.FileName)
             Catch ex As System.Exception
                 FileClose(2)
+                MessageBox.Show(ex.ToString(), ex.Message)
             End Try
         End If
     End Sub
