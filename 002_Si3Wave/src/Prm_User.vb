@@ -672,7 +672,7 @@ Public Class Prm_User
                     ' Example: at height 500 the detail panel top is 340 and the category panel
                     ' height is 330. Width-160 leaves room for the button column.
                     .Left = 5 : .Top = (Me.Height) - 160
-                    .Width = (Me.Width) - 160 : .Height = (Me.Height) - 150
+                    .Width = (Me.Width) - 160 : .Height = (Me.ClientSize.Height) - .Top - 5
                 End With
                 With PnlCategory
                     .Left = 5 : .Top = 5
@@ -741,7 +741,7 @@ Public Class Prm_User
                             ' ii reaches the table length only when the loop ran without Exit For,
                             ' meaning the parameter is not listed in HexDsp_tbl.
                             If (ii <> HexDsp_tbl.GetLength(0)) Then                                'HEX
-                                OneLine += "," + Hex(CUInt(data))
+                                OneLine += "," + Hex(CUInt(data And &HFFFFFFFFL))
                             Else
                                 OneLine += "," + CStr(data)
                             End If
@@ -776,6 +776,7 @@ Public Class Prm_User
                 Return Windows.Forms.DialogResult.OK
             Catch ex As Exception
                 FileClose(2)
+                MessageBox.Show(ex.ToString(), ex.Message)
                 Return Windows.Forms.DialogResult.Cancel
             End Try
         Else
@@ -861,6 +862,7 @@ Public Class Prm_User
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString(), ex.Message)
+            Return False
         Finally
             FileClose(FileNumber)
         End Try
@@ -899,7 +901,7 @@ Public Class Prm_User
             FileGet(FileNumber, src_, 1)
             buf = src_
         Catch ex As Exception
-            MessageBox.Show(ex.ToString(), ex.Message)
+            Throw
         Finally
             FileClose(FileNumber)
         End Try
@@ -969,7 +971,7 @@ Public Class Prm_User
             Dim wkcoil As Long = dest(2)
             While wkcoil > UInt16.MaxValue
                 offset += 1
-                wkcoil = wkcoil / offset
+                wkcoil = dest(2) / offset
             End While
             dest(2) = CInt(dest(2) / offset)
             dest(3) = CInt(dest(3) / offset)
