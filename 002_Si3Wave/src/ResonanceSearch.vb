@@ -102,6 +102,7 @@ Public Class ResonanceSearch
         Dim g As Graphics = Graphics.FromImage(newBmp)
 
         '一旦クリア
+        Dim oldImg As Image = WaveDisp.Image
         WaveDisp.Image = Nothing
 
         Call MainDrawAxis(newBmp, g)
@@ -110,6 +111,7 @@ Public Class ResonanceSearch
 
         '描画
         WaveDisp.Image = newBmp
+        If oldImg IsNot Nothing Then oldImg.Dispose()
 
         '後処理(コメントアウト不要)
         g.Dispose()
@@ -362,17 +364,20 @@ Public Class ResonanceSearch
         Dim Line As String
         Dim cnt As Integer = 0
         FileOpen(1, filename, OpenMode.Input, OpenAccess.Read)
-        Line = LineInput(1)
-        ' The header line is skipped. Each record has four fields, of which the second and third
-        ' are frequency and amplitude, and at most 128 records are read.
-        While (Not EOF(1)) And (cnt < SIZE_FFT_SAMP)
-            Input(1, Line)
-            Input(1, FFTpa(cnt).freq)
-            Input(1, FFTpa(cnt).amp)
-            Input(1, Line)
-            cnt = cnt + 1
-        End While
-        FileClose(1)
+        Try
+            Line = LineInput(1)
+            ' The header line is skipped. Each record has four fields, of which the second and third
+            ' are frequency and amplitude, and at most 128 records are read.
+            While (Not EOF(1)) And (cnt < SIZE_FFT_SAMP)
+                Input(1, Line)
+                Input(1, FFTpa(cnt).freq)
+                Input(1, FFTpa(cnt).amp)
+                Input(1, Line)
+                cnt = cnt + 1
+            End While
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 
     '<システム　タスク関連解析・ファイル入力>
@@ -380,15 +385,18 @@ Public Class ResonanceSearch
         Dim c As String
         Dim cnt As Integer = 0
         FileOpen(1, filename, OpenMode.Input, OpenAccess.Read)
-        c = LineInput(1)
-        ' Each record has two fields, the second being torque, and at most 256 are read.
-        While (Not EOF(1)) And (cnt < SIZE_FFT_SAMP * 2)
-            Input(1, c)
-            Input(1, FFTdat.x_real(cnt))
-            FFTdat.x_img(cnt) = 0
-            cnt = cnt + 1
-        End While
-        FileClose(1)
+        Try
+            c = LineInput(1)
+            ' Each record has two fields, the second being torque, and at most 256 are read.
+            While (Not EOF(1)) And (cnt < SIZE_FFT_SAMP * 2)
+                Input(1, c)
+                Input(1, FFTdat.x_real(cnt))
+                FFTdat.x_img(cnt) = 0
+                cnt = cnt + 1
+            End While
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 
     '<システム　タスク関連解析・ファイル出力>
@@ -429,8 +437,8 @@ Public Class ResonanceSearch
         ' A run of consecutive bins above both FREQ_MIN and the threshold counts as one peak, and
         ' only its highest bin is kept. When the run ends, that bin is inserted into the four
         ' slots, which stay sorted by descending amplitude.
-        For nCount = 0 To SIZE_FFT_SAMP - 1
-            If FFTpa(nCount).freq > FREQ_MIN And FFTpa(nCount).amp > FFTampThreshold Then
+        For nCount = 0 To SIZE_FFT_SAMP
+            If nCount < SIZE_FFT_SAMP AndAlso (FFTpa(nCount).freq > FREQ_MIN And FFTpa(nCount).amp > FFTampThreshold) Then
                 If FFTpa(nCount).amp > FreqPeak.amp Then FreqPeak = FFTpa(nCount)
             Else
                 If FreqPeak.amp > 0 Then
