@@ -112,6 +112,8 @@ Module TuningComm
         GAIN_RECOVER
 
         PRM_SAVE
+        ' After a halt, GAIN_RECOVER goes on to write back the notch frequencies read at FREQ_READ.
+        NOTCH_RECOVER
     End Enum
 
     ''' <summary>
@@ -315,6 +317,8 @@ Module TuningComm
                 Recv_CMDSEL_RECOVER()
             Case TUNING_SEQ.GAIN_RECOVER                    'ゲインの復元
                 Recv_GAIN_RECOVER()
+            Case TUNING_SEQ.NOTCH_RECOVER
+                TuningSeq = TUNING_SEQ.PRM_SAVE
                 '
                 'フラッシュROMに書込み処理
             Case TUNING_SEQ.PRM_SAVE                        'フラッシュ更新
@@ -700,7 +704,8 @@ Module TuningComm
     '--------------------------------------------------------------------
     '
     Private Sub Recv_INP_RECOVER()                         'INP復元
-        ' Restore order is INP, servo on state, follow up, CMDSEL, then gains only after a halt.
+        ' Restore order is INP, servo on state, follow up, CMDSEL, then gains and notch
+        ' frequencies only after a halt.
         ' PRM_SAVE follows in both cases, so after a halt flash receives the restored values.
         TuningSeq = TUNING_SEQ.SVON_RECOVER
     End Sub
@@ -726,7 +731,7 @@ Module TuningComm
     End Sub
     '
     Private Sub Recv_GAIN_RECOVER()
-        TuningSeq = TUNING_SEQ.PRM_SAVE
+        TuningSeq = TUNING_SEQ.NOTCH_RECOVER
     End Sub
     '
     Private Sub Recv_PRM_SAVE()                         'フラッシュ更新
@@ -802,7 +807,7 @@ Module TuningComm
             ' SVON, SVOFF, IMPULSE, STEPD, WMT, MP and FLSCT, go through RR_mk. A new write step
             ' left out of this list is planned as a read.
             Case TUNING_SEQ.CMDSEL_CLEAR, TUNING_SEQ.CMODE_SERVO, TUNING_SEQ.INP_PRESET, TUNING_SEQ.FUP_PRESET, TUNING_SEQ.GAIN_WRITE, TUNING_SEQ.FREQ_CLEAR, TUNING_SEQ.TQWV_SETTING, TUNING_SEQ.TQWV_RUN, _
-            TUNING_SEQ.NOTCH_WRITE, TUNING_SEQ.GNWV_SETTING, TUNING_SEQ.GNWV_RUN, TUNING_SEQ.INP_RECOVER, TUNING_SEQ.FUP_RECOVER, TUNING_SEQ.CMDSEL_RECOVER, TUNING_SEQ.GAIN_RECOVER
+            TUNING_SEQ.NOTCH_WRITE, TUNING_SEQ.GNWV_SETTING, TUNING_SEQ.GNWV_RUN, TUNING_SEQ.INP_RECOVER, TUNING_SEQ.FUP_RECOVER, TUNING_SEQ.CMDSEL_RECOVER, TUNING_SEQ.GAIN_RECOVER, TUNING_SEQ.NOTCH_RECOVER
                 RW_mk(PurposeCmd.For_Tuning)                    '受信計画へ
                 '
             Case Else
@@ -870,7 +875,7 @@ Module TuningComm
             Case TUNING_SEQ.IMPULSE_RECV                    'インパルス応答波形取得
                 cmd = Send_IMPULSE_RECV()
                 '
-            Case TUNING_SEQ.NOTCH_WRITE                     '固定ノッチ Ｎ11Ｄ01　ライト
+            Case TUNING_SEQ.NOTCH_WRITE, TUNING_SEQ.NOTCH_RECOVER                     '固定ノッチ Ｎ11Ｄ01　ライト
                 cmd = Send_NOTCH_WRITE()
                 '
                 '   速度白色ノイズ設定
@@ -979,8 +984,8 @@ Module TuningComm
     Private Function Send_GAIN_WRITE() As String                 'ゲインライト
         ' Each 32-bit gain goes out as low word then high word. For example, kv = 800 gives
         ' "320;0".
-        Return "RW;4042;8;" & Hex(ServoGain.kp And &HFFFF) & ";" & Hex(CInt(ServoGain.kp / &H10000)) & ";" & Hex(ServoGain.kv And &HFFFF) & ";" & Hex(CInt(ServoGain.kv / &H10000)) & ";" & _
-                        Hex(ServoGain.kobs And &HFFFF) & ";" & Hex(CInt(ServoGain.kobs / &H10000)) & ";" & Hex(ServoGain.JL And &HFFFF) & ";" & Hex(CInt(ServoGain.JL / &H10000))
+        Return "RW;4042;8;" & Hex(ServoGain.kp And &HFFFF) & ";" & Hex((ServoGain.kp >> 16) And &HFFFF) & ";" & Hex(ServoGain.kv And &HFFFF) & ";" & Hex((ServoGain.kv >> 16) And &HFFFF) & ";" & _
+                        Hex(ServoGain.kobs And &HFFFF) & ";" & Hex((ServoGain.kobs >> 16) And &HFFFF) & ";" & Hex(ServoGain.JL And &HFFFF) & ";" & Hex((ServoGain.JL >> 16) And &HFFFF)
     End Function
 
     '   固定Notchフィルタ
@@ -1064,13 +1069,18 @@ Module TuningComm
     '
     Private Function Send_NOTCH_WRITE() As String                   'N11 D 01　FREQライト
         Dim nm As Integer, ret As String
+        Dim src() As Integer = NotchFreq
+        '
+        If TuningSeq = TUNING_SEQ.NOTCH_RECOVER Then
+            src = NotchFreqBackup
+        End If
         '
         ret = "RW;405C;10"                          '初期値
         '
         For nm = 0 To 3                             '周波数は４つまで
             ret = ret & _
-            ";" & Hex(NotchFreq(nm) And &HFFFF) & _
-            ";" & Hex(CInt(NotchFreq(nm) / &H10000)) & _
+            ";" & Hex(src(nm) And &HFFFF) & _
+            ";" & Hex((src(nm) >> 16) And &HFFFF) & _
             ";0000;0000"
         Next
         '
@@ -1166,7 +1176,7 @@ Module TuningComm
     '
     '   回復シーケンス
     Private Function Send_INP_RECOVER() As String                                  'INP復元コマンド
-        Return ("RW;4000;2;" & Hex(INPBackup And &HFFFF) & ";" & Hex(CInt(INPBackup / &H10000)))
+        Return ("RW;4000;2;" & Hex(INPBackup And &HFFFF) & ";" & Hex((INPBackup >> 16) And &HFFFF))
     End Function
     '
     'SVON戻し
@@ -1188,17 +1198,17 @@ Module TuningComm
     End Function
     '
     Private Function Send_FUP_RECOVER() As String                                  'Follow up回復　旧設定
-        Return ("RW;4814;2;" & Hex(FollowUpBackup And &HFFFF) & ";" & Hex(CInt(FollowUpBackup / &H10000)))
+        Return ("RW;4814;2;" & Hex(FollowUpBackup And &HFFFF) & ";" & Hex((FollowUpBackup >> 16) And &HFFFF))
     End Function
     ''' <summary>
     ''' This restores both words read by CMDSEL_READ, while CMDSEL_CLEAR wrote only the first.
     ''' </summary>
     Private Function Send_CMDSEL_RECOVER() As String                                'CMDSEL 回復
-        Return ("RW;400C;2;" & Hex(CmdSelBackup And &HFFFF) & ";" & Hex(CInt(CmdSelBackup / &H10000)))
+        Return ("RW;400C;2;" & Hex(CmdSelBackup And &HFFFF) & ";" & Hex((CmdSelBackup >> 16) And &HFFFF))
     End Function
     Private Function Send_GAIN_RECOVER() As String                                 'ゲインのもとの状態に戻す
-        Return "RW;4042;8;" & Hex(ServoGainBackup.kp And &HFFFF) & ";" & Hex(CInt(ServoGainBackup.kp / &H10000)) & ";" & Hex(ServoGainBackup.kv And &HFFFF) & ";" & Hex(CInt(ServoGainBackup.kv / &H10000)) & ";" & _
-                        Hex(ServoGainBackup.kobs And &HFFFF) & ";" & Hex(CInt(ServoGainBackup.kobs / &H10000)) & ";" & Hex(ServoGainBackup.JL And &HFFFF) & ";" & Hex(CInt(ServoGainBackup.JL / &H10000))
+        Return "RW;4042;8;" & Hex(ServoGainBackup.kp And &HFFFF) & ";" & Hex((ServoGainBackup.kp >> 16) And &HFFFF) & ";" & Hex(ServoGainBackup.kv And &HFFFF) & ";" & Hex((ServoGainBackup.kv >> 16) And &HFFFF) & ";" & _
+                        Hex(ServoGainBackup.kobs And &HFFFF) & ";" & Hex((ServoGainBackup.kobs >> 16) And &HFFFF) & ";" & Hex(ServoGainBackup.JL And &HFFFF) & ";" & Hex((ServoGainBackup.JL >> 16) And &HFFFF)
     End Function
     '
     Private Function Send_PRM_SAVE() As String                  'フラッシュ更新
