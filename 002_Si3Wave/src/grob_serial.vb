@@ -437,6 +437,7 @@ Module grob_serial
                 .ConectID = DecodenumAxis(RecvBuf, PointDt)
 
                 RecvCmd = DecodeRecvCmd(RecvBuf, PointDt)
+                Array.Clear(RecvDt_INFDR, 0, RecvDt_INFDR.Length)
                 Ecdfg = True
                 While Ecdfg
                     Try
@@ -754,10 +755,12 @@ Module grob_serial
                 .LblMSEL.Text = StsSerial.SerialMotor
                 .LblMSEL.BackColor = Color.Yellow
             Else
-                .LblMSEL.Text = GetStr("InfMotor", StsSerial.CodeMotor) & " (" & StsSerial.SerialMotor & ")"
+                .LblMSEL.Text = GetStr("InfMotor", StsSerial.CodeMotor)
                 ' An empty lookup result falls back to entry 9000.
                 If .LblMSEL.Text = "" Then
                     .LblMSEL.Text = GetStr("InfMotor", 9000)
+                Else
+                    .LblMSEL.Text &= " (" & StsSerial.SerialMotor & ")"
                 End If
                 .LblMSEL.BackColor = Color.Transparent
             End If
