@@ -413,31 +413,37 @@ End Sub
     '' [作成]    2012/12/13
     '***************************************************************************
     Public Sub SaveSettings_All()
-        ' Each step writes into the in-memory settings. Any exception is swallowed, and the steps
-        ' after the failing one do not run. That includes the final Save, so values changed after
-        ' the last save are lost without notice. SaveSetting_MainPanel saves the file itself
-        ' before the Save below.
-        Try
-            SaveSetting_App()
-            SaveSetting_Alarm()
-            SaveSetting_CommComm()
-            SaveSetting_Hmon()
-            SaveSetting_MDItbl()
-            SaveSetting_Mon2()
-            SaveSetting_PrmUser()
-            SaveSetting_PrmHosei()
-            SaveSetting_PrmMotor()
-            SaveSetting_PrmSystem()
-            SaveSetting_TblWrit()
-            SaveSetting_Tuning()
-            SaveSetting_InspectForm()
-            SaveSetting_TorqueResearch()
-            SaveSetting_MainPanel()
+        ' Each step writes into the in-memory settings. A step that throws is skipped and the
+        ' remaining steps and the final Save still run. A failure of the final Save is shown to
+        ' the user. SaveSetting_MainPanel saves the file itself before the Save below.
+        SaveStep(AddressOf SaveSetting_App)
+        SaveStep(AddressOf SaveSetting_Alarm)
+        SaveStep(AddressOf SaveSetting_CommComm)
+        SaveStep(AddressOf SaveSetting_Hmon)
+        SaveStep(AddressOf SaveSetting_MDItbl)
+        SaveStep(AddressOf SaveSetting_Mon2)
+        SaveStep(AddressOf SaveSetting_PrmUser)
+        SaveStep(AddressOf SaveSetting_PrmHosei)
+        SaveStep(AddressOf SaveSetting_PrmMotor)
+        SaveStep(AddressOf SaveSetting_PrmSystem)
+        SaveStep(AddressOf SaveSetting_TblWrit)
+        SaveStep(AddressOf SaveSetting_Tuning)
+        SaveStep(AddressOf SaveSetting_InspectForm)
+        SaveStep(AddressOf SaveSetting_TorqueResearch)
+        SaveStep(AddressOf SaveSetting_MainPanel)
 
+        Try
             My.Settings.Save()  'save the configuration
 
         Catch ex As Exception   ' catch any exceptions
-
+            MessageBox.Show(ex.ToString(), ex.Message)
+        End Try
+    End Sub
+    Private Sub SaveStep(ByVal stepSub As Action)
+        Try
+            stepSub()
+        Catch ex As Exception
+            Debug.Print(ex.Message)
         End Try
     End Sub
     '***************************************************************************
@@ -1104,10 +1110,10 @@ End Sub
                     ' ファイルが削除されているかを確認
                     Using fsw = New FileSystemWatcher(Path.GetDirectoryName(fullpath), Path.GetFileName(fullpath))
                         ' Delete can return while the file is still listed, for example when
-                        ' another handle still has it open. In that case the watcher blocks, with
-                        ' no timeout, until the directory reports the deletion.
+                        ' another handle still has it open. In that case the watcher waits up to
+                        ' one second for the directory to report the deletion.
                         If File.Exists(fullpath) = True Then
-                            fsw.WaitForChanged(WatcherChangeTypes.Deleted)
+                            fsw.WaitForChanged(WatcherChangeTypes.Deleted, 1000)
                         End If
                     End Using
 
