@@ -517,8 +517,8 @@ Module grob_str
             .Str_Cursor(0) = grob_str.GetStr("HMonStr", Lang_Offset + 16)
             .Str_Cursor(1) = grob_str.GetStr("HMonStr", Lang_Offset + 17)
 
-            .Str_NotFoundFile = grob_str.GetStr("HMonMsg", 1)
-            .Str_NotWaveFile = grob_str.GetStr("HMonMsg", 0)
+            .Str_NotFoundFile = grob_str.GetStr("HMonMsg", Lang_Offset + 1)
+            .Str_NotWaveFile = grob_str.GetStr("HMonMsg", Lang_Offset + 0)
 
             .ToolTip1.SetToolTip(.LblWaveView, grob_str.GetStr("HMonToolStrip", Lang_Offset + 0))
             .ToolTip1.SetToolTip(.PctWaveView, grob_str.GetStr("HMonToolStrip", Lang_Offset + 0))
