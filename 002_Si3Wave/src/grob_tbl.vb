@@ -448,7 +448,7 @@ Module grob_tbl
                         'セットされた全てのセルを一行づつ書く
                         For j As Integer = 0 To .Columns.Count - 1
                             '列の数だけループ
-                            buf += """" & CStr(.Rows(i).Cells(j).Value) & """"
+                            buf += """" & Replace(CStr(.Rows(i).Cells(j).Value), """", """""") & """"
                             If j < .Columns.Count - 1 Then buf += ","
                         Next
                         '書式を書き込み
@@ -480,13 +480,15 @@ Module grob_tbl
                     While (Not MyReader.EndOfData)  'データの終わりまで読み込む
                         Dim currentRow As String() = MyReader.ReadFields()      'CSVからデータを読み取る
                         If heder = 0 Then
+                            Dim cellH As Integer = 0
                             For Each currentField As String In currentRow
-                                Dim cellX As Integer = (heder Mod currentRow.Count)
+                                Dim cellX As Integer = (cellH Mod currentRow.Count)
                                 If (cellX = 0) Then
                                     .TopLeftHeaderCell.Value = currentField
                                 Else
-                                    .Columns(cellX).HeaderText = currentField
+                                    .Columns(cellX - 1).HeaderText = currentField
                                 End If
+                                cellH += 1
                             Next
                         Else
                             .Rows.Add(1)
@@ -523,7 +525,7 @@ Module grob_tbl
             If My.Settings.MailAddress_CC1 <> "" And My.Settings.MailAddress_CC2 <> "" Then urlTo = urlTo & ","
             urlTo = urlTo & My.Settings.MailAddress_CC2
             'タイトル＆本文(改行はLfstr)
-            urlTo = urlTo & "&subject=" & TitleSend & "&body=" & TextSend
+            urlTo = urlTo & "&subject=" & Replace(Replace(TitleSend, "&", "%26"), "#", "%23") & "&body=" & Replace(Replace(TextSend, "&", "%26"), "#", "%23")
             System.Diagnostics.Process.Start(urlTo)
         Catch ex As Exception
             ' If the mailto handler cannot be started, the web form opens instead and the message
