@@ -5,7 +5,7 @@ Imports EtherCATLinkUnitConsole
 Imports EtherCATLinkUnitConsole.My
 Imports WinApp = System.Windows.Forms.Application
 
-' The device jobs of 001 (L2, L4-L7) through its own MainForm. The port it opens, COM1, is a link to a
+' The device jobs of 001 through its own MainForm. The port it opens, COM1, is a link to a
 ' pseudo-terminal whose other end the test holds as the unit: it reads the frames MainForm writes and
 ' writes the unit's replies, then raises DataReceived as stubs/HostLauncher does. The test host runs
 ' with stubs/modemlines.c preloaded (see the .vbproj), as stubs/start-001.sh runs 001.

@@ -1,6 +1,6 @@
 Imports Si3Wave
 
-' Issue 6: the jobs that talk to a drive (S6, S13, S14, S16-S21, S23, S24), through 002's own forms
+' The jobs that talk to a drive, through 002's own forms
 ' and the pretend drive of DeviceJobBase.
 <Collection("App")>
 Public Class DeviceJobTests
@@ -28,7 +28,7 @@ Public Class DeviceJobTests
         Return Hex(sum Mod &H10000)
     End Function
 
-    ' S16: the first MP reply starts the automatic read; the RR replies become the user parameters.
+    ' The first MP reply starts the automatic read; the RR replies become the user parameters.
     <Fact>
     Public Sub UserParametersAreReadFromTheDriveAfterConnecting()
         Si3Wave.My.MySettings.Default.AutoPrmRead_Fg = True
@@ -47,7 +47,7 @@ Public Class DeviceJobTests
         Assert.Equal("1500", grob_tbl.FrmCommand.txtJogPrm_V.Text)
     End Sub
 
-    ' S16: the write button sends every group as RW frames with their checksum, then FLSCT;0.
+    ' The write button sends every group as RW frames with their checksum, then FLSCT;0.
     <Fact>
     Public Sub UserParametersAreWrittenToTheDriveWithChecksums()
         ConnectWithoutRead()
@@ -67,7 +67,7 @@ Public Class DeviceJobTests
         Assert.False(grob_tbl.FrmCommSts.Visible)
     End Sub
 
-    ' S20: ALMP and ALHP replies fill the alarm screen's grids, names from the ALM resources; a
+    ' ALMP and ALHP replies fill the alarm screen's grids, names from the ALM resources; a
     ' double-click on history row n reads that entry's snapshot, slot n + 1 at 256 * (n + 1).
     <Fact>
     Public Sub AlarmsAndHistoryShowAndAHistoryEntryReadsItsSnapshot()
@@ -98,7 +98,7 @@ Public Class DeviceJobTests
         Assert.Equal("ALM00100", grob_tbl.FrmMonsin.LblNameALM.Text)
     End Sub
 
-    ' S18: an MP reply sets the status monitor's numbers and lamps.
+    ' An MP reply sets the status monitor's numbers and lamps.
     <Fact>
     Public Sub StatusMonitorShowsTheMpWords()
         ConnectWithoutRead()
@@ -122,7 +122,7 @@ Public Class DeviceJobTests
         Assert.Equal("OPEN", mon.LblIO_IN0_Cond.Text)
     End Sub
 
-    ' S21: the axis name dialog sends DRSERWR with the serial and the new name.
+    ' The axis name dialog sends DRSERWR with the serial and the new name.
     <Fact>
     Public Sub AxisNameIsRewrittenThroughTheNameDialog()
         ConnectWithoutRead()
@@ -139,7 +139,7 @@ Public Class DeviceJobTests
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is DrName)
     End Sub
 
-    ' S6: change axis while connected waits for the next reply, then the main panel is back.
+    ' Change axis while connected waits for the next reply, then the main panel is back.
     <Fact>
     Public Sub ChangeAxisWhileConnectedReturnsToTheMainPanel()
         ConnectWithoutRead()
@@ -154,7 +154,7 @@ Public Class DeviceJobTests
         Assert.Equal(grob_serial.MD_OFFLINE, grob_serial.CommMode)
     End Sub
 
-    ' Issue 12: the debug menu's reload (superuser) while connected ends as the start does: the
+    ' The debug menu's reload (superuser) while connected ends as the start does: the
     ' drive's port freed, the new screens loaded (the system parameter rows that reads and files
     ' fill), the splash closed, the main panel showing.
     <Fact>
@@ -185,7 +185,7 @@ Public Class DeviceJobTests
         Assert.Contains("CommCmdErr00000", shown(0))
     End Sub
 
-    ' S17: the page read fills the point grid from 16-word points and enables the page write, which
+    ' The page read fills the point grid from 16-word points and enables the page write, which
     ' sends them back as RW frames of two points with their checksum.
     <Fact>
     Public Sub PointTablePageIsReadAndWritten()
@@ -215,7 +215,7 @@ Public Class DeviceJobTests
         Assert.Equal(600US, drive.Word(&H5032))
     End Sub
 
-    ' S23: the correction table's read button reads 266 words from 4300; values above 7FFF show
+    ' The correction table's read button reads 266 words from 4300; values above 7FFF show
     ' signed.
     <Fact>
     Public Sub CorrectionTableIsReadFromTheDrive()
@@ -233,7 +233,7 @@ Public Class DeviceJobTests
         Assert.Equal(25, CInt(hoseiForm.GridViewHosei.Rows(0).Cells(hoseiForm.ValueHosei1.Index).Value))
     End Sub
 
-    ' S19: Run writes 1 to 3021, polls 00B2 until the capture is done (3), then reads 256 samples of 8
+    ' Run writes 1 to 3021, polls 00B2 until the capture is done (3), then reads 256 samples of 8
     ' words from 2400 into the waveform.
     <Fact>
     Public Sub WaveformIsCapturedFromTheDrive()
@@ -268,7 +268,7 @@ Public Class DeviceJobTests
         Assert.True(mon.PictEnable.Enabled)
     End Sub
 
-    ' S14: a torque research run: TSTROFF, the parameter check (RR;411C;A), the status check on MP,
+    ' A torque research run: TSTROFF, the parameter check (RR;411C;A), the status check on MP,
     ' TSTRON, MP until FIN, TSTROFF and the end message; then the correction table is read and the
     ' area average shown.
     <Fact>
@@ -300,7 +300,7 @@ Public Class DeviceJobTests
         Assert.Equal(trq.BTNTXT_WAIT, trq.BtnStart.Text)
     End Sub
 
-    ' S24: Cancel on the transfer dialog drops the reply in flight and ends the parameter read.
+    ' Cancel on the transfer dialog drops the reply in flight and ends the parameter read.
     <Fact>
     Public Sub CancelStopsTheParameterRead()
         ConnectWithoutRead()
@@ -321,7 +321,7 @@ Public Class DeviceJobTests
         Assert.False(grob_tbl.FrmCommSts.Visible)
     End Sub
 
-    ' S13: the resonance screen's notch write: the notch frequencies go out as RW;405C;10 (low, high,
+    ' The resonance screen's notch write: the notch frequencies go out as RW;405C;10 (low, high,
     ' two zero words each), then FLSCT;0 and the end message. DeviceJobBase puts the notches back.
     <Fact>
     Public Sub NotchFrequenciesAreWrittenFromTheResonanceScreen()
@@ -346,7 +346,7 @@ Public Class DeviceJobTests
         Assert.Contains("GainStr00203", shown(0))
     End Sub
 
-    ' S23: the motor parameters (a superuser screen). The read button reads the 20 motor tables of
+    ' The motor parameters (a superuser screen). The read button reads the 20 motor tables of
     ' 128 words from 7000 in 80 blocks of 32 and shows the selected motor's; the device bar's timer
     ' then enables the write button, which sends every table back as 80 RW frames with their
     ' checksum, then FLSCT;2. DeviceJobTests puts the tables back.
@@ -402,7 +402,7 @@ Public Class DeviceJobTests
         End Try
     End Sub
 
-    ' S20: the alarm screen's button opens the diagnostic chart and reads the 31 history slots
+    ' The alarm screen's button opens the diagnostic chart and reads the 31 history slots
     ' (0100-1FFF, 248 blocks of 32 words); column n shows slot n: row 0 word 0 (the alarm code) as
     ' four hex digits and "h", row 1 word 1, row 2 words 2-3 as one value, low word first. The
     ' chart's read button reads them again.
@@ -438,7 +438,7 @@ Public Class DeviceJobTests
         Assert.False(grob_tbl.FrmCommSts.Visible)
     End Sub
 
-    ' S23: the driver inspection (a superuser screen). Its settings dialog picks the 05DT model (the
+    ' The driver inspection (a superuser screen). Its settings dialog picks the 05DT model (the
     ' drive's) and the five files; the inspection write sends the parameter file (user, then system and
     ' link-unit parameters, FLSCT;0), the point table file and the motor parameter file (FLSCT;2) as RW
     ' frames, then FLSCT;1, EMCON;1 and RESET, a step a second from DeviceInfo's timer; the default

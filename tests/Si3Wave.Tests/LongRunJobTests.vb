@@ -1,7 +1,7 @@
 Imports Si3Wave
 
-' The long jobs of 002 through its own forms: S12 auto-tuning (gain search), S13 resonance search and
-' S22 data collection. The pretend drive of DeviceJobBase answers every frame; the test gives it the
+' The long jobs of 002 through its own forms: auto-tuning (gain search), resonance search and
+' data collection. The pretend drive of DeviceJobBase answers every frame; the test gives it the
 ' words the jobs wait on (MP status, the capture state at 00B2, the WMT samples) and checks what the
 ' job writes and shows.
 <Collection("App")>
@@ -39,7 +39,7 @@ Public Class LongRunJobTests
         Return Nothing
     End Function
 
-    ' S12: the high-gain run: backups, preset gains, the impulse measurement (its FFT peak becomes
+    ' The high-gain run: backups, preset gains, the impulse measurement (its FFT peak becomes
     ' notch 1), then step pairs. The first pair overshoots (kv +50, kobs +25, JL the mean estimate),
     ' the second is clean: the tuned gains stay, the backups are written back, FLSCT;0 and the end
     ' message.
@@ -117,7 +117,7 @@ Public Class LongRunJobTests
         Assert.True(gain.TxtProfile_INP.Enabled)
     End Sub
 
-    ' S13: a resonance search from the resonance screen, run to its end: the backups, the notch clear,
+    ' A resonance search from the resonance screen, run to its end: the backups, the notch clear,
     ' the torque capture set up, SVON, the capture started, IMPULSE, the state polled until done,
     ' SVOFF, eight WMT;3 blocks; the FFT's peaks become the notches, which are written and shown, then
     ' the backups are written back, FLSCT;0 and the end message. The impulse response is two cosines,
@@ -170,7 +170,7 @@ Public Class LongRunJobTests
         Return IO.Path.Combine(d.FullName, "stubs", "path")
     End Function
 
-    ' S22: Start reads every area in 32-word blocks (DIAG 0000-1FFF ... SPRM 7A00-7ADF), writes the
+    ' Start reads every area in 32-word blocks (DIAG 0000-1FFF ... SPRM 7A00-7ADF), writes the
     ' CSV into the data folder (here a temporary one, set in the form's DataFileFolder once it has
     ' loaded) and tells where it is. Then it starts the mail (mailto:) and EXPLORER.EXE; the stand-ins
     ' of stubs/path are on PATH (only in this process) so that nothing real opens. Under Mono 6.8 the

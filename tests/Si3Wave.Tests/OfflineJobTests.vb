@@ -1,7 +1,7 @@
 Imports System.IO
 Imports Si3Wave
 
-' Issue 4: the jobs that need no drive (S5, S7-S10, S16, S17, S19), each through the program's own
+' The jobs that need no drive, each through the program's own
 ' forms as the program joins them. Each test opens the frame offline from the main panel and goes
 ' back to the main panel at its end (the program's "change axis"), so the program is left as it
 ' started. Modal dialogs are answered from a WinForms timer while the program waits in them.
@@ -56,7 +56,6 @@ Public Class OfflineJobTests
                                  End Sub)
     End Sub
 
-    ' S5
     <Fact>
     Public Sub OfflineButtonOpensFrameWithDefaultParameters()
         grob_tbl.FrmParent.ShowMainPanel()
@@ -78,7 +77,6 @@ Public Class OfflineJobTests
         Assert.False(grob_tbl.FrmMainPanel.Visible)
     End Sub
 
-    ' S7
     <Fact>
     Public Sub SuperuserOnWithPasswordAndOffAfterConfirming()
         Dim frame As MDItbl = grob_tbl.FrmParent
@@ -112,7 +110,7 @@ Public Class OfflineJobTests
         Assert.False(grob_tbl.FrmListTree.TreeFormList.Nodes.Contains(group))
     End Sub
 
-    ' S16: a binary parameter file through the Save and Open buttons; an old .prm through Open, with
+    ' A binary parameter file through the Save and Open buttons; an old .prm through Open, with
     ' the driver and motor asked for.
     <Fact>
     Public Sub ParameterFileSavedAndOpenedGivesSameValues()
@@ -163,7 +161,7 @@ Public Class OfflineJobTests
         Assert.Equal(1500UI, grob_status.ViewPrmUser(2, 2))
     End Sub
 
-    ' S16: an out-of-range entry is clamped to its PrmMinMaxN range when the box is left.
+    ' An out-of-range entry is clamped to its PrmMinMaxN range when the box is left.
     <Fact>
     Public Sub OutOfRangeParameterIsClampedOnLeaving()
         Dim hexBox As TextBox = PrmInit.TxtBoxPrm(0, 17)   ' hex, 0/31
@@ -180,7 +178,7 @@ Public Class OfflineJobTests
         Assert.Equal("0", grob_tbl.FrmCommand.txtJogPrm_V.Text)
     End Sub
 
-    ' Issue 11: the row buttons of the input (N0008-N0012) and output (N0013-N0016) functions open
+    ' The row buttons of the input (N0008-N0012) and output (N0013-N0016) functions open
     ' their dialogs showing the functions the parameters hold; OK with no change keeps them.
     <Fact>
     Public Sub FunctionDialogsShowTheParametersAndOkKeepsThem()
@@ -204,7 +202,6 @@ Public Class OfflineJobTests
         Assert.Equal(codes.Select(Function(c) Convert.ToUInt32(c, 16)), Enumerable.Range(8, 9).Select(Function(n) grob_status.ViewPrmUser(0, n)))
     End Sub
 
-    ' S17
     <Fact>
     Public Sub PointTableSavedAndOpenedGivesSameValues()
         Dim tbl As Tbl_Writ = grob_tbl.FrmPtbl
@@ -232,7 +229,7 @@ Public Class OfflineJobTests
         Assert.Same(absOn, grid.Rows(3).Cells(tbl.absInc.Index).Value)
     End Sub
 
-    ' S19: the save and open buttons act on mouse-up.
+    ' The save and open buttons act on mouse-up.
     <Fact>
     Public Sub WaveformSavedAndOpenedGivesSameValues()
         Dim mon As HMon = grob_tbl.FrmHMon
@@ -262,7 +259,6 @@ Public Class OfflineJobTests
         Assert.Equal(0S, mon.WaveDt(2, 200, 0))   ' what was shown before moves to "previous"
     End Sub
 
-    ' S8
     <Fact>
     Public Sub MailAddressWindowShowsTheSettingsAddresses()
         Dim s As Si3Wave.My.MySettings = Si3Wave.My.MySettings.Default
@@ -285,7 +281,6 @@ Public Class OfflineJobTests
         End Try
     End Sub
 
-    ' S9
     <Fact>
     Public Sub VersionWindowShowsTheVersion()
         Dim version As String = Nothing
@@ -301,7 +296,7 @@ Public Class OfflineJobTests
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is VersionForm)
     End Sub
 
-    ' S10. MenuResetSetting_Click ends with RestartApplication, whose Application.Exit closes the
+    ' MenuResetSetting_Click ends with RestartApplication, whose Application.Exit closes the
     ' frame and so ends the test host: its steps before that run here, and RestartLauncher.exe runs
     ' out of process.
     <Fact>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Threading.Tasks
 Imports Si3Wave
 
-' S2: the search on the main panel. The port dialog sets the manual port COM201 (a link named so in
+' The search on the main panel. The port dialog sets the manual port COM201 (a link named so in
 ' the working directory, to a DriveLink's pty: a cable with two drives on it, axes 00 and 01); its
 ' OK makes the program search at once, and so does the search button: 7F;PCSET at every rate, then
 ' INFDR to axes 00-0E at 115200, one a tick. Only the two drives answer; the grid lists them.
