@@ -12,7 +12,7 @@ Public Class Parameter
     ''' </summary>
     Public LinkPrmStr(LinkPrmSize - 1) As String     'Parameters control structure
 
-    Public PrmRWnum As Integer                      'Link Unit Parameter R/W Flag 0:R/W 1:R 2:W
+    Public PrmRWnum As Integer                      'Link Unit Parameter R/W: 0 none, n the parameter now read or written
     Public PrmReadFIN As Boolean
 
     'Control of the read and write with Unit
