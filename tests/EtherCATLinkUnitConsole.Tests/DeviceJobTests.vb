@@ -157,4 +157,20 @@ Public Class DeviceJobTests
         Assert.True(Frm.IsDisposed)
     End Sub
 
+    ' A unit that refuses the key keeps the program: a later reply timeout only disconnects.
+    <Fact>
+    Public Sub RefusedFirmwareKeyStartsNoUpdater()
+        Connect()
+        Frm.SetManualSendData("FUKEYWR;THVD1550DGK")
+        Assert.Equal("9A;FUKEYWR;THVD1550DGK", Reply("9A;LMP;0"))
+        Assert.Equal("9A;LMP", Reply("9A;ERR;1"))
+        Dim t = Stopwatch.StartNew()
+        Do While Frm.SerialPort.IsOpen AndAlso t.ElapsedMilliseconds < 3000
+            WinApp.DoEvents()
+        Loop
+        Assert.False(Frm.IsDisposed)
+        Assert.Equal("---", Frm.LblModelName.Text)
+        Assert.Contains("[9A;ERR;1]", Boxes.Single())
+    End Sub
+
 End Class

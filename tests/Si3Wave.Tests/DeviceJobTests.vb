@@ -87,6 +87,12 @@ Public Class DeviceJobTests
         Assert.Equal("ALM00200", CStr(alarm.GridViewAlarmHist.Rows(0).Cells(alarm.NameAlarm.Index).Value))
         Assert.Equal(2, CInt(alarm.GridViewAlarmHist.Rows(1).Cells(alarm.HistNum.Index).Value))
 
+        ' Slot 0 clears and slot 3 rises past the free slot 2: each alarm stays on its slot's row.
+        drive.Alarms(0) = 0 : drive.Alarms(3) = &H100
+        Dim polled As Integer = drive.Got.Count
+        drive.RunUntil(Function() drive.Got.Skip(polled).Count(Function(f) f = "ALMP") >= 2, 10)
+        Assert.Equal({"", "0A01", "", "0100"}, alarm.GridViewAlarm.Rows.Cast(Of DataGridViewRow).Select(Function(r) "" & CStr(r.Cells(alarm.NumALM.Index).Value)))
+
         opened.Add(grob_tbl.FrmMonsin)
         Dim before As Integer = drive.Got.Count
         TestUi.CallPrivate(alarm, "GridViewAlarmHist_CellDoubleClick", alarm.GridViewAlarmHist, New DataGridViewCellEventArgs(alarm.NameAlarm.Index, 1))
@@ -485,6 +491,9 @@ Public Class DeviceJobTests
             drive.RunUntil(Function() inspect.BtnDataSet_Inspect.Enabled, 200)
             Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
             answerers.Add(drive.AnswerWhileModal())
+            ' The pretend drive answers on the UI thread: while a button reads its files the reply to the
+            ' poll in flight waits, and the device bar must not count it lost (after 1 s) and send it again.
+            grob_tbl.FrmDevice.TimerReply.Interval = 10000
             ' A write button (modal while the parameters go out), then the steps until the sequence ends;
             ' the frames sent meanwhile that are neither RW, RR nor a poll.
             Dim commandsAfter = Function(button As Button) As List(Of String)
@@ -513,6 +522,7 @@ Public Class DeviceJobTests
             inspect.FilePath = paths : inspect.DrvType = drvType
             grob_tbl.FrmPtbl.OpenFileDialog1.FileName = ""
             Si3Wave.My.MySettings.Default.InitialDirectory = initialDirectory
+            grob_tbl.FrmDevice.TimerReply.Interval = 1000
             IO.Directory.Delete(tmp, True)
         End Try
     End Sub

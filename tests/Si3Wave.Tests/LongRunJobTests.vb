@@ -160,6 +160,38 @@ Public Class LongRunJobTests
         Assert.Contains("GainStr00202", shown(0))
     End Sub
 
+    ' The drive raises its alarm bit while the capture runs. The restore chain writes back
+    ' INP (40000: a low word past 7FFF), the gains and then the notch frequencies cleared for the
+    ' measurement, before FLSCT;0 saves them.
+    <Fact>
+    Public Sub HaltedResonanceSearchWritesTheNotchesAndInpBack()
+        ConnectWithoutRead()
+        gain.TxtProfile_INP.Text = "100"
+        drive.Memory(&H4000) = 40000                        ' INP
+        drive.Memory(&H405C) = 700                          ' notch 1 before
+        drive.MP(2) = 4
+        drive.Special = Function(f)
+                            If Not f.StartsWith("RW;3021;7;1;") Then Return ImpulseReply(f, {})
+                            drive.Memory(&HA8) = 4 Or 8                 ' the capture started: alarm, no capture
+                            Return Nothing
+                        End Function
+        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
+        TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
+        Dim res As ResonanceSearch = grob_tbl.FrmResonance
+        opened.Add(res)
+        drive.RunUntil(Function() res.BtnStart.Enabled, 4)
+        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(res.BtnStart, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 100)
+
+        Dim run = drive.Got.Skip(before).Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+        Assert.Contains("RW;4000;2;9C40;0", run)
+        Assert.Equal({"RW;405C;10;2BC;0;0000;0000;0;0;0000;0000;0;0;0000;0000;0;0;0000;0000", "FLSCT;0"}, run.Skip(run.Count - 2))
+        Assert.Equal({40000US, 0US, 700US}, {drive.Word(&H4000), drive.Word(&H4001), drive.Word(&H405C)})
+        Assert.Equal(2, shown.Count)
+    End Sub
+
     ' The repository's stubs/path (xdg-open and EXPLORER.EXE stand-ins that log what they are given).
     ' stubs/path of the checkout, above the test assembly's own (not shadow-copied) folder.
     Private Shared Function StubBin() As String
