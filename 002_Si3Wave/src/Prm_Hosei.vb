@@ -97,12 +97,11 @@ Public Class Prm_Hosei
                 FileOpen(2, OpenFileDialog1.FileName, OpenMode.Binary, OpenAccess.Read)
                 FileGet(2, ary, 1)
                 FileClose(2)
-                ' After a read error the loop below still runs and copies whatever buf holds, with
-                ' zeros where nothing was read.
                 buf = ary
             Catch ex As Exception
                 MessageBox.Show(ex.ToString, ex.Message)
                 FileClose(2)
+                Exit Sub
             End Try
 
 
@@ -170,6 +169,7 @@ Public Class Prm_Hosei
                 OpenFileDialog1.FileName = IO.Path.GetFileName(SaveFileDialog1.FileName)
             Catch ex As Exception
                 FileClose(2)
+                MessageBox.Show(ex.ToString(), ex.Message)
             End Try
         End If
     End Sub
