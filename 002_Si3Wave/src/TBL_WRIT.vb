@@ -881,6 +881,7 @@ Public Class Tbl_Writ
             Catch Ex As Exception
 
                 FileClose(2)
+                MessageBox.Show(Ex.ToString, Ex.Message)
 
                 Return DialogResult.Cancel
 
@@ -952,14 +953,14 @@ Public Class Tbl_Writ
 
         Catch Ex As Exception
             MessageBox.Show(Ex.ToString, Ex.Message)
+            Return False
 
         Finally
             FileClose(FileNumber)
 
         End Try
 
-        ' Reached after a caught error too, and the return value is then False. The array itself
-        ' is handed over, not a copy.
+        ' The array itself is handed over, not a copy.
         FrmPtbl.ViewPoint = ReadPoint
         FrmPtbl.UpdateGridPoint()
 
