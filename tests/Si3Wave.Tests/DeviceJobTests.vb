@@ -491,9 +491,6 @@ Public Class DeviceJobTests
             drive.RunUntil(Function() inspect.BtnDataSet_Inspect.Enabled, 200)
             Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
             answerers.Add(drive.AnswerWhileModal())
-            ' The pretend drive answers on the UI thread: while a button reads its files the reply to the
-            ' poll in flight waits, and the device bar must not count it lost (after 1 s) and send it again.
-            grob_tbl.FrmDevice.TimerReply.Interval = 10000
             ' A write button (modal while the parameters go out), then the steps until the sequence ends;
             ' the frames sent meanwhile that are neither RW, RR nor a poll.
             Dim commandsAfter = Function(button As Button) As List(Of String)
@@ -522,7 +519,6 @@ Public Class DeviceJobTests
             inspect.FilePath = paths : inspect.DrvType = drvType
             grob_tbl.FrmPtbl.OpenFileDialog1.FileName = ""
             Si3Wave.My.MySettings.Default.InitialDirectory = initialDirectory
-            grob_tbl.FrmDevice.TimerReply.Interval = 1000
             IO.Directory.Delete(tmp, True)
         End Try
     End Sub
