@@ -117,6 +117,22 @@ Public Class LongRunJobTests
         Assert.True(gain.TxtProfile_INP.Enabled)
     End Sub
 
+    ' The resonance screen opened from the tuning screen and its search started, run until the drive
+    ' got FLSCT;0: the frames from the start, without the MP polls and without the RW checksums, and
+    ' the messages shown meanwhile.
+    Private Function RunResonanceSearch(ByRef shown As List(Of String)) As List(Of String)
+        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
+        TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
+        Dim res As ResonanceSearch = grob_tbl.FrmResonance
+        opened.Add(res)
+        drive.RunUntil(Function() res.BtnStart.Enabled, 4)
+        shown = TestUi.DismissMessageBoxes()
+        Dim before As Integer = drive.Got.Count
+        TestUi.CallPrivate(res.BtnStart, "OnClick", EventArgs.Empty)
+        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 100)
+        Return drive.Got.Skip(before).Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+    End Function
+
     ' A resonance search from the resonance screen, run to its end: the backups, the notch clear,
     ' the torque capture set up, SVON, the capture started, IMPULSE, the state polled until done,
     ' SVOFF, eight WMT;3 blocks; the FFT's peaks become the notches, which are written and shown, then
@@ -133,18 +149,9 @@ Public Class LongRunJobTests
         drive.MP(2) = 4                                     ' emergency stop released
         Dim impulse() As Integer = Enumerable.Range(0, 256).Select(Function(n) CInt(1000 * Math.Cos(2 * Math.PI * 25 * n / 256) + 600 * Math.Cos(2 * Math.PI * 60 * n / 256))).ToArray()
         drive.Special = Function(f) ImpulseReply(f, impulse)
-        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
-        TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
-        Dim res As ResonanceSearch = grob_tbl.FrmResonance
-        opened.Add(res)
-        drive.RunUntil(Function() res.BtnStart.Enabled, 4)
-        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
-        Dim before As Integer = drive.Got.Count
-        TestUi.CallPrivate(res.BtnStart, "OnClick", EventArgs.Empty)
-        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 100)
-
-        ' The frames from the run's first, without the MP polls and without the RW checksums.
-        Dim run = drive.Got.Skip(before).SkipWhile(Function(f) f <> "RR;400C;2").Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+        Dim shown As List(Of String) = Nothing
+        ' The frames from the run's first (a poll of the tree's screen may still be on the line).
+        Dim run = RunResonanceSearch(shown).SkipWhile(Function(f) f <> "RR;400C;2").ToList()
         Assert.Equal({"RR;400C;2", "RW;400C;1;1555", "SVOFF", "RW;4040;2;0000;0000", "RR;4000;4", "RW;4000;2;64;0000",
                       "RR;4814;2", "RW;4814;2;1388;0000", "RR;4004;4", "RR;4042;8", "RR;405C;10", "RW;405C;10" & String.Concat(Enumerable.Repeat(";0000", 16)),
                       "RW;3021;7;0;0;0;19;C;5A;0", "SVON", "RW;3021;7;1;0;0;19;C;5A;0", "IMPULSE;3E8;1", "RR;00A8;B", "SVOFF",
@@ -152,7 +159,7 @@ Public Class LongRunJobTests
                       "RW;405C;10;1E8;0;0000;0000;494;0;0000;0000;0;0;0000;0000;0;0;0000;0000",
                       "RW;4000;2;32;0", "SVOFF", "RW;4814;2;12C;0", "RW;400C;2;1234;0", "FLSCT;0"}, run)
         Assert.Equal({488, 1172, 0, 0}, TuningComm.NotchFreq)
-        Assert.Equal({"488", "1172", "0", "0"}, {res.LblFreq_1.Text, res.LblFreq_2.Text, res.LblFreq_3.Text, res.LblFreq_4.Text})
+        Assert.Equal({"488", "1172", "0", "0"}, {grob_tbl.FrmResonance.LblFreq_1.Text, grob_tbl.FrmResonance.LblFreq_2.Text, grob_tbl.FrmResonance.LblFreq_3.Text, grob_tbl.FrmResonance.LblFreq_4.Text})
         Assert.Equal(488US, drive.Word(&H405C))
         Assert.Equal(1172US, drive.Word(&H4060))
         Assert.Equal(50US, drive.Word(&H4000))
@@ -175,17 +182,8 @@ Public Class LongRunJobTests
                             drive.Memory(&HA8) = 4 Or 8                 ' the capture started: alarm, no capture
                             Return Nothing
                         End Function
-        OpenFromTree(grob_str.GetStr("GainStr", 0 + grob_str.Lang_Offset), gain)
-        TestUi.CallPrivate(gain.BtnResonance, "OnClick", EventArgs.Empty)
-        Dim res As ResonanceSearch = grob_tbl.FrmResonance
-        opened.Add(res)
-        drive.RunUntil(Function() res.BtnStart.Enabled, 4)
-        Dim shown As List(Of String) = TestUi.DismissMessageBoxes()
-        Dim before As Integer = drive.Got.Count
-        TestUi.CallPrivate(res.BtnStart, "OnClick", EventArgs.Empty)
-        drive.RunUntil(Function() TuningComm.TuningSeq = TuningComm.TUNING_SEQ.NONE AndAlso drive.Got.Contains("FLSCT;0"), 100)
-
-        Dim run = drive.Got.Skip(before).Where(Function(f) f <> "MP").Select(Function(f) If(f.StartsWith("RW;"), f.Substring(0, f.LastIndexOf(";"c)), f)).ToList()
+        Dim shown As List(Of String) = Nothing
+        Dim run As List(Of String) = RunResonanceSearch(shown)
         Assert.Contains("RW;4000;2;9C40;0", run)
         Assert.Equal({"RW;405C;10;2BC;0;0000;0000;0;0;0000;0000;0;0;0000;0000;0;0;0000;0000", "FLSCT;0"}, run.Skip(run.Count - 2))
         Assert.Equal({40000US, 0US, 700US}, {drive.Word(&H4000), drive.Word(&H4001), drive.Word(&H405C)})
