@@ -385,9 +385,10 @@ Public Class Tbl_Writ
     End Sub
 
     Private Sub Endcomm()
-        ' Array assignment shares the instance, so from here on ViewPoint and BufPoint are one
-        ' array.
-        ViewPoint = BufPoint
+        ' Only the points just read (all 256, or the shown page) are copied from BufPoint, so the
+        ' other pages keep what ViewPoint holds. Each point is 16 Integers of the flattened array.
+        Dim FirstPoint As Int32 = If(FlgCommAll, 0, ViewSector * 32)
+        Array.Copy(BufPoint, FirstPoint * 16, ViewPoint, FirstPoint * 16, (CommPoint - FirstPoint) * 16)
         ViewWaitMonitor(False)
         UpdateGridPoint()
     End Sub
@@ -807,11 +808,10 @@ Public Class Tbl_Writ
             My.Settings.InitialDirectory = System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
 
             Try
+                UpdateViewPoint()
                 ' FilterIndex is 1-based: 1 is the binary table format, and anything else writes
                 ' CSV.
                 If SaveFileDialog1.FilterIndex = 1 Then
-
-                    UpdateViewPoint()
 
                     FileOpen(2, SaveFileDialog1.FileName, OpenMode.Binary, OpenAccess.Write)
                     ' Writes the whole 257 × 16 Integer array with no header, 16,448 bytes.

@@ -198,6 +198,12 @@ Public Class DeviceJobTests
         ConnectWithoutRead()
         Dim tbl As Tbl_Writ = grob_tbl.FrmPtbl
         OpenFromTree(grob_str.GetStr("PntStr", 0 + grob_str.Lang_Offset), tbl)
+        ' A file gives every point's words 7; the page read below leaves the other pages so.
+        Dim sevens As String = IO.Path.Combine(IO.Path.GetTempPath(), "sevens.s3pt")
+        IO.File.WriteAllBytes(sevens, Enumerable.Repeat(New Byte() {7, 0, 0, 0}, 257 * 16).SelectMany(Function(b) b).ToArray())
+        AnswerFile(tbl.OpenFileDialog1, sevens)
+        TestUi.CallPrivate(tbl.BtnOpenFile, "OnClick", EventArgs.Empty)
+        IO.File.Delete(sevens)
         drive.Memory(&H5030) = &H3039 : drive.Memory(&H5031) = 0   ' point 3: move 12345
         drive.Memory(&H5032) = 600                                ' speed
         drive.ClickAnswering(tbl.BtnReadServo_Now)
@@ -207,6 +213,9 @@ Public Class DeviceJobTests
         Assert.Equal("RR;51E0;20", reads(15))
         Assert.Equal("12345", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Locate.Index).Value))
         Assert.Equal("600", CStr(tbl.GridViewPoints.Rows(3).Cells(tbl.Spd.Index).Value))
+        tbl.PntSelButton_1.Checked = True
+        Assert.Equal("7", CStr(tbl.GridViewPoints.Rows(0).Cells(tbl.Locate.Index).Value))
+        tbl.PntSelButton_0.Checked = True
 
         ' The page's write button is enabled by the device bar's timer once the page has been read.
         WaitEnabledByTimer(tbl.BtnWriteServo_Now)

@@ -222,11 +222,36 @@ Public Class OfflineJobTests
         setRow("0", "0")
         CallPrivate(tbl, "GridViewPoint_CellContentClick", grid, New DataGridViewCellEventArgs(tbl.absInc.Index, 3))
         Assert.NotEqual(absOn, grid.Rows(3).Cells(tbl.absInc.Index).Value)
+        ' The CSV holds the grid as shown, with the edits since the last save.
+        Dim csv As String = Path.Combine(folder, "points.csv")
+        tbl.SaveFileDialog1.FilterIndex = 2
+        AnswerFile(tbl.SaveFileDialog1, csv)
+        Click(tbl.BtnSaveFile)
+        Assert.Equal("0", File.ReadAllLines(csv)(tbl.ViewSector * 32 + 4).Split(","c)(2))
         AnswerFile(tbl.OpenFileDialog1, saved)
         Click(tbl.BtnOpenFile)
         Assert.Equal("12345", CStr(grid.Rows(3).Cells(tbl.Locate.Index).Value))
         Assert.Equal("600", CStr(grid.Rows(3).Cells(tbl.Spd.Index).Value))
         Assert.Same(absOn, grid.Rows(3).Cells(tbl.absInc.Index).Value)
+    End Sub
+
+    ' The correction table's file holds the grid as shown, edits included.
+    <Fact>
+    Public Sub CorrectionTableSavedAndOpenedKeepsTheGridEdits()
+        Dim hosei As Prm_Hosei = grob_tbl.FrmHosei
+        Dim saved As String = Path.Combine(folder, "table.s3cr")
+        Dim cell As DataGridViewCell = hosei.GridViewHosei.Rows(5).Cells(hosei.ValueHosei1.Index)
+        grob_status.ViewHoseiTbl(5) = 0
+        cell.Value = -3
+        hosei.SaveFileDialog1.FilterIndex = 1
+        AnswerFile(hosei.SaveFileDialog1, saved)
+        Click(hosei.BtnSaveFile)
+
+        cell.Value = 0 : grob_status.ViewHoseiTbl(5) = 0
+        AnswerFile(hosei.OpenFileDialog1, saved)
+        Click(hosei.BtnLoadFile)
+        Assert.Equal(&HFFFDUS, grob_status.ViewHoseiTbl(5))
+        Assert.Equal(-3, CInt(cell.Value))
     End Sub
 
     ' The save and open buttons act on mouse-up.
