@@ -131,8 +131,9 @@ Public Class Prm_Hosei
         If SaveFileDialog1.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
             My.Settings.InitialDirectory = System.IO.Path.GetDirectoryName(SaveFileDialog1.FileName)
             Try
-                ' ViewHoseiTbl is only refreshed from the grid by UpdateInternalArray. Grid edits
-                ' made since the last servo write are therefore not in the saved file.
+                ' The grid's edits are copied into ViewHoseiTbl first, so both formats save what
+                ' is shown.
+                UpdateInternalArray()
                 Dim Longhosei(SIZE_PRM_HOSEITBL) As Long
 
                 ' Filter index 1 is BIN_FILE, the only format LoadFile can read back. Any other
