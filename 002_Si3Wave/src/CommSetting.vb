@@ -293,12 +293,12 @@ Public Class CommSetting
             End If
 
             SP += 3
-            SL = DeviceName.IndexOf(")")
+            SL = DeviceName.IndexOf(")", SP)
 
-            ' Example: "USB Serial Port (COM12)" gives SP at the "COM" index plus 3 and SL at ")",
-            ' so "12" is returned as 12. The string is converted to Integer implicitly. With no
-            ' ")" SL is -1 and Substring throws; with non-numeric text the conversion throws. Both
-            ' are caught, and the result stays -1.
+            ' Example: "USB Serial Port (COM12)" gives SP at the "COM" index plus 3 and SL at the
+            ' ")" after it, so "12" is returned as 12. The string is converted to Integer
+            ' implicitly. With no ")" after "COM" SL is -1 and Substring throws; with non-numeric
+            ' text the conversion throws. Both are caught, and the result stays -1.
             GetComNumber = DeviceName.Substring(SP, SL - SP)
 
         Catch ex As System.Exception
