@@ -8,6 +8,8 @@ Imports System.Runtime.InteropServices
 Public Class SplashScreen
 
     Private fNakedBrush As PrivateFontCollection
+    ' The font data stays in this memory for as long as the collection uses it.
+    Private fontMemory_orgj, fontMemory_ss3j As IntPtr
 
     Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
@@ -31,8 +33,8 @@ Public Class SplashScreen
         Dim fontedata_ss3j As Byte() = My.Resources.PepitaMT '3のフォント
 
         'フォントデータのサイズ分のメモリを確保
-        Dim fontMemory_orgj As IntPtr = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
-        Dim fontMemory_ss3j As IntPtr = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
+        fontMemory_orgj = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
+        fontMemory_ss3j = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
 
         'フォントデータをメモリへコピー
         Marshal.Copy(fontedata_orgj, 0, fontMemory_orgj, fontedata_orgj.Length)
@@ -41,10 +43,6 @@ Public Class SplashScreen
         'メモリから フォントコレクションへ変換
         fNakedBrush.AddMemoryFont(fontMemory_orgj, fontedata_orgj.Length)
         fNakedBrush.AddMemoryFont(fontMemory_ss3j, fontedata_ss3j.Length)
-
-        'メモリへコピーしたデータを解放
-        Marshal.FreeCoTaskMem(fontMemory_orgj)
-        Marshal.FreeCoTaskMem(fontMemory_ss3j)
 
         'フォントの作成
         Dim siBrush As Font = New Font(fNakedBrush.Families(0), 40)
@@ -64,6 +62,10 @@ Public Class SplashScreen
 
         'リソースの開放
         VersionForm.ReleaseLogoFonts(fNakedBrush, LblAppName1, LblAppName2)
+
+        'メモリへコピーしたデータを解放
+        Marshal.FreeCoTaskMem(fontMemory_orgj)
+        Marshal.FreeCoTaskMem(fontMemory_ss3j)
 
     End Sub
 

@@ -7,6 +7,8 @@ Imports System.Runtime.InteropServices
 Public Class VersionForm
 
     Private fNakedBrush As PrivateFontCollection
+    ' The font data stays in this memory for as long as the collection uses it.
+    Private fontMemory_orgj, fontMemory_ss3j As IntPtr
 
     Private Sub Command1_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         Me.Close()
@@ -35,8 +37,8 @@ Public Class VersionForm
         Dim fontedata_ss3j As Byte() = My.Resources.PepitaMT
 
         ' * フォントデータのサイズ分のメモリを確保
-        Dim fontMemory_orgj As IntPtr = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
-        Dim fontMemory_ss3j As IntPtr = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
+        fontMemory_orgj = Marshal.AllocCoTaskMem(fontedata_orgj.Length)
+        fontMemory_ss3j = Marshal.AllocCoTaskMem(fontedata_ss3j.Length)
 
         ' * フォントデータをメモリへコピー
         Marshal.Copy(fontedata_orgj, 0, fontMemory_orgj, fontedata_orgj.Length)
@@ -45,10 +47,6 @@ Public Class VersionForm
         ' * メモリから プライベートフォントコレクションへ変換
         fNakedBrush.AddMemoryFont(fontMemory_orgj, fontedata_orgj.Length)
         fNakedBrush.AddMemoryFont(fontMemory_ss3j, fontedata_ss3j.Length)
-
-        'メモリへコピーしたデータを解放
-        Marshal.FreeCoTaskMem(fontMemory_orgj)
-        Marshal.FreeCoTaskMem(fontMemory_ss3j)
 
         Dim siBrush As Font = New Font(fNakedBrush.Families(0), 24)
         ' Sizes 24 and 32 match the designer fonts, so the label layout stays as designed. Index 1
@@ -70,6 +68,10 @@ Public Class VersionForm
 
         'リソースの開放
         ReleaseLogoFonts(fNakedBrush, LblAppName1, LblAppName2)
+
+        'メモリへコピーしたデータを解放
+        Marshal.FreeCoTaskMem(fontMemory_orgj)
+        Marshal.FreeCoTaskMem(fontMemory_ss3j)
 
     End Sub
 
