@@ -853,10 +853,10 @@ Public Class Tbl_Writ
                             StrLine = StrLine + "," & ViewPoint(i, 9) 'r
                             StrLine = StrLine + "," & ViewPoint(i, 10) 's
                             StrLine = StrLine + "," & ViewPoint(i, 11) 't
-                            ' Only the Sense field is shifted down, to 0 to 3.
+                            ' The Sense and Mcode fields are shifted down, to 0 to 3 and 0 to 7.
                             StrLine = StrLine + "," & (DecWk And &H18) / 8 'u
-                            StrLine = StrLine + "," & ViewPoint(i, 12) 'L
-                            StrLine = StrLine + "," & (DecWk And &H800) 'v
+                            StrLine = StrLine + "," & (DecWk And &H800) 'L
+                            StrLine = StrLine + "," & (DecWk And &H700) / 256 'v
                             StrLine = StrLine + "," & ViewPoint(i, 12) 'w
                             StrLine = StrLine + "," & (DecWk And &H20) 'x
                             StrLine = StrLine + "," & ViewPoint(i, 13) 'y

@@ -222,12 +222,15 @@ Public Class OfflineJobTests
         setRow("0", "0")
         CallPrivate(tbl, "GridViewPoint_CellContentClick", grid, New DataGridViewCellEventArgs(tbl.absInc.Index, 3))
         Assert.NotEqual(absOn, grid.Rows(3).Cells(tbl.absInc.Index).Value)
-        ' The CSV holds the grid as shown, with the edits since the last save.
+        ' The CSV holds the grid as shown, with the edits since the last save, each under its header.
         Dim csv As String = Path.Combine(folder, "points.csv")
+        grid.Rows(3).Cells(tbl.Mcode.Index).Value = tbl.StrCmbMcode(3)
         tbl.SaveFileDialog1.FilterIndex = 2
         AnswerFile(tbl.SaveFileDialog1, csv)
         Click(tbl.BtnSaveFile)
-        Assert.Equal("0", File.ReadAllLines(csv)(tbl.ViewSector * 32 + 4).Split(","c)(2))
+        Dim fields() As String = File.ReadAllLines(csv)(tbl.ViewSector * 32 + 4).Split(","c)
+        Assert.Equal("0", fields(2))    ' the move amount
+        Assert.Equal("3", fields(17))   ' the M code
         AnswerFile(tbl.OpenFileDialog1, saved)
         Click(tbl.BtnOpenFile)
         Assert.Equal("12345", CStr(grid.Rows(3).Cells(tbl.Locate.Index).Value))
